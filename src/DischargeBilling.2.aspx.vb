@@ -5,6 +5,6 @@ Imports Newtonsoft.Json
 Imports System.Data.SqlClient
 Imports System.Web.UI.WebControls
 Imports System.Web
-Partial Class IP_DischargeBilling
+Partial Public Class IP_DischargeBilling
     Inherits System.Web.UI.Page
 End Class

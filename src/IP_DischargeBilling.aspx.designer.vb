@@ -177,7 +177,7 @@ Partial Public Class ip_dischargebilling_aspx
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlhidinslnoLower() As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Private Function __BuildControlhidinslno() As Global.System.Web.UI.HtmlControls.HtmlInputHidden
         Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlInputHidden = New Global.System.Web.UI.HtmlControls.HtmlInputHidden()
         Me.hidinslno = __ctrl
         __ctrl.TemplateControl = Me

@@ -1,0 +1,28 @@
+Imports System.Net.Http
+Imports System.Text.RegularExpressions
+
+' The started site, reached over HTTP (PAGE_URL, else the page on 127.0.0.1:8080).
+Public Module Site
+    Public ReadOnly PageUrl As String = If(Environment.GetEnvironmentVariable("PAGE_URL"), "http://127.0.0.1:8080/IP/DischargeBilling.aspx")
+    Private ReadOnly Client As New HttpClient()
+
+    Public Function GetPage(Optional query As String = "") As HttpResponseMessage
+        Return Client.GetAsync(PageUrl & query).Result
+    End Function
+
+    Public Function Text(response As HttpResponseMessage) As String
+        Return response.Content.ReadAsStringAsync().Result
+    End Function
+
+    ' Posts the form of a page that was opened, with its state fields and the given fields.
+    Public Function PostBack(page As String, fields As IDictionary(Of String, String), Optional async As Boolean = False) As String
+        Dim form As New Dictionary(Of String, String)(fields)
+        For Each name In {"__VIEWSTATE", "__VIEWSTATEGENERATOR", "__EVENTVALIDATION"}
+            Dim found = Regex.Match(page, "id=""" & name & """ value=""([^""]*)""")
+            If found.Success Then form(name) = found.Groups(1).Value
+        Next
+        Dim request As New HttpRequestMessage(HttpMethod.Post, PageUrl) With {.Content = New FormUrlEncodedContent(form)}
+        If async Then request.Headers.Add("X-MicrosoftAjax", "Delta=true")
+        Return Text(Client.SendAsync(request).Result)
+    End Function
+End Module
