@@ -1,5 +1,9 @@
 Imports System.Net.Http
 Imports System.Text.RegularExpressions
+Imports Xunit
+
+' The tests share the site's settings, so they run one at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ' The started site, reached over HTTP (PAGE_URL, else the page on 127.0.0.1:8080).
 Public Module Site
@@ -24,5 +28,11 @@ Public Module Site
         Dim request As New HttpRequestMessage(HttpMethod.Post, PageUrl) With {.Content = New FormUrlEncodedContent(form)}
         If async Then request.Headers.Add("X-MicrosoftAjax", "Delta=true")
         Return Text(Client.SendAsync(request).Result)
+    End Function
+
+    ' The values of the inputs named field in the items of the repeater list, sorted.
+    Public Function ItemValues(page As String, list As String, field As String) As String()
+        Dim inputs = Regex.Matches(page, "<input[^>]*name=""" & list & "\$ctl\d+\$" & field & """[^>]*>")
+        Return inputs.Select(Function(input) Regex.Match(input.Value, "value=""([^""]*)""").Groups(1).Value).Order().ToArray()
     End Function
 End Module
