@@ -23,6 +23,14 @@ Partial Public Class IP_DischargeBilling
         ShowRows(rptRoomRentDetl, "SELECT * FROM room_rent_details WHERE ip_no = @IpNo", ipNo)
         ShowRows(rptPtRoomSearch, "SELECT * FROM patient_rooms WHERE ip_no = @IpNo", ipNo)
         ShowRows(rptRoomcatgory, "SELECT * FROM room_categories", Nothing)
+        ShowRows(rptLabBills, "SELECT * FROM procedure_bills WHERE ip_no = @IpNo", ipNo)
+        ShowRows(rptLabBillBottom, "SELECT * FROM procedure_bill_lines WHERE ip_no = @IpNo", ipNo)
+        ShowRows(rptBillRefund, "SELECT * FROM bill_refunds WHERE ip_no = @IpNo", ipNo)
+        ShowRows(rptpharm, "SELECT * FROM pharmacy_bills WHERE ip_no = @IpNo", ipNo)
+        ShowRows(rptSurgery, "SELECT * FROM surgeries WHERE ip_no = @IpNo", ipNo)
+        ShowRows(rptAdvance, "SELECT * FROM advances WHERE ip_no = @IpNo", ipNo)
+        ShowRows(rptAllocation, "SELECT * FROM allocations WHERE ip_no = @IpNo", ipNo)
+        ShowRows(rptcrdetails, "SELECT * FROM credit_details WHERE ip_no = @IpNo", ipNo)
     End Sub
 
     Private Sub ShowRows(ByVal list As Repeater, ByVal sql As String, ByVal ipNo As String)

@@ -10,8 +10,6 @@ Namespace ASP
     Partial Public Class ip_dischargebilling_aspx
         Inherits Global.IP_DischargeBilling
 
-        Protected WithEvents rptLabBills As Global.System.Web.UI.WebControls.Repeater
-
         Protected WithEvents divProcedureBill As Global.System.Web.UI.HtmlControls.HtmlGenericControl
 
         Protected WithEvents HidRptLabBottomEdit As Global.System.Web.UI.HtmlControls.HtmlInputHidden

@@ -259,6 +259,7 @@ Partial Public Class IP_DischargeBilling
     Protected WithEvents rptBillRefund As Global.System.Web.UI.WebControls.Repeater
     Protected WithEvents rptcrdetails As Global.System.Web.UI.WebControls.Repeater
     Protected WithEvents rptLabBillBottom As Global.System.Web.UI.WebControls.Repeater
+    Protected WithEvents rptLabBills As Global.System.Web.UI.WebControls.Repeater
     Protected WithEvents rptModifiedBills As Global.System.Web.UI.WebControls.Repeater
     Protected WithEvents rptpharm As Global.System.Web.UI.WebControls.Repeater
     Protected WithEvents rptPtRoomSearch As Global.System.Web.UI.WebControls.Repeater

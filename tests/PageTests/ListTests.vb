@@ -1,25 +1,30 @@
 Imports System.Text.RegularExpressions
 Imports Xunit
 
-' The admission's lists: rows put into the database come back in the page, formatted by the
-' page's handlers.
-Public Class ListTests
+' An admission of its own for each test, whose page shows the rows that the test puts into the
+' database; the settings go back to their defaults after it.
+Public MustInherit Class AdmissionTest
     Implements IDisposable
 
-    Private ReadOnly IpNo As String = NewAdmission()
+    Protected ReadOnly IpNo As String = NewAdmission()
 
     Public Sub Dispose() Implements IDisposable.Dispose
         SetSettings(2, "Y")
     End Sub
 
-    Private Function Page() As String
+    Protected Function Page() As String
         Return Text(GetPage("?IpNo=" & IpNo))
     End Function
+End Class
+
+' The lists of discharge bills and rooms, formatted by the page's handlers.
+Public Class ListTests
+    Inherits AdmissionTest
 
     Private Sub AddDischargeBill(number As String, cancel As String, netAmount As Decimal, Optional table As String = "discharge_bills")
         Execute("INSERT INTO " & table & " (ip_no, dmc_slno, dm_no, dmd_date, pt_no, ptc_ptname, dmn_netamt, dmn_finalptpayable, dmn_finalcredit, dmc_cancel) " &
                 "VALUES ($1, $2, $3, '2026-12-03 10:30', 'P1001', 'Asha Rao', $4, 200, 34.5, $5)", IpNo, number & "0", number, netAmount, cancel)
-        If table = "discharge_bills" Then Execute("UPDATE discharge_bills SET paidstatus = 'Paid' WHERE dm_no = $1", number)
+        If table = "discharge_bills" Then Execute("UPDATE discharge_bills SET paidstatus = 'Paid' WHERE ip_no = $1 AND dm_no = $2", IpNo, number)
     End Sub
 
     Private Sub AddRoomRent(roomNo As String, insured As String)
@@ -71,7 +76,7 @@ Public Class ListTests
         Assert.Equal({"R1", "R2"}, ItemValues(shown, "rptPtRoomSearch", "hidrmslno"))
         Assert.Equal({"01/12/2026", "01/12/2026"}, ItemValues(shown, "rptPtRoomSearch", "hfOccupDate"))
         Assert.Equal({"500", "500"}, ItemValues(shown, "rptPtRoomSearch", "lblRent"))
-        Assert.Equal(2, Regex.Matches(shown, "<span id=""rptPtRoomSearch_ctl0\d_lblRelease_\d"">04/12/2026</span>").Count)
+        Assert.Equal({"04/12/2026", "04/12/2026"}, ItemLabels(shown, "rptPtRoomSearch", "lblRelease"))
     End Sub
 
     <Fact>

@@ -35,4 +35,10 @@ Public Module Site
         Dim inputs = Regex.Matches(page, "<input[^>]*name=""" & list & "\$ctl\d+\$" & field & """[^>]*>")
         Return inputs.Select(Function(input) Regex.Match(input.Value, "value=""([^""]*)""").Groups(1).Value).Order().ToArray()
     End Function
+
+    ' The texts of the labels with the given ID in the items of the repeater list, sorted.
+    Public Function ItemLabels(page As String, list As String, id As String) As String()
+        Dim labels = Regex.Matches(page, "<span id=""" & list & "_ctl\d+_" & id & "_\d+""[^>]*>([^<]*)</span>")
+        Return labels.Select(Function(label) label.Groups(1).Value).Order().ToArray()
+    End Function
 End Module
