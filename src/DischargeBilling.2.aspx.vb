@@ -36,6 +36,7 @@ Partial Public Class IP_DischargeBilling
     Private Sub ShowRows(ByVal list As Repeater, ByVal sql As String, ByVal ipNo As String)
         list.DataSource = ReadRows(sql, ipNo)
         list.DataBind()
+        ' rptPtRoomSearch and rptSurgery start hidden; a list that is bound shows its rows.
         list.Visible = True
     End Sub
 
