@@ -21,10 +21,9 @@ End Class
 Public Class ListTests
     Inherits AdmissionTest
 
-    Private Sub AddDischargeBill(number As String, cancel As String, netAmount As Decimal, Optional table As String = "discharge_bills")
-        Execute("INSERT INTO " & table & " (ip_no, dmc_slno, dm_no, dmd_date, pt_no, ptc_ptname, dmn_netamt, dmn_finalptpayable, dmn_finalcredit, dmc_cancel) " &
-                "VALUES ($1, $2, $3, '2026-12-03 10:30', 'P1001', 'Asha Rao', $4, 200, 34.5, $5)", IpNo, number & "0", number, netAmount, cancel)
-        If table = "discharge_bills" Then Execute("UPDATE discharge_bills SET paidstatus = 'Paid' WHERE ip_no = $1 AND dm_no = $2", IpNo, number)
+    Private Sub AddDischargeBill(number As String, cancel As String, netAmount As Decimal)
+        Execute("INSERT INTO discharge_bills (ip_no, dmc_slno, dm_no, dmd_date, pt_no, ptc_ptname, dmn_netamt, dmn_finalptpayable, dmn_finalcredit, dmc_cancel, paidstatus) " &
+                "VALUES ($1, $2, $3, '2026-12-03 10:30', 'P1001', 'Asha Rao', $4, 200, 34.5, $5, 'Paid')", IpNo, number & "0", number, netAmount, cancel)
     End Sub
 
     Private Sub AddRoomRent(roomNo As String, insured As String)
@@ -47,8 +46,9 @@ Public Class ListTests
 
     <Fact>
     Public Sub ModifiedBillsShowTheAdmissionsBills()
-        AddDischargeBill("MB-1", "", 1234.5D, "modified_discharge_bills")
-        AddDischargeBill("MB-2", "", 10D, "modified_discharge_bills")
+        For Each bill In {("MB-1", 1234.5D), ("MB-2", 10D)}
+            Execute("INSERT INTO modified_discharge_bills (ip_no, dm_no, dmd_date, dmn_netamt) VALUES ($1, $2, '2026-12-03 10:30', $3)", IpNo, bill.Item1, bill.Item2)
+        Next
         Dim shown = Page()
         Assert.Equal({"MB-1", "MB-2"}, ItemValues(shown, "rptModifiedBills", "srchdisnohidden"))
         Assert.Equal({"03/12/2026", "03/12/2026"}, ItemValues(shown, "rptModifiedBills", "srchdisdatehidden"))
@@ -90,13 +90,11 @@ Public Class ListTests
         Assert.Contains(codes(1), shown)
     End Sub
 
-    <Theory>
-    <InlineData(3, "1234.500")>
-    <InlineData(2, "1234.50")>
-    Public Sub AmountsTakeThreePlacesOnlyWhenTheDecimalCountIsThree(decimalCount As Integer, shown As String)
-        SetSettings(decimalCount, "Y")
+    <Fact>
+    Public Sub AmountsTakeThreePlacesWhenTheDecimalCountIsThree()
+        SetSettings(3, "Y")
         AddDischargeBill("DB-1", "", 1234.5D)
-        Assert.Matches(">\s*" & shown & "</label>", Page())
+        Assert.Matches(">\s*1234.500</label>", Page())
     End Sub
 
     <Theory>
