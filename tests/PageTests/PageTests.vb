@@ -27,8 +27,11 @@ Public Class PageTests
 
     <Fact>
     Public Sub PostBackKeepsWhatWasTyped()
-        Dim page = PostBack(Text(GetPage()), New Dictionary(Of String, String) From {{"txtPatientID", "P1001"}})
+        Dim page = PostBack(Text(GetPage()), New Dictionary(Of String, String) From {
+            {"txtPatientID", "P1001"}, {"hidInsSlno", "3"}, {"hidinslno", "7"}})
         Assert.Matches("<input name=""txtPatientID""[^>]* value=""P1001""", page)
+        Assert.Matches("<input name=""hidInsSlno""[^>]* value=""3""", page)
+        Assert.Matches("<input name=""hidinslno""[^>]* value=""7""", page)
     End Sub
 
     <Fact>
