@@ -1,520 +1,360 @@
 Option Strict On
 Option Explicit On
 
+Partial Public Class IP_DischargeBilling
 
-Namespace ASP
-Partial Public Class ip_dischargebilling_aspx
-    Inherits Global.IP_DischargeBilling
-
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlhidInsSlno() As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlInputHidden = New Global.System.Web.UI.HtmlControls.HtmlInputHidden()
-        Me.hidInsSlno = __ctrl
-        __ctrl.TemplateControl = Me
-        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
-        __ctrl.ID = "hidInsSlno"
-        Return __ctrl
-    End Function
-
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlhidPtmode() As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlInputHidden = New Global.System.Web.UI.HtmlControls.HtmlInputHidden()
-        Me.hidPtmode = __ctrl
-        __ctrl.TemplateControl = Me
-        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
-        __ctrl.ID = "hidPtmode"
-        Return __ctrl
-    End Function
-
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlhidipno() As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlInputHidden = New Global.System.Web.UI.HtmlControls.HtmlInputHidden()
-        Me.hidipno = __ctrl
-        __ctrl.TemplateControl = Me
-        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
-        __ctrl.ID = "hidipno"
-        Return __ctrl
-    End Function
-
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlhidptcode() As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlInputHidden = New Global.System.Web.UI.HtmlControls.HtmlInputHidden()
-        Me.hidptcode = __ctrl
-        __ctrl.TemplateControl = Me
-        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
-        __ctrl.ID = "hidptcode"
-        Return __ctrl
-    End Function
-
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlhidsacode() As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlInputHidden = New Global.System.Web.UI.HtmlControls.HtmlInputHidden()
-        Me.hidsacode = __ctrl
-        __ctrl.TemplateControl = Me
-        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
-        __ctrl.ID = "hidsacode"
-        Return __ctrl
-    End Function
-
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlhiddocode() As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlInputHidden = New Global.System.Web.UI.HtmlControls.HtmlInputHidden()
-        Me.hiddocode = __ctrl
-        __ctrl.TemplateControl = Me
-        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
-        __ctrl.ID = "hiddocode"
-        Return __ctrl
-    End Function
-
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlhidrccode() As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlInputHidden = New Global.System.Web.UI.HtmlControls.HtmlInputHidden()
-        Me.hidrccode = __ctrl
-        __ctrl.TemplateControl = Me
-        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
-        __ctrl.ID = "hidrccode"
-        Return __ctrl
-    End Function
-
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlhidrscode() As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlInputHidden = New Global.System.Web.UI.HtmlControls.HtmlInputHidden()
-        Me.hidrscode = __ctrl
-        __ctrl.TemplateControl = Me
-        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
-        __ctrl.ID = "hidrscode"
-        Return __ctrl
-    End Function
-
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlhidbdcode() As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlInputHidden = New Global.System.Web.UI.HtmlControls.HtmlInputHidden()
-        Me.hidbdcode = __ctrl
-        __ctrl.TemplateControl = Me
-        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
-        __ctrl.ID = "hidbdcode"
-        Return __ctrl
-    End Function
-
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlhidcucode() As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlInputHidden = New Global.System.Web.UI.HtmlControls.HtmlInputHidden()
-        Me.hidcucode = __ctrl
-        __ctrl.TemplateControl = Me
-        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
-        __ctrl.ID = "hidcucode"
-        Return __ctrl
-    End Function
-
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlhiduscode() As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlInputHidden = New Global.System.Web.UI.HtmlControls.HtmlInputHidden()
-        Me.hiduscode = __ctrl
-        __ctrl.TemplateControl = Me
-        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
-        __ctrl.ID = "hiduscode"
-        Return __ctrl
-    End Function
-
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlhidpkcode() As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlInputHidden = New Global.System.Web.UI.HtmlControls.HtmlInputHidden()
-        Me.hidpkcode = __ctrl
-        __ctrl.TemplateControl = Me
-        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
-        __ctrl.ID = "hidpkcode"
-        Return __ctrl
-    End Function
-
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlhidinsaprvlcode() As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlInputHidden = New Global.System.Web.UI.HtmlControls.HtmlInputHidden()
-        Me.hidinsaprvlcode = __ctrl
-        __ctrl.TemplateControl = Me
-        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
-        __ctrl.ID = "hidinsaprvlcode"
-        Return __ctrl
-    End Function
-
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlhidadmitypcode() As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlInputHidden = New Global.System.Web.UI.HtmlControls.HtmlInputHidden()
-        Me.hidadmitypcode = __ctrl
-        __ctrl.TemplateControl = Me
-        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
-        __ctrl.ID = "hidadmitypcode"
-        Return __ctrl
-    End Function
-
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlhidadmitype() As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlInputHidden = New Global.System.Web.UI.HtmlControls.HtmlInputHidden()
-        Me.hidadmitype = __ctrl
-        __ctrl.TemplateControl = Me
-        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
-        __ctrl.ID = "hidadmitype"
-        Return __ctrl
-    End Function
-
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlhidadmitypecode() As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlInputHidden = New Global.System.Web.UI.HtmlControls.HtmlInputHidden()
-        Me.hidadmitypecode = __ctrl
-        __ctrl.TemplateControl = Me
-        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
-        __ctrl.ID = "hidadmitypecode"
-        Return __ctrl
-    End Function
-
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlhidipcinhouse() As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlInputHidden = New Global.System.Web.UI.HtmlControls.HtmlInputHidden()
-        Me.hidipcinhouse = __ctrl
-        __ctrl.TemplateControl = Me
-        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
-        __ctrl.ID = "hidipcinhouse"
-        Return __ctrl
-    End Function
-
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlhidinslno() As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlInputHidden = New Global.System.Web.UI.HtmlControls.HtmlInputHidden()
-        Me.hidinslno = __ctrl
-        __ctrl.TemplateControl = Me
-        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
-        __ctrl.ID = "hidinslno"
-        Return __ctrl
-    End Function
-
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlhiddmcslno() As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlInputHidden = New Global.System.Web.UI.HtmlControls.HtmlInputHidden()
-        Me.hiddmcslno = __ctrl
-        __ctrl.TemplateControl = Me
-        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
-        __ctrl.ID = "hiddmcslno"
-        Return __ctrl
-    End Function
-
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlhddmcslnoforprint() As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlInputHidden = New Global.System.Web.UI.HtmlControls.HtmlInputHidden()
-        Me.hddmcslnoforprint = __ctrl
-        __ctrl.TemplateControl = Me
-        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
-        __ctrl.ID = "hddmcslnoforprint"
-        Return __ctrl
-    End Function
-
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlhiddacode() As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlInputHidden = New Global.System.Web.UI.HtmlControls.HtmlInputHidden()
-        Me.hiddacode = __ctrl
-        __ctrl.TemplateControl = Me
-        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
-        __ctrl.ID = "hiddacode"
-        Return __ctrl
-    End Function
-
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlhidempcode() As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlInputHidden = New Global.System.Web.UI.HtmlControls.HtmlInputHidden()
-        Me.hidempcode = __ctrl
-        __ctrl.TemplateControl = Me
-        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
-        __ctrl.ID = "hidempcode"
-        Return __ctrl
-    End Function
-
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlhidmlc() As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlInputHidden = New Global.System.Web.UI.HtmlControls.HtmlInputHidden()
-        Me.hidmlc = __ctrl
-        __ctrl.TemplateControl = Me
-        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
-        __ctrl.ID = "hidmlc"
-        Return __ctrl
-    End Function
-
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlhidptcpatient() As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlInputHidden = New Global.System.Web.UI.HtmlControls.HtmlInputHidden()
-        Me.hidptcpatient = __ctrl
-        __ctrl.TemplateControl = Me
-        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
-        __ctrl.ID = "hidptcpatient"
-        Return __ctrl
-    End Function
-
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlhidvip() As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlInputHidden = New Global.System.Web.UI.HtmlControls.HtmlInputHidden()
-        Me.hidvip = __ctrl
-        __ctrl.TemplateControl = Me
-        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
-        __ctrl.ID = "hidvip"
-        Return __ctrl
-    End Function
-
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlhidTaxenabled() As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlInputHidden = New Global.System.Web.UI.HtmlControls.HtmlInputHidden()
-        Me.hidTaxenabled = __ctrl
-        __ctrl.TemplateControl = Me
-        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
-        __ctrl.ID = "hidTaxenabled"
-        Return __ctrl
-    End Function
-
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlhidTaxreqd() As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlInputHidden = New Global.System.Web.UI.HtmlControls.HtmlInputHidden()
-        Me.hidTaxreqd = __ctrl
-        __ctrl.TemplateControl = Me
-        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
-        __ctrl.ID = "hidTaxreqd"
-        Return __ctrl
-    End Function
-
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlhidTaxbasedon() As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlInputHidden = New Global.System.Web.UI.HtmlControls.HtmlInputHidden()
-        Me.hidTaxbasedon = __ctrl
-        __ctrl.TemplateControl = Me
-        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
-        __ctrl.ID = "hidTaxbasedon"
-        Return __ctrl
-    End Function
-
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlhidsrchptno() As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlInputHidden = New Global.System.Web.UI.HtmlControls.HtmlInputHidden()
-        Me.hidsrchptno = __ctrl
-        __ctrl.TemplateControl = Me
-        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
-        __ctrl.ID = "hidsrchptno"
-        Return __ctrl
-    End Function
-
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlhidsrchbmno() As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlInputHidden = New Global.System.Web.UI.HtmlControls.HtmlInputHidden()
-        Me.hidsrchbmno = __ctrl
-        __ctrl.TemplateControl = Me
-        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
-        __ctrl.ID = "hidsrchbmno"
-        Return __ctrl
-    End Function
-
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlhidsrchcncl() As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlInputHidden = New Global.System.Web.UI.HtmlControls.HtmlInputHidden()
-        Me.hidsrchcncl = __ctrl
-        __ctrl.TemplateControl = Me
-        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
-        __ctrl.ID = "hidsrchcncl"
-        Return __ctrl
-    End Function
-
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlhdUpToDate() As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlInputHidden = New Global.System.Web.UI.HtmlControls.HtmlInputHidden()
-        Me.hdUpToDate = __ctrl
-        __ctrl.TemplateControl = Me
-        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
-        __ctrl.ID = "hdUpToDate"
-        Return __ctrl
-    End Function
-
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlhdBmcSlNo() As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlInputHidden = New Global.System.Web.UI.HtmlControls.HtmlInputHidden()
-        Me.hdBmcSlNo = __ctrl
-        __ctrl.TemplateControl = Me
-        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
-        __ctrl.ID = "hdBmcSlNo"
-        Return __ctrl
-    End Function
-
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlhdSelectdBmcSlno() As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlInputHidden = New Global.System.Web.UI.HtmlControls.HtmlInputHidden()
-        Me.hdSelectdBmcSlno = __ctrl
-        __ctrl.TemplateControl = Me
-        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
-        __ctrl.ID = "hdSelectdBmcSlno"
-        Return __ctrl
-    End Function
-
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlhdSelectedSlNo() As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlInputHidden = New Global.System.Web.UI.HtmlControls.HtmlInputHidden()
-        Me.hdSelectedSlNo = __ctrl
-        __ctrl.TemplateControl = Me
-        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
-        __ctrl.ID = "hdSelectedSlNo"
-        Return __ctrl
-    End Function
-
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlhdLabDetlEdited() As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlInputHidden = New Global.System.Web.UI.HtmlControls.HtmlInputHidden()
-        Me.hdLabDetlEdited = __ctrl
-        __ctrl.TemplateControl = Me
-        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
-        __ctrl.ID = "hdLabDetlEdited"
-        Return __ctrl
-    End Function
-
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlhidfinalnoninscess() As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlInputHidden = New Global.System.Web.UI.HtmlControls.HtmlInputHidden()
-        Me.hidfinalnoninscess = __ctrl
-        __ctrl.TemplateControl = Me
-        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
-        __ctrl.ID = "hidfinalnoninscess"
-        Return __ctrl
-    End Function
-
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlhidfinalinstax() As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlInputHidden = New Global.System.Web.UI.HtmlControls.HtmlInputHidden()
-        Me.hidfinalinstax = __ctrl
-        __ctrl.TemplateControl = Me
-        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
-        __ctrl.ID = "hidfinalinstax"
-        Return __ctrl
-    End Function
-
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlhidfinalnoninstax() As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlInputHidden = New Global.System.Web.UI.HtmlControls.HtmlInputHidden()
-        Me.hidfinalnoninstax = __ctrl
-        __ctrl.TemplateControl = Me
-        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
-        __ctrl.ID = "hidfinalnoninstax"
-        Return __ctrl
-    End Function
-
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlhidfinalinscess() As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlInputHidden = New Global.System.Web.UI.HtmlControls.HtmlInputHidden()
-        Me.hidfinalinscess = __ctrl
-        __ctrl.TemplateControl = Me
-        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
-        __ctrl.ID = "hidfinalinscess"
-        Return __ctrl
-    End Function
-
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlhiddmno() As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlInputHidden = New Global.System.Web.UI.HtmlControls.HtmlInputHidden()
-        Me.hiddmno = __ctrl
-        __ctrl.TemplateControl = Me
-        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
-        __ctrl.ID = "hiddmno"
-        Return __ctrl
-    End Function
-
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlhidphascheme() As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlInputHidden = New Global.System.Web.UI.HtmlControls.HtmlInputHidden()
-        Me.hidphascheme = __ctrl
-        __ctrl.TemplateControl = Me
-        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
-        __ctrl.ID = "hidphascheme"
-        Return __ctrl
-    End Function
-
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlhdinsslno() As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlInputHidden = New Global.System.Web.UI.HtmlControls.HtmlInputHidden()
-        Me.hdinsslno = __ctrl
-        __ctrl.TemplateControl = Me
-        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
-        __ctrl.ID = "hdinsslno"
-        Return __ctrl
-    End Function
-
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlhdnsccode() As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlInputHidden = New Global.System.Web.UI.HtmlControls.HtmlInputHidden()
-        Me.hdnsccode = __ctrl
-        __ctrl.TemplateControl = Me
-        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
-        __ctrl.ID = "hdnsccode"
-        Return __ctrl
-    End Function
-
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlhidsccode() As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlInputHidden = New Global.System.Web.UI.HtmlControls.HtmlInputHidden()
-        Me.hidsccode = __ctrl
-        __ctrl.TemplateControl = Me
-        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
-        __ctrl.ID = "hidsccode"
-        Return __ctrl
-    End Function
-
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlhidpatno() As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlInputHidden = New Global.System.Web.UI.HtmlControls.HtmlInputHidden()
-        Me.hidpatno = __ctrl
-        __ctrl.TemplateControl = Me
-        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
-        __ctrl.ID = "hidpatno"
-        Return __ctrl
-    End Function
-
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlhidAdvanceSlno() As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlInputHidden = New Global.System.Web.UI.HtmlControls.HtmlInputHidden()
-        Me.hidAdvanceSlno = __ctrl
-        __ctrl.TemplateControl = Me
-        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
-        __ctrl.ID = "hidAdvanceSlno"
-        Return __ctrl
-    End Function
-
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlhidAdvanceSettled() As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlInputHidden = New Global.System.Web.UI.HtmlControls.HtmlInputHidden()
-        Me.hidAdvanceSettled = __ctrl
-        __ctrl.TemplateControl = Me
-        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
-        __ctrl.ID = "hidAdvanceSettled"
-        Return __ctrl
-    End Function
-
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlhfmhcode() As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlInputHidden = New Global.System.Web.UI.HtmlControls.HtmlInputHidden()
-        Me.hfmhcode = __ctrl
-        __ctrl.TemplateControl = Me
-        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
-        __ctrl.ID = "hfmhcode"
-        Return __ctrl
-    End Function
-
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlhfpharmacy() As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlInputHidden = New Global.System.Web.UI.HtmlControls.HtmlInputHidden()
-        Me.hfpharmacy = __ctrl
-        __ctrl.TemplateControl = Me
-        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
-        __ctrl.ID = "hfpharmacy"
-        Return __ctrl
-    End Function
-
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControlhfbilling() As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlInputHidden = New Global.System.Web.UI.HtmlControls.HtmlInputHidden()
-        Me.hfbilling = __ctrl
-        __ctrl.TemplateControl = Me
-        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
-        __ctrl.ID = "hfbilling"
-        Return __ctrl
-    End Function
-
+    Protected WithEvents advbt As Global.System.Web.UI.WebControls.Button
+    Protected WithEvents advbtn As Global.System.Web.UI.HtmlControls.HtmlInputText
+    Protected WithEvents allocBtn As Global.System.Web.UI.HtmlControls.HtmlInputText
+    Protected WithEvents btapprcode As Global.System.Web.UI.HtmlControls.HtmlInputButton
+    Protected WithEvents btClse As Global.System.Web.UI.HtmlControls.HtmlInputButton
+    Protected WithEvents btDeleteBill As Global.System.Web.UI.HtmlControls.HtmlInputButton
+    Protected WithEvents btLabBill As Global.System.Web.UI.WebControls.Button
+    Protected WithEvents btLabBillDetl As Global.System.Web.UI.WebControls.Button
+    Protected WithEvents btLabBottomRate As Global.System.Web.UI.WebControls.Button
+    Protected WithEvents btnatc As Global.System.Web.UI.HtmlControls.HtmlInputButton
+    Protected WithEvents btnAttach As Global.System.Web.UI.HtmlControls.HtmlInputButton
+    Protected WithEvents btnBillDiscount As Global.System.Web.UI.HtmlControls.HtmlInputButton
+    Protected WithEvents btnClear As Global.System.Web.UI.HtmlControls.HtmlInputButton
+    Protected WithEvents btnclose As Global.System.Web.UI.HtmlControls.HtmlInputButton
+    Protected WithEvents btndelete As Global.System.Web.UI.HtmlControls.HtmlInputButton
+    Protected WithEvents Btnew As Global.System.Web.UI.WebControls.Button
+    Protected WithEvents btnLabRefund As Global.System.Web.UI.HtmlControls.HtmlInputButton
+    Protected WithEvents btnLabSave As Global.System.Web.UI.WebControls.Button
+    Protected WithEvents btnModifiedBills As Global.System.Web.UI.WebControls.Button
+    Protected WithEvents btnnew As Global.System.Web.UI.HtmlControls.HtmlInputButton
+    Protected WithEvents btnPackBilling As Global.System.Web.UI.HtmlControls.HtmlInputText
+    Protected WithEvents btnPharmDiscount As Global.System.Web.UI.HtmlControls.HtmlInputButton
+    Protected WithEvents btnprint As Global.System.Web.UI.HtmlControls.HtmlInputButton
+    Protected WithEvents btnRentCorr As Global.System.Web.UI.HtmlControls.HtmlInputButton
+    Protected WithEvents btnRmDetl As Global.System.Web.UI.HtmlControls.HtmlInputButton
+    Protected WithEvents btnRoomcategoryChange As Global.System.Web.UI.HtmlControls.HtmlInputButton
+    Protected WithEvents btnRoomDiscount As Global.System.Web.UI.HtmlControls.HtmlInputButton
+    Protected WithEvents btnRoomRent As Global.System.Web.UI.HtmlControls.HtmlInputButton
+    Protected WithEvents btnSave As Global.System.Web.UI.HtmlControls.HtmlInputButton
+    Protected WithEvents btnsearch As Global.System.Web.UI.HtmlControls.HtmlInputButton
+    Protected WithEvents btnSearchClear As Global.System.Web.UI.HtmlControls.HtmlInputButton
+    Protected WithEvents btnShowEmployee As Global.System.Web.UI.HtmlControls.HtmlInputButton
+    Protected WithEvents btnSurgeryDiscount As Global.System.Web.UI.HtmlControls.HtmlInputButton
+    Protected WithEvents btnTaxSetting As Global.System.Web.UI.WebControls.Button
+    Protected WithEvents BtnTempsave As Global.System.Web.UI.WebControls.Button
+    Protected WithEvents BtnTemScheme As Global.System.Web.UI.WebControls.Button
+    Protected WithEvents btroom As Global.System.Web.UI.HtmlControls.HtmlInputButton
+    Protected WithEvents btRoomrentClose As Global.System.Web.UI.HtmlControls.HtmlInputButton
+    Protected WithEvents ButRoomLoad As Global.System.Web.UI.HtmlControls.HtmlInputButton
+    Protected WithEvents chgbtn As Global.System.Web.UI.HtmlControls.HtmlInputText
+    Protected WithEvents chkAllAdvance As Global.System.Web.UI.WebControls.CheckBox
+    Protected WithEvents chkCategoryTotal As Global.System.Web.UI.HtmlControls.HtmlInputCheckBox
+    Protected WithEvents chkIncludeTax As Global.System.Web.UI.WebControls.CheckBox
+    Protected WithEvents chkKeepAdvance As Global.System.Web.UI.WebControls.CheckBox
+    Protected WithEvents chkSendApproval As Global.System.Web.UI.HtmlControls.HtmlInputCheckBox
+    Protected WithEvents chkStaff As Global.System.Web.UI.HtmlControls.HtmlInputCheckBox
+    Protected WithEvents cmbclient As Global.System.Web.UI.HtmlControls.HtmlSelect
+    Protected WithEvents cmbcust As Global.System.Web.UI.HtmlControls.HtmlSelect
+    Protected WithEvents Cmbdiscount As Global.System.Web.UI.HtmlControls.HtmlSelect
+    Protected WithEvents cmbdoctor As Global.System.Web.UI.HtmlControls.HtmlInputText
+    Protected WithEvents cmbinsr As Global.System.Web.UI.HtmlControls.HtmlSelect
+    Protected WithEvents cmbscheme As Global.System.Web.UI.HtmlControls.HtmlSelect
+    Protected WithEvents cmbtype As Global.System.Web.UI.WebControls.DropDownList
+    Protected WithEvents DdlAuthority As Global.System.Web.UI.WebControls.DropDownList
+    Protected WithEvents ddlBillType As Global.System.Web.UI.WebControls.DropDownList
+    Protected WithEvents ddlPaidStatusType As Global.System.Web.UI.WebControls.DropDownList
+    Protected WithEvents ddlRoomtype As Global.System.Web.UI.HtmlControls.HtmlSelect
+    Protected WithEvents ddlSearchType As Global.System.Web.UI.WebControls.DropDownList
+    Protected WithEvents Div1 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+    Protected WithEvents divCatwiseTotal As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+    Protected WithEvents divchangeroom As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+    Protected WithEvents divCoveredAll As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+    Protected WithEvents divEDTitle As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+    Protected WithEvents divEmpDepMain As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+    Protected WithEvents divinsurance As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+    Protected WithEvents divLoadMessage As Global.System.Web.UI.UpdateProgress
+    Protected WithEvents divPatientRoomRent As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+    Protected WithEvents divPatientRoomRentDetl As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+    Protected WithEvents divPatientSurgery As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+    Protected WithEvents divRoomcategory As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+    Protected WithEvents divRoomRent As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+    Protected WithEvents divRoomType As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+    Protected WithEvents divscheme As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+    Protected WithEvents divsearchbtn As Global.System.Web.UI.HtmlControls.HtmlInputButton
+    Protected WithEvents divvip As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+    Protected WithEvents divvvip As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+    Protected WithEvents form1 As Global.System.Web.UI.HtmlControls.HtmlForm
+    Protected WithEvents hdBmcSlNo As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hddmcslnoforprint As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hdinsslno As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hdLabDetlEdited As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hdnCanteenCovered As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hdnCreidtRoundFigure As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hdnDailyPost As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hdnDigitalBill As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hdnDisBillEditRight As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hdnExcelPrint As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hdnInsuredWithoutCredit As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hdnMaxView As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hdnMobleNo As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hdnRoundFigure As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hdnsccode As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hdnSelectedRow As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hdSelectdBmcSlno As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hdSelectedSlNo As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hdUpToDate As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hfbilling As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hfCancelledStatus As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hfcopabased As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hfDacode As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hfDays As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hfDetIndex As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hfeditapprovalcode As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hfEditRoomFlag As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hfGrossSurgeryamt As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hfIndex As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hfmhcode As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hfOccupBy As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hfpharmacy As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hfreason As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hfRefundNo As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hfrfcslno As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hfRmSlno As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hfRtCode As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hfsurgerybill As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hftotRoomRent As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidActCredit As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidActiveRowIndex As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidAdmit As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidadmitypcode As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidadmitype As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidadmitypecode As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidadv As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidAdvance As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidAdvanceSettled As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidAdvanceSlno As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidadvcr As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidAlladvance As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidAllowMultiCredit As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidbdcode As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidBlockEditAfterDayClose As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidCancel As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidChanged As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidChangeIns As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidChangeRmcat As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidChangeSch As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidCheck As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidcmd As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidCopay As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidCoveredAll As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidcramt As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidcucode As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hiddacode As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hiddecimalcount As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hiddelright As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents Hidden1 As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidDetmodified As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidDischarge As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hiddmcslno As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hiddmno As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hiddocode As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hideditrights As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidempcode As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidendtype As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidEntryFrom As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidfinalinscess As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidfinalinstax As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidfinalnoninscess As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidfinalnoninstax As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidFrom As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidFullDiscount As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidinsaprvlcode As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidinslno As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidInsSlno As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidipcinhouse As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidipno As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidMainPtpay As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidMaintotCrAmt As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidMaintotcreamnttax As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidMaintotDisc As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidMaintotGross As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidMaintotNetamt As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidMaintotPkamt As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidMaintotptpaytax As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidMaxlimit As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidmlc As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidmode As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidModified As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidnetcramt As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidNoninsured As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidPackmode As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidPackReason As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidpatno As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidPayroll As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidphascheme As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidpkcode As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidptcode As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidptcpatient As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidPtmode As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidptpay As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidrateeditrights As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidrccode As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidRccodeChged As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidrscode As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidRtcodechanged As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidRtpkcode As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidsacode As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidsccode As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidSchemediv As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidSplitDisbill As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidsrchbmno As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidsrchcncl As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidsrchptno As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidStaff As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidStaffCucode As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidStaffCust As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidTaxbasedon As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidTaxenabled As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidTaxreqd As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidTaxwithslab As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidTopcucode As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidTopInsslno As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidUnsettled As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hiduscode As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidViewOnly As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents hidvip As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents imgPhoto As Global.System.Web.UI.HtmlControls.HtmlImage
+    Protected WithEvents lblbtsts As Global.System.Web.UI.WebControls.Label
+    Protected WithEvents lblcancel As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+    Protected WithEvents lblCreditLimit As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+    Protected WithEvents lblEDTitle As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+    Protected WithEvents lblInsScheme As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+    Protected WithEvents lblInsSchemeCap As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+    Protected WithEvents lblinsurance As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+    Protected WithEvents lblInsurance1 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+    Protected WithEvents lblmlc As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+    Protected WithEvents lblPackageName As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+    Protected WithEvents lblpolicy As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+    Protected WithEvents lblpolicyNo As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+    Protected WithEvents lblpolicyNum As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+    Protected WithEvents lblpolicyy As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+    Protected WithEvents lblPtPayable As Global.System.Web.UI.WebControls.Label
+    Protected WithEvents lblscheme As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+    Protected WithEvents lblSendApproval As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+    Protected WithEvents lblSettlement As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+    Protected WithEvents MainTOTCREAMNT As Global.System.Web.UI.HtmlControls.HtmlInputText
+    Protected WithEvents MainTOTCREAMNTTAX As Global.System.Web.UI.HtmlControls.HtmlInputText
+    Protected WithEvents MainTOTDSC As Global.System.Web.UI.HtmlControls.HtmlInputText
+    Protected WithEvents MainTOTGROSS As Global.System.Web.UI.HtmlControls.HtmlInputText
+    Protected WithEvents MainTotInsch As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents MainTotInscr As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents MainTOTNETAMNT As Global.System.Web.UI.HtmlControls.HtmlInputText
+    Protected WithEvents MainTotNonInsch As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents MainTotNonInscr As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents MainTOTPKADJAMNT As Global.System.Web.UI.HtmlControls.HtmlInputHidden
+    Protected WithEvents MainTOTPKAMNT As Global.System.Web.UI.HtmlControls.HtmlInputText
+    Protected WithEvents MainTOTPTPAY As Global.System.Web.UI.HtmlControls.HtmlInputText
+    Protected WithEvents MainTOTPTPAYTAX As Global.System.Web.UI.HtmlControls.HtmlInputText
+    Protected WithEvents pattype As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+    Protected WithEvents phybtn As Global.System.Web.UI.HtmlControls.HtmlInputText
+    Protected WithEvents prcbtn As Global.System.Web.UI.HtmlControls.HtmlInputText
+    Protected WithEvents rptAdvance As Global.System.Web.UI.WebControls.Repeater
+    Protected WithEvents rptAllocation As Global.System.Web.UI.WebControls.Repeater
+    Protected WithEvents rptBillRefund As Global.System.Web.UI.WebControls.Repeater
+    Protected WithEvents rptcrdetails As Global.System.Web.UI.WebControls.Repeater
+    Protected WithEvents rptLabBillBottom As Global.System.Web.UI.WebControls.Repeater
+    Protected WithEvents rptLabBills As Global.System.Web.UI.WebControls.Repeater
+    Protected WithEvents rptModifiedBills As Global.System.Web.UI.WebControls.Repeater
+    Protected WithEvents rptpharm As Global.System.Web.UI.WebControls.Repeater
+    Protected WithEvents rptPtRoomSearch As Global.System.Web.UI.WebControls.Repeater
+    Protected WithEvents rptRoomcatgory As Global.System.Web.UI.WebControls.Repeater
+    Protected WithEvents rptRoomRentDetl As Global.System.Web.UI.WebControls.Repeater
+    Protected WithEvents rptsearch As Global.System.Web.UI.WebControls.Repeater
+    Protected WithEvents rptSurgery As Global.System.Web.UI.WebControls.Repeater
+    Protected WithEvents rrbtn As Global.System.Web.UI.HtmlControls.HtmlInputText
+    Protected WithEvents scheme As Global.System.Web.UI.HtmlControls.HtmlTableRow
+    Protected WithEvents Sclblscheme As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+    Protected WithEvents ScriptManager1 As Global.System.Web.UI.ScriptManager
+    Protected WithEvents serbtn As Global.System.Web.UI.HtmlControls.HtmlInputText
+    Protected WithEvents Srchbillno As Global.System.Web.UI.HtmlControls.HtmlInputText
+    Protected WithEvents srchbtnservr As Global.System.Web.UI.WebControls.Button
+    Protected WithEvents srchloadbtnserver As Global.System.Web.UI.WebControls.Button
+    Protected WithEvents Srchptname As Global.System.Web.UI.HtmlControls.HtmlInputText
+    Protected WithEvents Srchptno As Global.System.Web.UI.HtmlControls.HtmlInputText
+    Protected WithEvents surbtn As Global.System.Web.UI.HtmlControls.HtmlInputText
+    Protected WithEvents tbTopup As Global.System.Web.UI.HtmlControls.HtmlTable
+    Protected WithEvents tdCredittax As Global.System.Web.UI.HtmlControls.HtmlTableCell
+    Protected WithEvents tdPtpaytax As Global.System.Web.UI.HtmlControls.HtmlTableCell
+    Protected WithEvents trCreditPatientPayment As Global.System.Web.UI.HtmlControls.HtmlTableRow
+    Protected WithEvents trDigitalBill As Global.System.Web.UI.HtmlControls.HtmlTableRow
+    Protected WithEvents trEDRelation As Global.System.Web.UI.HtmlControls.HtmlTableRow
+    Protected WithEvents trNIDetail As Global.System.Web.UI.HtmlControls.HtmlTableRow
+    Protected WithEvents trRoomType As Global.System.Web.UI.HtmlControls.HtmlTableRow
+    Protected WithEvents trSum As Global.System.Web.UI.HtmlControls.HtmlTableRow
+    Protected WithEvents trTopNIDetail As Global.System.Web.UI.HtmlControls.HtmlTableRow
+    Protected WithEvents txtaddress As Global.System.Web.UI.HtmlControls.HtmlInputText
+    Protected WithEvents txtaddress2 As Global.System.Web.UI.HtmlControls.HtmlInputText
+    Protected WithEvents txtadmdate As Global.System.Web.UI.HtmlControls.HtmlInputText
+    Protected WithEvents txtage As Global.System.Web.UI.HtmlControls.HtmlInputText
+    Protected WithEvents txtapprcode As Global.System.Web.UI.HtmlControls.HtmlInputText
+    Protected WithEvents txtbed As Global.System.Web.UI.HtmlControls.HtmlInputText
+    Protected WithEvents txtbillno As Global.System.Web.UI.HtmlControls.HtmlInputText
+    Protected WithEvents txtcaldate As Global.System.Web.UI.HtmlControls.HtmlInputText
+    Protected WithEvents txtcardno As Global.System.Web.UI.HtmlControls.HtmlInputText
+    Protected WithEvents txtcategory As Global.System.Web.UI.HtmlControls.HtmlInputText
+    Protected WithEvents txtclaimno As Global.System.Web.UI.HtmlControls.HtmlInputText
+    Protected WithEvents txtcopaymnt As Global.System.Web.UI.HtmlControls.HtmlInputText
+    Protected WithEvents txtcradv As Global.System.Web.UI.HtmlControls.HtmlInputText
+    Protected WithEvents txtcramnt As Global.System.Web.UI.HtmlControls.HtmlInputText
+    Protected WithEvents txtdate As Global.System.Web.UI.HtmlControls.HtmlInputText
+    Protected WithEvents txtDiscount As Global.System.Web.UI.HtmlControls.HtmlInputText
+    Protected WithEvents txtdisdate As Global.System.Web.UI.HtmlControls.HtmlInputText
+    Protected WithEvents txtEDAge As Global.System.Web.UI.WebControls.TextBox
+    Protected WithEvents txtEDCompany As Global.System.Web.UI.WebControls.TextBox
+    Protected WithEvents txtEDDepartment As Global.System.Web.UI.WebControls.TextBox
+    Protected WithEvents txtEDDesignation As Global.System.Web.UI.WebControls.TextBox
+    Protected WithEvents txtEDDoj As Global.System.Web.UI.WebControls.TextBox
+    Protected WithEvents txtEDName As Global.System.Web.UI.WebControls.TextBox
+    Protected WithEvents txtEDRelation As Global.System.Web.UI.WebControls.TextBox
+    Protected WithEvents txtEDStaff As Global.System.Web.UI.WebControls.TextBox
+    Protected WithEvents txtEmpcode As Global.System.Web.UI.WebControls.TextBox
+    Protected WithEvents txtEmpname As Global.System.Web.UI.WebControls.TextBox
+    Protected WithEvents txtendtype As Global.System.Web.UI.HtmlControls.HtmlInputText
+    Protected WithEvents txtfrom As Global.System.Web.UI.WebControls.TextBox
+    Protected WithEvents txtinsured As Global.System.Web.UI.HtmlControls.HtmlInputText
+    Protected WithEvents txtname As Global.System.Web.UI.HtmlControls.HtmlInputText
+    Protected WithEvents txtnetamount As Global.System.Web.UI.HtmlControls.HtmlInputText
+    Protected WithEvents txtnetcramnt As Global.System.Web.UI.HtmlControls.HtmlInputText
+    Protected WithEvents txtnoninsured As Global.System.Web.UI.HtmlControls.HtmlInputText
+    Protected WithEvents txtPackreason As Global.System.Web.UI.HtmlControls.HtmlTextArea
+    Protected WithEvents txtPatientID As Global.System.Web.UI.HtmlControls.HtmlInputText
+    Protected WithEvents txtptIDserver As Global.System.Web.UI.WebControls.Button
+    Protected WithEvents txtptpay As Global.System.Web.UI.HtmlControls.HtmlInputText
+    Protected WithEvents txtptpayadv As Global.System.Web.UI.HtmlControls.HtmlInputText
+    Protected WithEvents txtreason As Global.System.Web.UI.WebControls.TextBox
+    Protected WithEvents txtrefdate As Global.System.Web.UI.HtmlControls.HtmlInputText
+    Protected WithEvents txtrefno As Global.System.Web.UI.HtmlControls.HtmlInputText
+    Protected WithEvents txtremarks As Global.System.Web.UI.HtmlControls.HtmlInputText
+    Protected WithEvents txtsaln As Global.System.Web.UI.HtmlControls.HtmlInputText
+    Protected WithEvents txtSettlement As Global.System.Web.UI.HtmlControls.HtmlInputText
+    Protected WithEvents txtStaff As Global.System.Web.UI.HtmlControls.HtmlInputText
+    Protected WithEvents txtto As Global.System.Web.UI.WebControls.TextBox
+    Protected WithEvents txttotstld As Global.System.Web.UI.HtmlControls.HtmlInputText
+    Protected WithEvents txtvatcess As Global.System.Web.UI.HtmlControls.HtmlInputText
+    Protected WithEvents txtvatcess2 As Global.System.Web.UI.HtmlControls.HtmlInputText
+    Protected WithEvents UpdatePanel1 As Global.System.Web.UI.UpdatePanel
+    Protected WithEvents UpdatePanel10 As Global.System.Web.UI.UpdatePanel
+    Protected WithEvents Updatepanel11 As Global.System.Web.UI.UpdatePanel
+    Protected WithEvents UpdatePanel2 As Global.System.Web.UI.UpdatePanel
+    Protected WithEvents UpdatePanel3 As Global.System.Web.UI.UpdatePanel
+    Protected WithEvents UpdatePanel4 As Global.System.Web.UI.UpdatePanel
+    Protected WithEvents UpdatePanel5 As Global.System.Web.UI.UpdatePanel
+    Protected WithEvents UpdatePanel6 As Global.System.Web.UI.UpdatePanel
+    Protected WithEvents UpdatePanel7 As Global.System.Web.UI.UpdatePanel
+    Protected WithEvents UpdatePanel8 As Global.System.Web.UI.UpdatePanel
+    Protected WithEvents UpdatePanel9 As Global.System.Web.UI.UpdatePanel
+    Protected WithEvents UpdatepanelMaster1 As Global.System.Web.UI.UpdatePanel
+    Protected WithEvents upPrint As Global.System.Web.UI.UpdatePanel
+    Protected WithEvents upRoomcategory As Global.System.Web.UI.UpdatePanel
+    Protected WithEvents upSurgery As Global.System.Web.UI.UpdatePanel
+    Protected WithEvents visbtn As Global.System.Web.UI.HtmlControls.HtmlInputText
+    Protected WithEvents txtcopayamttopup As Global.System.Web.UI.HtmlControls.HtmlInputText
+    Protected WithEvents lblcustomertopup As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+    Protected WithEvents txtcredittopup As Global.System.Web.UI.HtmlControls.HtmlInputText
 End Class
-End Namespace
