@@ -5,7 +5,18 @@ Imports Newtonsoft.Json
 Imports System.Data.SqlClient
 Imports System.Web.UI.WebControls
 Imports System.Web
-Partial Public Class IP_DischargeBilling
+Imports System.Web.Services.Protocols
+Imports System.Web.HttpRequest
+Imports System.Web.UI.Page
+Imports System.Math
+Imports System.Web.UI.HtmlControls
+Imports System.Web.UI.WebControls.DataGrid
+Imports Microsoft.VisualBasic
+Imports System.Drawing.Color
+Imports CylazaFx40.Sysatro.CAS.Core
+Imports CylazaFx40.Sysatro.CAS.Domain
+Imports CylazaFx40.Sysatro.CAS.SqlDataLayer
+Partial Class IP_DischargeBilling
     Inherits System.Web.UI.Page
 
     ' On the first request: the settings that the lists' handlers format by, then the lists of
