@@ -7,8 +7,6 @@ Partial Public Class ip_dischargebilling_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control211() As Global.System.Web.UI.WebControls.Label
-        Dim ctrl As Global.System.Web.UI.WebControls.Label
-
         Dim localctrl As Global.System.Web.UI.WebControls.Label = New Global.System.Web.UI.WebControls.Label()
 
         localctrl.TemplateControl = Me
@@ -16,15 +14,12 @@ Partial Public Class ip_dischargebilling_aspx
 
         localctrl.ID = "lblArnAmtTotal"
         localctrl.Attributes("Style") = "width: 93%; font-size: 14px; font-weight: bold; text-align: right"
-        ctrl = localctrl
 
-        Return ctrl
+        Return localctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control212() As Global.System.Web.UI.WebControls.Label
-        Dim ctrl As Global.System.Web.UI.WebControls.Label
-
         Dim localctrl As Global.System.Web.UI.WebControls.Label = New Global.System.Web.UI.WebControls.Label()
 
         localctrl.TemplateControl = Me
@@ -32,15 +27,12 @@ Partial Public Class ip_dischargebilling_aspx
 
         localctrl.ID = "lblArnSetTotal"
         localctrl.Attributes("Style") = "width: 93%; font-size: 14px; font-weight: bold; text-align: right"
-        ctrl = localctrl
 
-        Return ctrl
+        Return localctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control213() As Global.System.Web.UI.WebControls.Label
-        Dim ctrl As Global.System.Web.UI.WebControls.Label
-
         Dim localctrl As Global.System.Web.UI.WebControls.Label = New Global.System.Web.UI.WebControls.Label()
 
         localctrl.TemplateControl = Me
@@ -48,15 +40,12 @@ Partial Public Class ip_dischargebilling_aspx
 
         localctrl.ID = "lblArnBalTotal"
         localctrl.Attributes("Style") = "width: 93%; font-size: 14px; font-weight: bold; text-align: right"
-        ctrl = localctrl
 
-        Return ctrl
+        Return localctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control214() As Global.System.Web.UI.WebControls.Label
-        Dim ctrl As Global.System.Web.UI.WebControls.Label
-
         Dim localctrl As Global.System.Web.UI.WebControls.Label = New Global.System.Web.UI.WebControls.Label()
 
         localctrl.TemplateControl = Me
@@ -64,9 +53,8 @@ Partial Public Class ip_dischargebilling_aspx
 
         localctrl.ID = "lblArnSetAsTotal"
         localctrl.Attributes("Style") = "width: 93%; font-size: 14px; font-weight: bold; text-align: right"
-        ctrl = localctrl
 
-        Return ctrl
+        Return localctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
@@ -110,8 +98,6 @@ Partial Public Class ip_dischargebilling_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlrptAdvance() As Global.System.Web.UI.WebControls.Repeater
-        Dim ctrl As Global.System.Web.UI.WebControls.Repeater
-
         Dim localctrl As Global.System.Web.UI.WebControls.Repeater = New Global.System.Web.UI.WebControls.Repeater()
 
         rptAdvance = localctrl
@@ -121,15 +107,12 @@ Partial Public Class ip_dischargebilling_aspx
         localctrl.FooterTemplate = New System.Web.UI.CompiledTemplateBuilder(AddressOf __BuildControl__control210)
 
         localctrl.ID = "rptAdvance"
-        ctrl = localctrl
 
-        Return ctrl
+        Return localctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControllblPtPayable() As Global.System.Web.UI.WebControls.Label
-        Dim ctrl As Global.System.Web.UI.WebControls.Label
-
         Dim localctrl As Global.System.Web.UI.WebControls.Label = New Global.System.Web.UI.WebControls.Label()
 
         lblPtPayable = localctrl
@@ -138,9 +121,8 @@ Partial Public Class ip_dischargebilling_aspx
 
         localctrl.ID = "lblPtPayable"
         localctrl.Attributes("Style") = "width: 93%; font-size: 14px; font-weight: bold; text-align: right"
-        ctrl = localctrl
 
-        Return ctrl
+        Return localctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
@@ -168,23 +150,18 @@ Partial Public Class ip_dischargebilling_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlUpdatePanel2() As Global.System.Web.UI.UpdatePanel
-        Dim ctrl As Global.System.Web.UI.UpdatePanel
-
         Dim localctrl As Global.System.Web.UI.UpdatePanel = New Global.System.Web.UI.UpdatePanel()
 
         UpdatePanel2 = localctrl
         localctrl.ContentTemplate = New System.Web.UI.CompiledTemplateBuilder(AddressOf __BuildControl__control197)
 
         localctrl.ID = "UpdatePanel2"
-        ctrl = localctrl
 
-        Return ctrl
+        Return localctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlbtnSurgeryDiscount() As Global.System.Web.UI.HtmlControls.HtmlInputButton
-        Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlInputButton
-
         Dim localctrl As Global.System.Web.UI.HtmlControls.HtmlInputButton = New Global.System.Web.UI.HtmlControls.HtmlInputButton()
 
         btnSurgeryDiscount = localctrl
@@ -193,15 +170,12 @@ Partial Public Class ip_dischargebilling_aspx
         localctrl.Attributes("type") = "button"
         localctrl.ID = "btnSurgeryDiscount"
         localctrl.Attributes("style") = "display: none"
-        ctrl = localctrl
 
-        Return ctrl
+        Return localctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control217() As System.Web.UI.DataBoundLiteralControl
-        Dim ctrl As System.Web.UI.DataBoundLiteralControl
-
         Dim localctrl As System.Web.UI.DataBoundLiteralControl = New System.Web.UI.DataBoundLiteralControl(2, 1)
 
         localctrl.TemplateControl = Me
@@ -229,9 +203,8 @@ Partial Public Class ip_dischargebilling_aspx
                 "                            ")
 
         AddHandler localctrl.DataBinding, AddressOf Me.__DataBind__control217
-        ctrl = localctrl
 
-        Return ctrl
+        Return localctrl
     End Function
 
     Public Sub __DataBind__control217(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -254,8 +227,6 @@ Partial Public Class ip_dischargebilling_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control219() As System.Web.UI.DataBoundLiteralControl
-        Dim ctrl As System.Web.UI.DataBoundLiteralControl
-
         Dim localctrl As System.Web.UI.DataBoundLiteralControl = New System.Web.UI.DataBoundLiteralControl(4, 3)
 
         localctrl.TemplateControl = Me
@@ -276,9 +247,8 @@ Partial Public Class ip_dischargebilling_aspx
         localctrl.SetStaticString(3, Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            ")
 
         AddHandler localctrl.DataBinding, AddressOf Me.__DataBind__control219
-        ctrl = localctrl
 
-        Return ctrl
+        Return localctrl
     End Function
 
     Public Sub __DataBind__control219(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -297,8 +267,6 @@ Partial Public Class ip_dischargebilling_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control220() As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-
         Dim localctrl As Global.System.Web.UI.HtmlControls.HtmlInputHidden = New Global.System.Web.UI.HtmlControls.HtmlInputHidden()
 
         localctrl.TemplateControl = Me
@@ -306,9 +274,8 @@ Partial Public Class ip_dischargebilling_aspx
         localctrl.Attributes("type") = "hidden"
         localctrl.ID = "hidSrSlNo"
         AddHandler localctrl.DataBinding, AddressOf Me.__DataBinding__control220
-        ctrl = localctrl
 
-        Return ctrl
+        Return localctrl
     End Function
 
     Public Sub __DataBinding__control220(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -320,8 +287,6 @@ Partial Public Class ip_dischargebilling_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control221() As System.Web.UI.DataBoundLiteralControl
-        Dim ctrl As System.Web.UI.DataBoundLiteralControl
-
         Dim localctrl As System.Web.UI.DataBoundLiteralControl = New System.Web.UI.DataBoundLiteralControl(2, 1)
 
         localctrl.TemplateControl = Me
@@ -333,9 +298,8 @@ Partial Public Class ip_dischargebilling_aspx
         localctrl.SetStaticString(1, Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            ")
 
         AddHandler localctrl.DataBinding, AddressOf Me.__DataBind__control221
-        ctrl = localctrl
 
-        Return ctrl
+        Return localctrl
     End Function
 
     Public Sub __DataBind__control221(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -349,8 +313,6 @@ Partial Public Class ip_dischargebilling_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control222() As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-
         Dim localctrl As Global.System.Web.UI.HtmlControls.HtmlInputHidden = New Global.System.Web.UI.HtmlControls.HtmlInputHidden()
 
         localctrl.TemplateControl = Me
@@ -358,9 +320,8 @@ Partial Public Class ip_dischargebilling_aspx
         localctrl.Attributes("type") = "hidden"
         localctrl.ID = "hdfsurgerybillamt"
         AddHandler localctrl.DataBinding, AddressOf Me.__DataBinding__control222
-        ctrl = localctrl
 
-        Return ctrl
+        Return localctrl
     End Function
 
     Public Sub __DataBinding__control222(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -372,8 +333,6 @@ Partial Public Class ip_dischargebilling_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control223() As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-
         Dim localctrl As Global.System.Web.UI.HtmlControls.HtmlInputHidden = New Global.System.Web.UI.HtmlControls.HtmlInputHidden()
 
         localctrl.TemplateControl = Me
@@ -381,9 +340,8 @@ Partial Public Class ip_dischargebilling_aspx
         localctrl.Attributes("type") = "hidden"
         localctrl.ID = "hdfDiscamt1"
         AddHandler localctrl.DataBinding, AddressOf Me.__DataBinding__control223
-        ctrl = localctrl
 
-        Return ctrl
+        Return localctrl
     End Function
 
     Public Sub __DataBinding__control223(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -395,8 +353,6 @@ Partial Public Class ip_dischargebilling_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control224() As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-
         Dim localctrl As Global.System.Web.UI.HtmlControls.HtmlInputHidden = New Global.System.Web.UI.HtmlControls.HtmlInputHidden()
 
         localctrl.TemplateControl = Me
@@ -404,9 +360,8 @@ Partial Public Class ip_dischargebilling_aspx
         localctrl.Attributes("type") = "hidden"
         localctrl.ID = "hdfDiscamt2"
         AddHandler localctrl.DataBinding, AddressOf Me.__DataBinding__control224
-        ctrl = localctrl
 
-        Return ctrl
+        Return localctrl
     End Function
 
     Public Sub __DataBinding__control224(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -418,8 +373,6 @@ Partial Public Class ip_dischargebilling_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control225() As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-
         Dim localctrl As Global.System.Web.UI.HtmlControls.HtmlInputHidden = New Global.System.Web.UI.HtmlControls.HtmlInputHidden()
 
         localctrl.TemplateControl = Me
@@ -427,9 +380,8 @@ Partial Public Class ip_dischargebilling_aspx
         localctrl.Attributes("type") = "hidden"
         localctrl.ID = "hdfCoapymentamt1"
         AddHandler localctrl.DataBinding, AddressOf Me.__DataBinding__control225
-        ctrl = localctrl
 
-        Return ctrl
+        Return localctrl
     End Function
 
     Public Sub __DataBinding__control225(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -441,8 +393,6 @@ Partial Public Class ip_dischargebilling_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control226() As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-
         Dim localctrl As Global.System.Web.UI.HtmlControls.HtmlInputHidden = New Global.System.Web.UI.HtmlControls.HtmlInputHidden()
 
         localctrl.TemplateControl = Me
@@ -450,9 +400,8 @@ Partial Public Class ip_dischargebilling_aspx
         localctrl.Attributes("type") = "hidden"
         localctrl.ID = "hdfCoapymentamt2"
         AddHandler localctrl.DataBinding, AddressOf Me.__DataBinding__control226
-        ctrl = localctrl
 
-        Return ctrl
+        Return localctrl
     End Function
 
     Public Sub __DataBinding__control226(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -464,8 +413,6 @@ Partial Public Class ip_dischargebilling_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control227() As System.Web.UI.DataBoundLiteralControl
-        Dim ctrl As System.Web.UI.DataBoundLiteralControl
-
         Dim localctrl As System.Web.UI.DataBoundLiteralControl = New System.Web.UI.DataBoundLiteralControl(3, 2)
 
         localctrl.TemplateControl = Me
@@ -478,9 +425,8 @@ Partial Public Class ip_dischargebilling_aspx
         localctrl.SetStaticString(2, Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            ")
 
         AddHandler localctrl.DataBinding, AddressOf Me.__DataBind__control227
-        ctrl = localctrl
 
-        Return ctrl
+        Return localctrl
     End Function
 
     Public Sub __DataBind__control227(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -499,8 +445,6 @@ Partial Public Class ip_dischargebilling_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control228() As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-
         Dim localctrl As Global.System.Web.UI.HtmlControls.HtmlInputHidden = New Global.System.Web.UI.HtmlControls.HtmlInputHidden()
 
         localctrl.TemplateControl = Me
@@ -508,9 +452,8 @@ Partial Public Class ip_dischargebilling_aspx
         localctrl.Attributes("type") = "hidden"
         localctrl.ID = "hidSurTax"
         AddHandler localctrl.DataBinding, AddressOf Me.__DataBinding__control228
-        ctrl = localctrl
 
-        Return ctrl
+        Return localctrl
     End Function
 
     Public Sub __DataBinding__control228(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -522,8 +465,6 @@ Partial Public Class ip_dischargebilling_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control229() As System.Web.UI.DataBoundLiteralControl
-        Dim ctrl As System.Web.UI.DataBoundLiteralControl
-
         Dim localctrl As System.Web.UI.DataBoundLiteralControl = New System.Web.UI.DataBoundLiteralControl(2, 1)
 
         localctrl.TemplateControl = Me
@@ -542,9 +483,8 @@ Partial Public Class ip_dischargebilling_aspx
                 "                            ")
 
         AddHandler localctrl.DataBinding, AddressOf Me.__DataBind__control229
-        ctrl = localctrl
 
-        Return ctrl
+        Return localctrl
     End Function
 
     Public Sub __DataBind__control229(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -621,8 +561,6 @@ Partial Public Class ip_dischargebilling_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control232() As Global.System.Web.UI.WebControls.Label
-        Dim ctrl As Global.System.Web.UI.WebControls.Label
-
         Dim localctrl As Global.System.Web.UI.WebControls.Label = New Global.System.Web.UI.WebControls.Label()
 
         localctrl.ApplyStyleSheetSkin(Me)
@@ -630,9 +568,8 @@ Partial Public Class ip_dischargebilling_aspx
         localctrl.ID = "lblTotal"
         localctrl.Attributes("Style") = "width: 93%; text-align: left; font-size: 14px; font-weight: bold;"
         localctrl.Text = "Total"
-        ctrl = localctrl
 
-        Return ctrl
+        Return localctrl
     End Function
 
 End Class

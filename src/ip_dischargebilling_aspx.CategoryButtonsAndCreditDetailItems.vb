@@ -7,7 +7,6 @@ Partial Public Class ip_dischargebilling_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlphybtn() As System.Web.UI.HtmlControls.HtmlInputText
-        Dim result As System.Web.UI.HtmlControls.HtmlInputText
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputText = New System.Web.UI.HtmlControls.HtmlInputText()
         phybtn = ctrl
         ctrl.TemplateControl = Me
@@ -18,13 +17,11 @@ Partial Public Class ip_dischargebilling_aspx
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("title", "Pharmacy Bills")
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("class", "NewButton btnStyle")
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("style", "width:110px")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlprcbtn() As System.Web.UI.HtmlControls.HtmlInputText
-        Dim result As System.Web.UI.HtmlControls.HtmlInputText
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputText = New System.Web.UI.HtmlControls.HtmlInputText()
         prcbtn = ctrl
         ctrl.TemplateControl = Me
@@ -35,13 +32,11 @@ Partial Public Class ip_dischargebilling_aspx
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("title", "Procedure Bills")
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("class", "NewButton btnStyle")
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("style", "width:110px")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlallocBtn() As System.Web.UI.HtmlControls.HtmlInputText
-        Dim result As System.Web.UI.HtmlControls.HtmlInputText
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputText = New System.Web.UI.HtmlControls.HtmlInputText()
         allocBtn = ctrl
         ctrl.TemplateControl = Me
@@ -51,13 +46,11 @@ Partial Public Class ip_dischargebilling_aspx
         ctrl.Value = "Allocation"
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("title", "Allocation Details")
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("class", "NewButton btnStyle")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlbtnPackBilling() As System.Web.UI.HtmlControls.HtmlInputText
-        Dim result As System.Web.UI.HtmlControls.HtmlInputText
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputText = New System.Web.UI.HtmlControls.HtmlInputText()
         btnPackBilling = ctrl
         ctrl.TemplateControl = Me
@@ -67,13 +60,11 @@ Partial Public Class ip_dischargebilling_aspx
         ctrl.Value = "Package Billing"
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("title", "Package Billing")
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("class", "NewButton btnStyle")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlchgbtn() As System.Web.UI.HtmlControls.HtmlInputText
-        Dim result As System.Web.UI.HtmlControls.HtmlInputText
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputText = New System.Web.UI.HtmlControls.HtmlInputText()
         chgbtn = ctrl
         ctrl.TemplateControl = Me
@@ -84,25 +75,21 @@ Partial Public Class ip_dischargebilling_aspx
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("title", "Change Category Name in Print")
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("class", "NewButton btnStyle")
         ctrl.Visible = False
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlchkCategoryTotal() As System.Web.UI.HtmlControls.HtmlInputCheckBox
-        Dim result As System.Web.UI.HtmlControls.HtmlInputCheckBox
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputCheckBox = New System.Web.UI.HtmlControls.HtmlInputCheckBox()
         chkCategoryTotal = ctrl
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "checkbox")
         ctrl.ID = "chkCategoryTotal"
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("style", "vertical-align: middle;")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControldivCatwiseTotal() As System.Web.UI.HtmlControls.HtmlGenericControl
-        Dim result As System.Web.UI.HtmlControls.HtmlGenericControl
         Dim ctrl As System.Web.UI.HtmlControls.HtmlGenericControl = New System.Web.UI.HtmlControls.HtmlGenericControl("div")
         divCatwiseTotal = ctrl
         ctrl.TemplateControl = Me
@@ -114,21 +101,18 @@ Partial Public Class ip_dischargebilling_aspx
         checkBox = __BuildControlchkCategoryTotal()
         parser.AddParsedSubObject(checkBox)
         parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                        <label for=""chkCategoryTotal"" style=""cursor: pointer;"">" & vbCrLf & "                                            Category wise total</label>" & vbCrLf & "                                    "))
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control28() As System.Web.UI.DataBoundLiteralControl
-        Dim result As System.Web.UI.DataBoundLiteralControl
         Dim ctrl As System.Web.UI.DataBoundLiteralControl = New System.Web.UI.DataBoundLiteralControl(3, 2)
         ctrl.TemplateControl = Me
         ctrl.SetStaticString(0, vbCrLf & "                                            <table id=""rptservicesTable"" class=""CommonTable"" style=""width: 100%; margin-top: -9px!important"" cellpadding=""0"" cellspacing=""0"">" & vbCrLf & "                                                <thead>" & vbCrLf & "                                                    <tr>" & vbCrLf & "                                                        <th style=""text-align: left; width: 5%;"">Sl#" & vbCrLf & "                                                        </th>" & vbCrLf & "                                                        <th style=""text-align: left; width: 15%;"">Procedure Category" & vbCrLf & "                                                        </th>" & vbCrLf & "                                                        <th style=""text-align: right; width: 10%;"">Gross Amount" & vbCrLf & "                                                        </th>" & vbCrLf & "                                                        <th style=""text-align: right; width: 10%;"">Discount Amount" & vbCrLf & "                                                        </th>" & vbCrLf & "                                                        <th style=""text-align: right; width: 10%;"">Net Amount" & vbCrLf & "                                                        </th>" & vbCrLf & "                                                        <th width=""10%"" style='")
         ctrl.SetStaticString(1, "'>Tax-Cash" & vbCrLf & "                                                        </th>" & vbCrLf & "                                                        <th width=""10%"" style='")
         ctrl.SetStaticString(2, "'>Tax-Credit" & vbCrLf & "                                                        </th>" & vbCrLf & "                                                        <th style=""text-align: right; width: 10%;"">Patient Pay" & vbCrLf & "                                                        </th>" & vbCrLf & "                                                        <th style=""text-align: right; width: 10%;"">Credit Amount" & vbCrLf & "                                                        </th>" & vbCrLf & "                                                        <th style=""text-align: right; width: 10%;"">Package Amount" & vbCrLf & "                                                        </th>" & vbCrLf & "                                                    </tr>" & vbCrLf & "                                                </thead>" & vbCrLf & "                                        ")
         AddHandler ctrl.DataBinding, AddressOf __DataBind__control28
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     Public Sub __DataBind__control28(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -148,14 +132,12 @@ Partial Public Class ip_dischargebilling_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control30() As System.Web.UI.DataBoundLiteralControl
-        Dim result As System.Web.UI.DataBoundLiteralControl
         Dim ctrl As System.Web.UI.DataBoundLiteralControl = New System.Web.UI.DataBoundLiteralControl(2, 1)
         ctrl.TemplateControl = Me
         ctrl.SetStaticString(0, vbCrLf & "                                            <body>" & vbCrLf & "                                                <tr ")
         ctrl.SetStaticString(1, ">" & vbCrLf & "                                                    <td style=""width: 5%; text-align: left;"">" & vbCrLf & "                                                        ")
         AddHandler ctrl.DataBinding, AddressOf __DataBind__control30
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     Public Sub __DataBind__control30(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -167,7 +149,6 @@ Partial Public Class ip_dischargebilling_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control31() As System.Web.UI.HtmlControls.HtmlInputText
-        Dim result As System.Web.UI.HtmlControls.HtmlInputText
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputText = New System.Web.UI.HtmlControls.HtmlInputText()
         ctrl.TemplateControl = Me
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "text")
@@ -176,8 +157,7 @@ Partial Public Class ip_dischargebilling_aspx
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("class", "rptlabel")
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("style", "text-align: left;")
         AddHandler ctrl.DataBinding, AddressOf __DataBinding__control31
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     Public Sub __DataBinding__control31(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -189,7 +169,6 @@ Partial Public Class ip_dischargebilling_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control32() As System.Web.UI.HtmlControls.HtmlInputText
-        Dim result As System.Web.UI.HtmlControls.HtmlInputText
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputText = New System.Web.UI.HtmlControls.HtmlInputText()
         ctrl.TemplateControl = Me
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "text")
@@ -198,8 +177,7 @@ Partial Public Class ip_dischargebilling_aspx
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("class", "rptlabel")
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("style", "text-align: left;")
         AddHandler ctrl.DataBinding, AddressOf __DataBinding__control32
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     Public Sub __DataBinding__control32(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -211,14 +189,12 @@ Partial Public Class ip_dischargebilling_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control33() As System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim result As System.Web.UI.HtmlControls.HtmlInputHidden
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
         ctrl.TemplateControl = Me
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "tblCATGcode"
         AddHandler ctrl.DataBinding, AddressOf __DataBinding__control33
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     Public Sub __DataBinding__control33(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -230,14 +206,12 @@ Partial Public Class ip_dischargebilling_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control34() As System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim result As System.Web.UI.HtmlControls.HtmlInputHidden
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
         ctrl.TemplateControl = Me
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hidPkcode"
         AddHandler ctrl.DataBinding, AddressOf __DataBinding__control34
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     Public Sub __DataBinding__control34(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -249,14 +223,12 @@ Partial Public Class ip_dischargebilling_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control35() As System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim result As System.Web.UI.HtmlControls.HtmlInputHidden
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
         ctrl.TemplateControl = Me
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hfNonInsured"
         AddHandler ctrl.DataBinding, AddressOf __DataBinding__control35
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     Public Sub __DataBinding__control35(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -268,14 +240,12 @@ Partial Public Class ip_dischargebilling_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control36() As System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim result As System.Web.UI.HtmlControls.HtmlInputHidden
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
         ctrl.TemplateControl = Me
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hfCopay"
         AddHandler ctrl.DataBinding, AddressOf __DataBinding__control36
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     Public Sub __DataBinding__control36(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -287,7 +257,6 @@ Partial Public Class ip_dischargebilling_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control37() As System.Web.UI.HtmlControls.HtmlInputText
-        Dim result As System.Web.UI.HtmlControls.HtmlInputText
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputText = New System.Web.UI.HtmlControls.HtmlInputText()
         ctrl.TemplateControl = Me
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "text")
@@ -295,8 +264,7 @@ Partial Public Class ip_dischargebilling_aspx
         ctrl.ID = "tblGRAMNT"
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("class", "rptlabel deciml")
         AddHandler ctrl.DataBinding, AddressOf __DataBinding__control37
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     Public Sub __DataBinding__control37(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -308,7 +276,6 @@ Partial Public Class ip_dischargebilling_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control38() As System.Web.UI.HtmlControls.HtmlInputText
-        Dim result As System.Web.UI.HtmlControls.HtmlInputText
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputText = New System.Web.UI.HtmlControls.HtmlInputText()
         ctrl.TemplateControl = Me
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "text")
@@ -316,8 +283,7 @@ Partial Public Class ip_dischargebilling_aspx
         ctrl.ID = "tblDISc"
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("class", "rptlabel deciml")
         AddHandler ctrl.DataBinding, AddressOf __DataBinding__control38
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     Public Sub __DataBinding__control38(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -329,7 +295,6 @@ Partial Public Class ip_dischargebilling_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control39() As System.Web.UI.HtmlControls.HtmlInputText
-        Dim result As System.Web.UI.HtmlControls.HtmlInputText
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputText = New System.Web.UI.HtmlControls.HtmlInputText()
         ctrl.TemplateControl = Me
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "text")
@@ -337,8 +302,7 @@ Partial Public Class ip_dischargebilling_aspx
         ctrl.ID = "tblNETAMT"
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("class", "rptlabel deciml")
         AddHandler ctrl.DataBinding, AddressOf __DataBinding__control39
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     Public Sub __DataBinding__control39(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -350,14 +314,12 @@ Partial Public Class ip_dischargebilling_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control40() As System.Web.UI.DataBoundLiteralControl
-        Dim result As System.Web.UI.DataBoundLiteralControl
         Dim ctrl As System.Web.UI.DataBoundLiteralControl = New System.Web.UI.DataBoundLiteralControl(2, 1)
         ctrl.TemplateControl = Me
         ctrl.SetStaticString(0, vbCrLf & "                                                    </td>" & vbCrLf & "                                                    <td width=""10%"" style='")
         ctrl.SetStaticString(1, "'>" & vbCrLf & "                                                        ")
         AddHandler ctrl.DataBinding, AddressOf __DataBind__control40
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     Public Sub __DataBind__control40(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -369,7 +331,6 @@ Partial Public Class ip_dischargebilling_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control41() As System.Web.UI.HtmlControls.HtmlInputText
-        Dim result As System.Web.UI.HtmlControls.HtmlInputText
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputText = New System.Web.UI.HtmlControls.HtmlInputText()
         ctrl.TemplateControl = Me
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "text")
@@ -377,8 +338,7 @@ Partial Public Class ip_dischargebilling_aspx
         ctrl.ID = "tblPtpayTax"
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("class", "rptlabel deciml")
         AddHandler ctrl.DataBinding, AddressOf __DataBinding__control41
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     Public Sub __DataBinding__control41(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -390,7 +350,6 @@ Partial Public Class ip_dischargebilling_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control42() As System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim result As System.Web.UI.HtmlControls.HtmlInputHidden
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
         ctrl.TemplateControl = Me
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
@@ -398,8 +357,7 @@ Partial Public Class ip_dischargebilling_aspx
         ctrl.ID = "tblInsch"
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("class", "rptlabel deciml")
         AddHandler ctrl.DataBinding, AddressOf __DataBinding__control42
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     Public Sub __DataBinding__control42(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -411,7 +369,6 @@ Partial Public Class ip_dischargebilling_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control43() As System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim result As System.Web.UI.HtmlControls.HtmlInputHidden
         Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
         ctrl.TemplateControl = Me
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
@@ -419,8 +376,7 @@ Partial Public Class ip_dischargebilling_aspx
         ctrl.ID = "tblNoninsch"
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("class", "rptlabel deciml")
         AddHandler ctrl.DataBinding, AddressOf __DataBinding__control43
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
 End Class

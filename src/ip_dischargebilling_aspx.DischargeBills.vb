@@ -24,14 +24,12 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControl__control75() As HtmlInputHidden
-            Dim built As HtmlInputHidden
             Dim hidden As New HtmlInputHidden()
             hidden.TemplateControl = Me
             CType(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
             hidden.ID = "hidrptcncl"
             AddHandler hidden.DataBinding, AddressOf __DataBinding__control75
-            built = hidden
-            Return built
+            Return hidden
         End Function
 
         Public Sub __DataBinding__control75(ByVal sender As Object, ByVal e As EventArgs)
@@ -43,15 +41,13 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControl__control76() As DataBoundLiteralControl
-            Dim built As DataBoundLiteralControl
             Dim literal As New DataBoundLiteralControl(3, 2)
             literal.TemplateControl = Me
             literal.SetStaticString(0, vbCrLf & "                                        </td>" & vbCrLf & "                                        <td style=""width: 6%;"">" & vbCrLf & "                                            <label id=""Label1"">" & vbCrLf & "                                                ")
             literal.SetStaticString(1, "   ")
             literal.SetStaticString(2, " </label>" & vbCrLf & "                                        </td>" & vbCrLf & "                                    </tr>" & vbCrLf & "                                </body>" & vbCrLf & "                            ")
             AddHandler literal.DataBinding, AddressOf __DataBind__control76
-            built = literal
-            Return built
+            Return literal
         End Function
 
         Public Sub __DataBind__control76(ByVal sender As Object, ByVal e As EventArgs)
@@ -104,7 +100,6 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlrptsearch() As Repeater
-            Dim built As Repeater
             Dim searchRepeater As New Repeater()
             rptsearch = searchRepeater
             searchRepeater.TemplateControl = Me
@@ -112,8 +107,7 @@ Namespace ASP
             searchRepeater.ItemTemplate = New CompiledTemplateBuilder(New BuildTemplateMethod(AddressOf __BuildControl__control66))
             searchRepeater.FooterTemplate = New CompiledTemplateBuilder(New BuildTemplateMethod(AddressOf __BuildControl__control77))
             searchRepeater.ID = "rptsearch"
-            built = searchRepeater
-            Return built
+            Return searchRepeater
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
@@ -168,12 +162,10 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControl__control79() As AsyncPostBackTrigger
-            Dim built As AsyncPostBackTrigger
             Dim trigger As New AsyncPostBackTrigger()
             trigger.ControlID = "srchloadbtnserver"
             trigger.EventName = "click"
-            built = trigger
-            Return built
+            Return trigger
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
@@ -184,14 +176,12 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlUpdatePanel5() As UpdatePanel
-            Dim built As UpdatePanel
             Dim panel As New UpdatePanel()
             UpdatePanel5 = panel
             panel.ContentTemplate = New CompiledTemplateBuilder(New BuildTemplateMethod(AddressOf __BuildControl__control58))
             panel.ID = "UpdatePanel5"
             __BuildControl__control78(panel.Triggers)
-            built = panel
-            Return built
+            Return panel
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
@@ -202,15 +192,13 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControl__control83() As DataBoundLiteralControl
-            Dim built As DataBoundLiteralControl
             Dim literal As New DataBoundLiteralControl(3, 2)
             literal.TemplateControl = Me
             literal.SetStaticString(0, vbCrLf & "                                <body>" & vbCrLf & "                                    <tr class=""Selectedrow"" ")
             literal.SetStaticString(1, ">" & vbCrLf & "                                        <td style=""width: 8%;"">" & vbCrLf & "                                            <label id=""srchdisdate"">" & vbCrLf & "                                                ")
             literal.SetStaticString(2, "</label>" & vbCrLf & "                                            ")
             AddHandler literal.DataBinding, AddressOf __DataBind__control83
-            built = literal
-            Return built
+            Return literal
         End Function
 
         Public Sub __DataBind__control83(ByVal sender As Object, ByVal e As EventArgs)
@@ -223,14 +211,12 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControl__control84() As HtmlInputHidden
-            Dim built As HtmlInputHidden
             Dim hidden As New HtmlInputHidden()
             hidden.TemplateControl = Me
             CType(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
             hidden.ID = "srchdisdatehidden"
             AddHandler hidden.DataBinding, AddressOf __DataBinding__control84
-            built = hidden
-            Return built
+            Return hidden
         End Function
 
         Public Sub __DataBinding__control84(ByVal sender As Object, ByVal e As EventArgs)
@@ -242,14 +228,12 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControl__control85() As HtmlInputHidden
-            Dim built As HtmlInputHidden
             Dim hidden As New HtmlInputHidden()
             hidden.TemplateControl = Me
             CType(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
             hidden.ID = "rpthiddmcslno"
             AddHandler hidden.DataBinding, AddressOf __DataBinding__control85
-            built = hidden
-            Return built
+            Return hidden
         End Function
 
         Public Sub __DataBinding__control85(ByVal sender As Object, ByVal e As EventArgs)
@@ -261,14 +245,12 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControl__control86() As DataBoundLiteralControl
-            Dim built As DataBoundLiteralControl
             Dim literal As New DataBoundLiteralControl(2, 1)
             literal.TemplateControl = Me
             literal.SetStaticString(0, vbCrLf & "                                        </td>" & vbCrLf & "                                        <td style=""width: 5%;"">" & vbCrLf & "                                            <label id=""srchdisno"">" & vbCrLf & "                                                ")
             literal.SetStaticString(1, "</label>" & vbCrLf & "                                            ")
             AddHandler literal.DataBinding, AddressOf __DataBind__control86
-            built = literal
-            Return built
+            Return literal
         End Function
 
         Public Sub __DataBind__control86(ByVal sender As Object, ByVal e As EventArgs)
@@ -280,14 +262,12 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControl__control87() As HtmlInputHidden
-            Dim built As HtmlInputHidden
             Dim hidden As New HtmlInputHidden()
             hidden.TemplateControl = Me
             CType(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
             hidden.ID = "srchdisnohidden"
             AddHandler hidden.DataBinding, AddressOf __DataBinding__control87
-            built = hidden
-            Return built
+            Return hidden
         End Function
 
         Public Sub __DataBinding__control87(ByVal sender As Object, ByVal e As EventArgs)
@@ -299,15 +279,13 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControl__control88() As DataBoundLiteralControl
-            Dim built As DataBoundLiteralControl
             Dim literal As New DataBoundLiteralControl(3, 2)
             literal.TemplateControl = Me
             literal.SetStaticString(0, vbCrLf & "                                        </td>" & vbCrLf & "                                        <td style=""width: 5%;"">" & vbCrLf & "                                            <label id=""srchtype"">" & vbCrLf & "                                                ")
             literal.SetStaticString(1, "</label>" & vbCrLf & "                                        </td>" & vbCrLf & "                                        <td style=""width: 7%;"">" & vbCrLf & "                                            <label id=""srchptno"">" & vbCrLf & "                                                ")
             literal.SetStaticString(2, "</label>" & vbCrLf & "                                            ")
             AddHandler literal.DataBinding, AddressOf __DataBind__control88
-            built = literal
-            Return built
+            Return literal
         End Function
 
         Public Sub __DataBind__control88(ByVal sender As Object, ByVal e As EventArgs)
@@ -320,14 +298,12 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControl__control89() As HtmlInputHidden
-            Dim built As HtmlInputHidden
             Dim hidden As New HtmlInputHidden()
             hidden.TemplateControl = Me
             CType(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
             hidden.ID = "rpthidptno"
             AddHandler hidden.DataBinding, AddressOf __DataBinding__control89
-            built = hidden
-            Return built
+            Return hidden
         End Function
 
         Public Sub __DataBinding__control89(ByVal sender As Object, ByVal e As EventArgs)

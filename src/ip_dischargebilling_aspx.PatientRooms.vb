@@ -9,7 +9,6 @@ Namespace ASP
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control135() As TextBox
-            Dim result As TextBox
             Dim ctrl As TextBox = New TextBox()
             ctrl.TemplateControl = Me
             ctrl.ApplyStyleSheetSkin(Me)
@@ -17,8 +16,7 @@ Namespace ASP
             DirectCast(ctrl, IAttributeAccessor).SetAttribute("Style", "width: 93%; text-align: right;")
             ctrl.Enabled = False
             AddHandler ctrl.DataBinding, AddressOf __DataBinding__control135
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         Public Sub __DataBinding__control135(ByVal sender As Object, ByVal e As EventArgs)
@@ -30,7 +28,6 @@ Namespace ASP
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control136() As TextBox
-            Dim result As TextBox
             Dim ctrl As TextBox = New TextBox()
             ctrl.TemplateControl = Me
             ctrl.ApplyStyleSheetSkin(Me)
@@ -38,8 +35,7 @@ Namespace ASP
             DirectCast(ctrl, IAttributeAccessor).SetAttribute("Style", "width: 93%; text-align: right;")
             ctrl.Enabled = False
             AddHandler ctrl.DataBinding, AddressOf __DataBinding__control136
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         Public Sub __DataBinding__control136(ByVal sender As Object, ByVal e As EventArgs)
@@ -51,14 +47,12 @@ Namespace ASP
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control137() As DataBoundLiteralControl
-            Dim result As DataBoundLiteralControl
             Dim literal As DataBoundLiteralControl = New DataBoundLiteralControl(2, 1)
             literal.TemplateControl = Me
             literal.SetStaticString(0, vbCrLf & "                                        </td>" & vbCrLf & "                                        <td style='")
             literal.SetStaticString(1, "'>" & vbCrLf & "                                            ")
             AddHandler literal.DataBinding, AddressOf __DataBind__control137
-            result = literal
-            Return result
+            Return literal
         End Function
 
         Public Sub __DataBind__control137(ByVal sender As Object, ByVal e As EventArgs)
@@ -70,7 +64,6 @@ Namespace ASP
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control138() As TextBox
-            Dim result As TextBox
             Dim ctrl As TextBox = New TextBox()
             ctrl.TemplateControl = Me
             ctrl.ApplyStyleSheetSkin(Me)
@@ -78,8 +71,7 @@ Namespace ASP
             DirectCast(ctrl, IAttributeAccessor).SetAttribute("Style", "width: 93%; text-align: right;")
             ctrl.Enabled = False
             AddHandler ctrl.DataBinding, AddressOf __DataBinding__control138
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         Public Sub __DataBinding__control138(ByVal sender As Object, ByVal e As EventArgs)
@@ -161,19 +153,16 @@ Namespace ASP
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control141() As Label
-            Dim result As Label
             Dim ctrl As Label = New Label()
             ctrl.ApplyStyleSheetSkin(Me)
             ctrl.ID = "lblTotal"
             DirectCast(ctrl, IAttributeAccessor).SetAttribute("Style", "width: 93%; font-weight: bold; font-size: 14px; text-align: right;")
             ctrl.Text = "Total"
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control140() As HtmlTableCell
-            Dim result As HtmlTableCell
             Dim cell As HtmlTableCell = New HtmlTableCell("td")
             cell.TemplateControl = Me
             cell.ID = "tdAmount"
@@ -185,35 +174,29 @@ Namespace ASP
             totalLabel = __BuildControl__control141()
             parser.AddParsedSubObject(totalLabel)
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                    "))
-            result = cell
-            Return result
+            Return cell
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control143() As Label
-            Dim result As Label
             Dim ctrl As Label = New Label()
             ctrl.ApplyStyleSheetSkin(Me)
             ctrl.ID = "lblnetItem"
             DirectCast(ctrl, IAttributeAccessor).SetAttribute("Style", "width: 93%; font-weight: bold; font-size: 14px; text-align: right;")
             ctrl.Text = "0.00"
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control144() As HtmlInputHidden
-            Dim result As HtmlInputHidden
             Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
             DirectCast(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
             ctrl.ID = "hfdiscount"
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control142() As HtmlTableCell
-            Dim result As HtmlTableCell
             Dim cell As HtmlTableCell = New HtmlTableCell("td")
             cell.TemplateControl = Me
             cell.ID = "tdBalance"
@@ -229,38 +212,32 @@ Namespace ASP
             discountField = __BuildControl__control144()
             parser.AddParsedSubObject(discountField)
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                    "))
-            result = cell
-            Return result
+            Return cell
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control145() As Label
-            Dim result As Label
             Dim ctrl As Label = New Label()
             ctrl.TemplateControl = Me
             ctrl.ApplyStyleSheetSkin(Me)
             ctrl.ID = "lblTotDiscount"
             DirectCast(ctrl, IAttributeAccessor).SetAttribute("Style", "width: 93%; font-weight: bold; font-size: 14px; text-align: right;")
             ctrl.Text = "0.00"
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control147() As Label
-            Dim result As Label
             Dim ctrl As Label = New Label()
             ctrl.ApplyStyleSheetSkin(Me)
             ctrl.ID = "lblTottax"
             DirectCast(ctrl, IAttributeAccessor).SetAttribute("Style", "width: 93%; text-align: right; font-weight: bold; font-size: 14px;")
             ctrl.Text = "0.00"
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control146() As HtmlTableCell
-            Dim result As HtmlTableCell
             Dim cell As HtmlTableCell = New HtmlTableCell("td")
             cell.TemplateControl = Me
             cell.ID = "tdTax"
@@ -272,8 +249,7 @@ Namespace ASP
             parser.AddParsedSubObject(taxLabel)
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                    "))
             AddHandler cell.DataBinding, AddressOf __DataBinding__control146
-            result = cell
-            Return result
+            Return cell
         End Function
 
         Public Sub __DataBinding__control146(ByVal sender As Object, ByVal e As EventArgs)
@@ -306,7 +282,6 @@ Namespace ASP
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlrptPtRoomSearch() As Repeater
-            Dim result As Repeater
             Dim ctrl As Repeater = New Repeater()
             rptPtRoomSearch = ctrl
             ctrl.HeaderTemplate = New CompiledTemplateBuilder(New BuildTemplateMethod(AddressOf __BuildControl__control116))
@@ -314,13 +289,11 @@ Namespace ASP
             ctrl.FooterTemplate = New CompiledTemplateBuilder(New BuildTemplateMethod(AddressOf __BuildControl__control139))
             ctrl.ID = "rptPtRoomSearch"
             ctrl.Visible = False
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControldivRoomRent() As HtmlGenericControl
-            Dim result As HtmlGenericControl
             Dim ctrl As HtmlGenericControl = New HtmlGenericControl("div")
             divRoomRent = ctrl
             ctrl.TemplateControl = Me
@@ -332,38 +305,32 @@ Namespace ASP
             roomRepeater = __BuildControlrptPtRoomSearch()
             parser.AddParsedSubObject(roomRepeater)
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                    "))
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlButRoomLoad() As HtmlInputButton
-            Dim result As HtmlInputButton
             Dim ctrl As HtmlInputButton = New HtmlInputButton()
             ButRoomLoad = ctrl
             ctrl.TemplateControl = Me
             DirectCast(ctrl, IAttributeAccessor).SetAttribute("type", "button")
             ctrl.ID = "ButRoomLoad"
             DirectCast(ctrl, IAttributeAccessor).SetAttribute("style", "display: none")
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlhftotRoomRent() As HtmlInputHidden
-            Dim result As HtmlInputHidden
             Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
             hftotRoomRent = ctrl
             ctrl.TemplateControl = Me
             DirectCast(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
             ctrl.ID = "hftotRoomRent"
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControltxtcaldate() As HtmlInputText
-            Dim result As HtmlInputText
             Dim ctrl As HtmlInputText = New HtmlInputText()
             txtcaldate = ctrl
             ctrl.TemplateControl = Me
@@ -373,13 +340,11 @@ Namespace ASP
             DirectCast(ctrl, IAttributeAccessor).SetAttribute("placeholder", "DD/MM/YYYY")
             ctrl.MaxLength = 10
             DirectCast(ctrl, IAttributeAccessor).SetAttribute("style", "display: none")
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control149() As DataBoundLiteralControl
-            Dim result As DataBoundLiteralControl
             Dim literal As DataBoundLiteralControl = New DataBoundLiteralControl(3, 2)
             literal.TemplateControl = Me
             literal.SetStaticString(0, vbCrLf & "                                <table id=""SearchrmDetails"" width=""100%"" border=""0"" class=""CommonTable"" cellspacing=""0"" cellpadding=""5"">" &
@@ -415,8 +380,7 @@ Namespace ASP
                 vbCrLf & "                                    </thead>" &
                 vbCrLf & "                            ")
             AddHandler literal.DataBinding, AddressOf __DataBind__control149
-            result = literal
-            Return result
+            Return literal
         End Function
 
         Public Sub __DataBind__control149(ByVal sender As Object, ByVal e As EventArgs)
@@ -436,15 +400,13 @@ Namespace ASP
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control151() As DataBoundLiteralControl
-            Dim result As DataBoundLiteralControl
             Dim literal As DataBoundLiteralControl = New DataBoundLiteralControl(3, 2)
             literal.TemplateControl = Me
             literal.SetStaticString(0, vbCrLf & "                                <body>" & vbCrLf & "                                    <tr data-slno='")
             literal.SetStaticString(1, "'>" & vbCrLf & "                                        <td style="""">" & vbCrLf & "                                            ")
             literal.SetStaticString(2, vbCrLf & "                                        </td>" & vbCrLf & "                                        <td style="""">" & vbCrLf & "                                            ")
             AddHandler literal.DataBinding, AddressOf __DataBind__control151
-            result = literal
-            Return result
+            Return literal
         End Function
 
         Public Sub __DataBind__control151(ByVal sender As Object, ByVal e As EventArgs)
@@ -457,7 +419,6 @@ Namespace ASP
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control152() As TextBox
-            Dim result As TextBox
             Dim ctrl As TextBox = New TextBox()
             ctrl.TemplateControl = Me
             ctrl.ApplyStyleSheetSkin(Me)
@@ -465,8 +426,7 @@ Namespace ASP
             DirectCast(ctrl, IAttributeAccessor).SetAttribute("Style", "width: 91%;")
             ctrl.Enabled = False
             AddHandler ctrl.DataBinding, AddressOf __DataBinding__control152
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         Public Sub __DataBinding__control152(ByVal sender As Object, ByVal e As EventArgs)
@@ -478,14 +438,12 @@ Namespace ASP
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control153() As HtmlInputHidden
-            Dim result As HtmlInputHidden
             Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
             ctrl.TemplateControl = Me
             DirectCast(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
             ctrl.ID = "hfCategory"
             AddHandler ctrl.DataBinding, AddressOf __DataBinding__control153
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         Public Sub __DataBinding__control153(ByVal sender As Object, ByVal e As EventArgs)
@@ -497,14 +455,12 @@ Namespace ASP
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control154() As HtmlInputHidden
-            Dim result As HtmlInputHidden
             Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
             ctrl.TemplateControl = Me
             DirectCast(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
             ctrl.ID = "hfrtCode"
             AddHandler ctrl.DataBinding, AddressOf __DataBinding__control154
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
     End Class
 End Namespace

@@ -29,8 +29,6 @@ Partial Class ip_dischargebilling_aspx
     ''' </summary>
     <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control155() As System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim __ctrl As System.Web.UI.HtmlControls.HtmlInputHidden
-
         Dim __output As New System.Web.UI.HtmlControls.HtmlInputHidden()
         ' Ties the control to this page, so the binding handler and any relative paths resolve
         ' against it.
@@ -38,9 +36,8 @@ Partial Class ip_dischargebilling_aspx
         __output.Attributes.Add("type", "hidden")
         __output.ID = "hfRcCode"
         AddHandler __output.DataBinding, AddressOf __DataBinding__control155
-        __ctrl = __output
 
-        Return __ctrl
+        Return __output
     End Function
 
     Public Sub __DataBinding__control155(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -54,16 +51,13 @@ Partial Class ip_dischargebilling_aspx
 
     <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control156() As System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim __ctrl As System.Web.UI.HtmlControls.HtmlInputHidden
-
         Dim __output As New System.Web.UI.HtmlControls.HtmlInputHidden()
         __output.TemplateControl = Me
         __output.Attributes.Add("type", "hidden")
         __output.ID = "hfdetlRmslno"
         AddHandler __output.DataBinding, AddressOf __DataBinding__control156
-        __ctrl = __output
 
-        Return __ctrl
+        Return __output
     End Function
 
     Public Sub __DataBinding__control156(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -77,16 +71,13 @@ Partial Class ip_dischargebilling_aspx
 
     <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control157() As System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim __ctrl As System.Web.UI.HtmlControls.HtmlInputHidden
-
         Dim __output As New System.Web.UI.HtmlControls.HtmlInputHidden()
         __output.TemplateControl = Me
         __output.Attributes.Add("type", "hidden")
         __output.ID = "hfOccup"
         AddHandler __output.DataBinding, AddressOf __DataBinding__control157
-        __ctrl = __output
 
-        Return __ctrl
+        Return __output
     End Function
 
     Public Sub __DataBinding__control157(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -100,8 +91,6 @@ Partial Class ip_dischargebilling_aspx
 
     <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control158() As System.Web.UI.HtmlControls.HtmlInputText
-        Dim __ctrl As System.Web.UI.HtmlControls.HtmlInputText
-
         Dim __output As New System.Web.UI.HtmlControls.HtmlInputText()
         __output.TemplateControl = Me
         __output.Attributes.Add("type", "text")
@@ -115,9 +104,8 @@ Partial Class ip_dischargebilling_aspx
         __output.Attributes.Add("onkeypress", "return NumbersOnly(event);")
         __output.Attributes.Add("style", "width: 91%; text-align: right;")
         AddHandler __output.DataBinding, AddressOf __DataBinding__control158
-        __ctrl = __output
 
-        Return __ctrl
+        Return __output
     End Function
 
     Public Sub __DataBinding__control158(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -131,8 +119,6 @@ Partial Class ip_dischargebilling_aspx
 
     <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control159() As System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim __ctrl As System.Web.UI.HtmlControls.HtmlInputHidden
-
         Dim __output As New System.Web.UI.HtmlControls.HtmlInputHidden()
         __output.TemplateControl = Me
         __output.Attributes.Add("type", "hidden")
@@ -140,9 +126,8 @@ Partial Class ip_dischargebilling_aspx
         ' the user edits txtRate, so the two can differ on postback.
         __output.ID = "hidRate"
         AddHandler __output.DataBinding, AddressOf __DataBinding__control159
-        __ctrl = __output
 
-        Return __ctrl
+        Return __output
     End Function
 
     Public Sub __DataBinding__control159(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -156,8 +141,6 @@ Partial Class ip_dischargebilling_aspx
 
     <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control160() As System.Web.UI.WebControls.TextBox
-        Dim __ctrl As System.Web.UI.WebControls.TextBox
-
         Dim __output As New System.Web.UI.WebControls.TextBox()
         __output.TemplateControl = Me
         ' The skin is applied before the ID and attributes are set. Values set after this line
@@ -170,9 +153,8 @@ Partial Class ip_dischargebilling_aspx
         ' the same Days column.
         __output.Enabled = False
         AddHandler __output.DataBinding, AddressOf __DataBinding__control160
-        __ctrl = __output
 
-        Return __ctrl
+        Return __output
     End Function
 
     Public Sub __DataBinding__control160(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -188,16 +170,13 @@ Partial Class ip_dischargebilling_aspx
 
     <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control161() As System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim __ctrl As System.Web.UI.HtmlControls.HtmlInputHidden
-
         Dim __output As New System.Web.UI.HtmlControls.HtmlInputHidden()
         __output.TemplateControl = Me
         __output.Attributes.Add("type", "hidden")
         __output.ID = "hidDays"
         AddHandler __output.DataBinding, AddressOf __DataBinding__control161
-        __ctrl = __output
 
-        Return __ctrl
+        Return __output
     End Function
 
     Public Sub __DataBinding__control161(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -213,8 +192,6 @@ Partial Class ip_dischargebilling_aspx
 
     <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control162() As System.Web.UI.WebControls.TextBox
-        Dim __ctrl As System.Web.UI.WebControls.TextBox
-
         Dim __output As New System.Web.UI.WebControls.TextBox()
         __output.TemplateControl = Me
         __output.ApplyStyleSheetSkin(Page)
@@ -223,9 +200,8 @@ Partial Class ip_dischargebilling_aspx
         ' Gross is shown disabled, so it is not part of the form post.
         __output.Enabled = False
         AddHandler __output.DataBinding, AddressOf __DataBinding__control162
-        __ctrl = __output
 
-        Return __ctrl
+        Return __output
     End Function
 
     Public Sub __DataBinding__control162(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -239,17 +215,14 @@ Partial Class ip_dischargebilling_aspx
 
     <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control163() As System.Web.UI.WebControls.TextBox
-        Dim __ctrl As System.Web.UI.WebControls.TextBox
-
         Dim __output As New System.Web.UI.WebControls.TextBox()
         __output.TemplateControl = Me
         __output.ApplyStyleSheetSkin(Page)
         __output.ID = "txtDiscountPerc"
         __output.Attributes.Add("Style", "width: 91%; text-align: right;")
         AddHandler __output.DataBinding, AddressOf __DataBinding__control163
-        __ctrl = __output
 
-        Return __ctrl
+        Return __output
     End Function
 
     Public Sub __DataBinding__control163(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -263,8 +236,6 @@ Partial Class ip_dischargebilling_aspx
 
     <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control164() As System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim __ctrl As System.Web.UI.HtmlControls.HtmlInputHidden
-
         Dim __output As New System.Web.UI.HtmlControls.HtmlInputHidden()
         __output.TemplateControl = Me
         __output.Attributes.Add("type", "hidden")
@@ -272,9 +243,8 @@ Partial Class ip_dischargebilling_aspx
         ' be told apart from the value it was bound with.
         __output.ID = "hfDiscountPerc"
         AddHandler __output.DataBinding, AddressOf __DataBinding__control164
-        __ctrl = __output
 
-        Return __ctrl
+        Return __output
     End Function
 
     Public Sub __DataBinding__control164(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -288,17 +258,14 @@ Partial Class ip_dischargebilling_aspx
 
     <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control165() As System.Web.UI.WebControls.TextBox
-        Dim __ctrl As System.Web.UI.WebControls.TextBox
-
         Dim __output As New System.Web.UI.WebControls.TextBox()
         __output.TemplateControl = Me
         __output.ApplyStyleSheetSkin(Page)
         __output.ID = "txtDiscount"
         __output.Attributes.Add("Style", "width: 91%; text-align: right;")
         AddHandler __output.DataBinding, AddressOf __DataBinding__control165
-        __ctrl = __output
 
-        Return __ctrl
+        Return __output
     End Function
 
     Public Sub __DataBinding__control165(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -312,8 +279,6 @@ Partial Class ip_dischargebilling_aspx
 
     <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control166() As System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim __ctrl As System.Web.UI.HtmlControls.HtmlInputHidden
-
         Dim __output As New System.Web.UI.HtmlControls.HtmlInputHidden()
         __output.TemplateControl = Me
         __output.Attributes.Add("type", "hidden")
@@ -321,9 +286,8 @@ Partial Class ip_dischargebilling_aspx
         ' hfDiscountPerc.
         __output.ID = "hfDiscount"
         AddHandler __output.DataBinding, AddressOf __DataBinding__control166
-        __ctrl = __output
 
-        Return __ctrl
+        Return __output
     End Function
 
     Public Sub __DataBinding__control166(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -337,8 +301,6 @@ Partial Class ip_dischargebilling_aspx
 
     <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control167() As System.Web.UI.WebControls.TextBox
-        Dim __ctrl As System.Web.UI.WebControls.TextBox
-
         Dim __output As New System.Web.UI.WebControls.TextBox()
         __output.TemplateControl = Me
         __output.ApplyStyleSheetSkin(Page)
@@ -347,9 +309,8 @@ Partial Class ip_dischargebilling_aspx
         ' Net is shown disabled, so it is not part of the form post.
         __output.Enabled = False
         AddHandler __output.DataBinding, AddressOf __DataBinding__control167
-        __ctrl = __output
 
-        Return __ctrl
+        Return __output
     End Function
 
     Public Sub __DataBinding__control167(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -363,8 +324,6 @@ Partial Class ip_dischargebilling_aspx
 
     <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control168() As System.Web.UI.WebControls.TextBox
-        Dim __ctrl As System.Web.UI.WebControls.TextBox
-
         Dim __output As New System.Web.UI.WebControls.TextBox()
         __output.TemplateControl = Me
         __output.ApplyStyleSheetSkin(Page)
@@ -374,9 +333,8 @@ Partial Class ip_dischargebilling_aspx
         ' hidCoperc, which is bound to the same CoPerc column.
         __output.Enabled = False
         AddHandler __output.DataBinding, AddressOf __DataBinding__control168
-        __ctrl = __output
 
-        Return __ctrl
+        Return __output
     End Function
 
     Public Sub __DataBinding__control168(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -390,16 +348,13 @@ Partial Class ip_dischargebilling_aspx
 
     <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control169() As System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim __ctrl As System.Web.UI.HtmlControls.HtmlInputHidden
-
         Dim __output As New System.Web.UI.HtmlControls.HtmlInputHidden()
         __output.TemplateControl = Me
         __output.Attributes.Add("type", "hidden")
         __output.ID = "hidCoperc"
         AddHandler __output.DataBinding, AddressOf __DataBinding__control169
-        __ctrl = __output
 
-        Return __ctrl
+        Return __output
     End Function
 
     Public Sub __DataBinding__control169(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -415,8 +370,6 @@ Partial Class ip_dischargebilling_aspx
 
     <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control170() As System.Web.UI.WebControls.TextBox
-        Dim __ctrl As System.Web.UI.WebControls.TextBox
-
         Dim __output As New System.Web.UI.WebControls.TextBox()
         __output.TemplateControl = Me
         __output.ApplyStyleSheetSkin(Page)
@@ -425,9 +378,8 @@ Partial Class ip_dischargebilling_aspx
         ' Co-payment amount is shown disabled, so it is not part of the form post.
         __output.Enabled = False
         AddHandler __output.DataBinding, AddressOf __DataBinding__control170
-        __ctrl = __output
 
-        Return __ctrl
+        Return __output
     End Function
 
     Public Sub __DataBinding__control170(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -441,8 +393,6 @@ Partial Class ip_dischargebilling_aspx
 
     <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control171() As System.Web.UI.DataBoundLiteralControl
-        Dim __ctrl As System.Web.UI.DataBoundLiteralControl
-
         ' Two static strings and one data-bound string. The output is static 0, then bound 0, then
         ' static 1. With tax off that gives: close of the previous td, then <td
         ' style='Display:none'>.
@@ -454,9 +404,8 @@ Partial Class ip_dischargebilling_aspx
         __output.SetStaticString(0, vbCrLf & "                                        </td>" & vbCrLf & "                                        <td style='")
         __output.SetStaticString(1, "'>" & vbCrLf & "                                            ")
         AddHandler __output.DataBinding, AddressOf __DataBind__control171
-        __ctrl = __output
 
-        Return __ctrl
+        Return __output
     End Function
 
     ''' <summary>
@@ -477,8 +426,6 @@ Partial Class ip_dischargebilling_aspx
 
     <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control172() As System.Web.UI.WebControls.TextBox
-        Dim __ctrl As System.Web.UI.WebControls.TextBox
-
         Dim __output As New System.Web.UI.WebControls.TextBox()
         __output.TemplateControl = Me
         __output.ApplyStyleSheetSkin(Page)
@@ -487,9 +434,8 @@ Partial Class ip_dischargebilling_aspx
         ' Tax percent is disabled. It is left out of the post whether or not its cell is visible.
         __output.Enabled = False
         AddHandler __output.DataBinding, AddressOf __DataBinding__control172
-        __ctrl = __output
 
-        Return __ctrl
+        Return __output
     End Function
 
     Public Sub __DataBinding__control172(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -503,16 +449,13 @@ Partial Class ip_dischargebilling_aspx
 
     <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control173() As System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim __ctrl As System.Web.UI.HtmlControls.HtmlInputHidden
-
         Dim __output As New System.Web.UI.HtmlControls.HtmlInputHidden()
         __output.TemplateControl = Me
         __output.Attributes.Add("type", "hidden")
         __output.ID = "hidTaxcode"
         AddHandler __output.DataBinding, AddressOf __DataBinding__control173
-        __ctrl = __output
 
-        Return __ctrl
+        Return __output
     End Function
 
     Public Sub __DataBinding__control173(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -527,16 +470,13 @@ Partial Class ip_dischargebilling_aspx
 
     <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control174() As System.Web.UI.DataBoundLiteralControl
-        Dim __ctrl As System.Web.UI.DataBoundLiteralControl
-
         Dim __output As New System.Web.UI.DataBoundLiteralControl(2, 1)
         __output.TemplateControl = Me
         __output.SetStaticString(0, vbCrLf & "                                        </td>" & vbCrLf & "                                        <td style='")
         __output.SetStaticString(1, "'>" & vbCrLf & "                                            ")
         AddHandler __output.DataBinding, AddressOf __DataBind__control174
-        __ctrl = __output
 
-        Return __ctrl
+        Return __output
     End Function
 
     ''' <summary>
@@ -554,8 +494,6 @@ Partial Class ip_dischargebilling_aspx
 
     <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control175() As System.Web.UI.WebControls.TextBox
-        Dim __ctrl As System.Web.UI.WebControls.TextBox
-
         Dim __output As New System.Web.UI.WebControls.TextBox()
         __output.TemplateControl = Me
         __output.ApplyStyleSheetSkin(Page)
@@ -563,9 +501,8 @@ Partial Class ip_dischargebilling_aspx
         __output.Attributes.Add("Style", "width: 91%; text-align: right;")
         __output.Enabled = False
         AddHandler __output.DataBinding, AddressOf __DataBinding__control175
-        __ctrl = __output
 
-        Return __ctrl
+        Return __output
     End Function
 
 End Class

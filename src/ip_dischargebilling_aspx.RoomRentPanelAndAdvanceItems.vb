@@ -71,52 +71,42 @@ Namespace ASP
         ''' </summary>
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control192() As AsyncPostBackTrigger
-            Dim result As AsyncPostBackTrigger
             Dim trigger As New AsyncPostBackTrigger()
             trigger.ControlID = "btnRmDetl"
             trigger.EventName = "ServerClick"
-            result = trigger
-            Return result
+            Return trigger
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control193() As AsyncPostBackTrigger
-            Dim result As AsyncPostBackTrigger
             Dim trigger As New AsyncPostBackTrigger()
             trigger.ControlID = "ButRoomLoad"
             trigger.EventName = "ServerClick"
-            result = trigger
-            Return result
+            Return trigger
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control194() As AsyncPostBackTrigger
-            Dim result As AsyncPostBackTrigger
             Dim trigger As New AsyncPostBackTrigger()
             trigger.ControlID = "btnRentCorr"
             trigger.EventName = "ServerClick"
-            result = trigger
-            Return result
+            Return trigger
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control195() As AsyncPostBackTrigger
-            Dim result As AsyncPostBackTrigger
             Dim trigger As New AsyncPostBackTrigger()
             trigger.ControlID = "btroom"
             trigger.EventName = "ServerClick"
-            result = trigger
-            Return result
+            Return trigger
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control196() As AsyncPostBackTrigger
-            Dim result As AsyncPostBackTrigger
             Dim trigger As New AsyncPostBackTrigger()
             trigger.ControlID = "btnRoomRent"
             trigger.EventName = "ServerClick"
-            result = trigger
-            Return result
+            Return trigger
         End Function
 
         <DebuggerNonUserCode()>
@@ -135,7 +125,6 @@ Namespace ASP
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlUpdatePanel7() As UpdatePanel
-            Dim result As UpdatePanel
             Dim panel As New UpdatePanel()
             ' The page field is set before the ID and triggers, so page code refers to this same
             ' instance.
@@ -148,13 +137,11 @@ Namespace ASP
             ' buttons means changing the matching trigger as well, or the panel fails to find its
             ' control.
             __BuildControl__control191(panel.Triggers)
-            result = panel
-            Return result
+            Return panel
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControldivPatientRoomRent() As HtmlGenericControl
-            Dim result As HtmlGenericControl
             Dim container As New HtmlGenericControl("div")
             ' The page field points at this div, which wraps UpdatePanel7. The RoomRentHide class
             ' is only a starting attribute.
@@ -167,8 +154,7 @@ Namespace ASP
             panel = __BuildControlUpdatePanel7()
             parser.AddParsedSubObject(panel)
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "        "))
-            result = container
-            Return result
+            Return container
         End Function
 
         <DebuggerNonUserCode()>
@@ -181,7 +167,6 @@ Namespace ASP
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control200() As DataBoundLiteralControl
-            Dim result As DataBoundLiteralControl
             ' Holds 5 fixed strings and 4 bound strings. They render alternately as static 0,
             ' bound 0, static 1 and so on, ending with static 4. Adding a bound cell means raising
             ' both counts and adding a static string.
@@ -193,8 +178,7 @@ Namespace ASP
             literal.SetStaticString(3, vbCrLf & "                                        </td>" & vbCrLf & "                                        <td class='TAR RecClass'>" & vbCrLf & "                                            ")
             literal.SetStaticString(4, vbCrLf & "                                            ")
             AddHandler literal.DataBinding, AddressOf __DataBind__control200
-            result = literal
-            Return result
+            Return literal
         End Function
 
         Public Sub __DataBind__control200(ByVal sender As Object, ByVal e As EventArgs)
@@ -218,7 +202,6 @@ Namespace ASP
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control201() As HtmlInputHidden
-            Dim result As HtmlInputHidden
             Dim hidden As New HtmlInputHidden()
             hidden.TemplateControl = Me
             ' All four row hidden fields share the advamnt class and differ only by ID. The
@@ -227,8 +210,7 @@ Namespace ASP
             CType(hidden, IAttributeAccessor).SetAttribute("class", "advamnt")
             hidden.ID = "hidadvamnt"
             AddHandler hidden.DataBinding, AddressOf __DataBinding__control201
-            result = hidden
-            Return result
+            Return hidden
         End Function
 
         Public Sub __DataBinding__control201(ByVal sender As Object, ByVal e As EventArgs)
@@ -242,15 +224,13 @@ Namespace ASP
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control202() As HtmlInputHidden
-            Dim result As HtmlInputHidden
             Dim hidden As New HtmlInputHidden()
             hidden.TemplateControl = Me
             CType(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
             CType(hidden, IAttributeAccessor).SetAttribute("class", "advamnt")
             hidden.ID = "hidArslno"
             AddHandler hidden.DataBinding, AddressOf __DataBinding__control202
-            result = hidden
-            Return result
+            Return hidden
         End Function
 
         Public Sub __DataBinding__control202(ByVal sender As Object, ByVal e As EventArgs)
@@ -263,15 +243,13 @@ Namespace ASP
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control203() As HtmlInputHidden
-            Dim result As HtmlInputHidden
             Dim hidden As New HtmlInputHidden()
             hidden.TemplateControl = Me
             CType(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
             CType(hidden, IAttributeAccessor).SetAttribute("class", "advamnt")
             hidden.ID = "hidArnSettled"
             AddHandler hidden.DataBinding, AddressOf __DataBinding__control203
-            result = hidden
-            Return result
+            Return hidden
         End Function
 
         Public Sub __DataBinding__control203(ByVal sender As Object, ByVal e As EventArgs)
@@ -283,15 +261,13 @@ Namespace ASP
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control204() As HtmlInputHidden
-            Dim result As HtmlInputHidden
             Dim hidden As New HtmlInputHidden()
             hidden.TemplateControl = Me
             CType(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
             CType(hidden, IAttributeAccessor).SetAttribute("class", "advamnt")
             hidden.ID = "hidArnAmount"
             AddHandler hidden.DataBinding, AddressOf __DataBinding__control204
-            result = hidden
-            Return result
+            Return hidden
         End Function
 
         Public Sub __DataBinding__control204(ByVal sender As Object, ByVal e As EventArgs)
@@ -304,7 +280,6 @@ Namespace ASP
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control205() As DataBoundLiteralControl
-            Dim result As DataBoundLiteralControl
             ' Holds 3 fixed strings around 2 bound strings, for the settled-amount and balance
             ' cells. The last fixed string opens the cell that holds the editable settlement box.
             Dim literal As New DataBoundLiteralControl(3, 2)
@@ -313,8 +288,7 @@ Namespace ASP
             literal.SetStaticString(1, vbCrLf & "                                        </td>" & vbCrLf & "                                        <td class='TAR BalClass'>" & vbCrLf & "                                            ")
             literal.SetStaticString(2, vbCrLf & "                                        </td>" & vbCrLf & "                                        " & vbCrLf & "                                        <td style=""text-align: right; width: 10%;"">" & vbCrLf & "                                            ")
             AddHandler literal.DataBinding, AddressOf __DataBind__control205
-            result = literal
-            Return result
+            Return literal
         End Function
 
         Public Sub __DataBind__control205(ByVal sender As Object, ByVal e As EventArgs)
@@ -331,7 +305,6 @@ Namespace ASP
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control206() As HtmlInputText
-            Dim result As HtmlInputText
             Dim settledText As New HtmlInputText()
             settledText.TemplateControl = Me
             settledText.ID = "txtAdvSettled"
@@ -340,8 +313,7 @@ Namespace ASP
             CType(settledText, IAttributeAccessor).SetAttribute("type", "text")
             CType(settledText, IAttributeAccessor).SetAttribute("style", "width: 75%; text-align: right")
             AddHandler settledText.DataBinding, AddressOf __DataBinding__control206
-            result = settledText
-            Return result
+            Return settledText
         End Function
 
         Public Sub __DataBinding__control206(ByVal sender As Object, ByVal e As EventArgs)
@@ -355,7 +327,6 @@ Namespace ASP
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control207() As HtmlInputHidden
-            Dim result As HtmlInputHidden
             Dim hidden As New HtmlInputHidden()
             hidden.TemplateControl = Me
             hidden.ID = "hidAdvSettled"
@@ -364,8 +335,7 @@ Namespace ASP
             CType(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
             CType(hidden, IAttributeAccessor).SetAttribute("style", "width: 75%; text-align: right")
             AddHandler hidden.DataBinding, AddressOf __DataBinding__control207
-            result = hidden
-            Return result
+            Return hidden
         End Function
 
         Public Sub __DataBinding__control207(ByVal sender As Object, ByVal e As EventArgs)
@@ -378,7 +348,6 @@ Namespace ASP
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control208() As DataBoundLiteralControl
-            Dim result As DataBoundLiteralControl
             ' Holds 2 fixed strings around 1 bound string, the description cell. The second string
             ' opens the cell where the checkbox is added.
             Dim literal As New DataBoundLiteralControl(2, 1)
@@ -386,8 +355,7 @@ Namespace ASP
             literal.SetStaticString(0, vbCrLf & "                                        </td>" & vbCrLf & "                                        <td style=""text-align: left; width: 10%; padding-left: 10px;"">" & vbCrLf & "                                            ")
             literal.SetStaticString(1, vbCrLf & "                                        </td>" & vbCrLf & "                                        <td style=""text-align: left; width: 10%;"">" & vbCrLf & "                                            ")
             AddHandler literal.DataBinding, AddressOf __DataBind__control208
-            result = literal
-            Return result
+            Return literal
         End Function
 
         Public Sub __DataBind__control208(ByVal sender As Object, ByVal e As EventArgs)
@@ -399,7 +367,6 @@ Namespace ASP
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control209() As HtmlInputCheckBox
-            Dim result As HtmlInputCheckBox
             Dim advanceCheck As New HtmlInputCheckBox()
             advanceCheck.TemplateControl = Me
             advanceCheck.Name = "chkAdvance"
@@ -408,8 +375,7 @@ Namespace ASP
             ' Set when the control is built, and no binding handler touches it. Every receipt row
             ' therefore starts ticked.
             advanceCheck.Checked = True
-            result = advanceCheck
-            Return result
+            Return advanceCheck
         End Function
 
         <DebuggerNonUserCode()>

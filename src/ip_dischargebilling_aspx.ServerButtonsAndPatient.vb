@@ -11,164 +11,137 @@ Partial Public Class ip_dischargebilling_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlhidTopcucode() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hidTopcucode = ctrl
         ctrl.TemplateControl = Me
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hidTopcucode"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlhidTopInsslno() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hidTopInsslno = ctrl
         ctrl.TemplateControl = Me
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hidTopInsslno"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlhdnInsuredWithoutCredit() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hdnInsuredWithoutCredit = ctrl
         ctrl.TemplateControl = Me
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hdnInsuredWithoutCredit"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlhdnMaxView() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hdnMaxView = ctrl
         ctrl.TemplateControl = Me
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hdnMaxView"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlhdnSelectedRow() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hdnSelectedRow = ctrl
         ctrl.TemplateControl = Me
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hdnSelectedRow"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlhdnDisBillEditRight() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hdnDisBillEditRight = ctrl
         ctrl.TemplateControl = Me
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hdnDisBillEditRight"
         ctrl.Value = "Y"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlhidDetmodified() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hidDetmodified = ctrl
         ctrl.TemplateControl = Me
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hidDetmodified"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlhidViewOnly() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hidViewOnly = ctrl
         ctrl.TemplateControl = Me
         ctrl.ID = "hidViewOnly"
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlhdnDailyPost() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hdnDailyPost = ctrl
         ctrl.TemplateControl = Me
         ctrl.ID = "hdnDailyPost"
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlhdnMobleNo() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hdnMobleNo = ctrl
         ctrl.TemplateControl = Me
         ctrl.ID = "hdnMobleNo"
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlhdnCanteenCovered() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hdnCanteenCovered = ctrl
         ctrl.TemplateControl = Me
         ctrl.ID = "hdnCanteenCovered"
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlhidRtcodechanged() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hidRtcodechanged = ctrl
         ctrl.TemplateControl = Me
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hidRtcodechanged"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlhidPackmode() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hidPackmode = ctrl
         ctrl.TemplateControl = Me
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hidPackmode"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControltxtptIDserver() As Button
-        Dim result As Button
         Dim ctrl As Button = New Button()
         txtptIDserver = ctrl
         ctrl.TemplateControl = Me
@@ -177,13 +150,11 @@ Partial Public Class ip_dischargebilling_aspx
         ctrl.Text = "Button"
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("Style", "display: none")
         ctrl.UseSubmitBehavior = False
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlBtnTempsave() As Button
-        Dim result As Button
         Dim ctrl As Button = New Button()
         BtnTempsave = ctrl
         ctrl.TemplateControl = Me
@@ -192,13 +163,11 @@ Partial Public Class ip_dischargebilling_aspx
         ctrl.Text = "Button"
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("Style", "display: none")
         ctrl.UseSubmitBehavior = False
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlbtLabBill() As Button
-        Dim result As Button
         Dim ctrl As Button = New Button()
         btLabBill = ctrl
         ctrl.TemplateControl = Me
@@ -207,13 +176,11 @@ Partial Public Class ip_dischargebilling_aspx
         ctrl.Text = "Button"
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("Style", "display: none")
         ctrl.UseSubmitBehavior = False
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlBtnTemScheme() As Button
-        Dim result As Button
         Dim ctrl As Button = New Button()
         BtnTemScheme = ctrl
         ctrl.TemplateControl = Me
@@ -222,13 +189,11 @@ Partial Public Class ip_dischargebilling_aspx
         ctrl.Text = "Button"
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("Style", "display: none")
         ctrl.UseSubmitBehavior = False
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlbtLabBillDetl() As Button
-        Dim result As Button
         Dim ctrl As Button = New Button()
         btLabBillDetl = ctrl
         ctrl.TemplateControl = Me
@@ -237,13 +202,11 @@ Partial Public Class ip_dischargebilling_aspx
         ctrl.Text = "Button"
         ctrl.UseSubmitBehavior = False
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("Style", "display: none")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlbtLabBottomRate() As Button
-        Dim result As Button
         Dim ctrl As Button = New Button()
         btLabBottomRate = ctrl
         ctrl.TemplateControl = Me
@@ -252,13 +215,11 @@ Partial Public Class ip_dischargebilling_aspx
         ctrl.Text = "Button"
         ctrl.UseSubmitBehavior = False
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("Style", "display: none")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlsrchbtnservr() As Button
-        Dim result As Button
         Dim ctrl As Button = New Button()
         srchbtnservr = ctrl
         ctrl.TemplateControl = Me
@@ -267,13 +228,11 @@ Partial Public Class ip_dischargebilling_aspx
         ctrl.Text = "Button"
         ctrl.UseSubmitBehavior = False
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("Style", "display: none")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlbtnModifiedBills() As Button
-        Dim result As Button
         Dim ctrl As Button = New Button()
         btnModifiedBills = ctrl
         ctrl.TemplateControl = Me
@@ -282,13 +241,11 @@ Partial Public Class ip_dischargebilling_aspx
         ctrl.Text = "Button"
         ctrl.UseSubmitBehavior = False
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("Style", "display: none")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlsrchloadbtnserver() As Button
-        Dim result As Button
         Dim ctrl As Button = New Button()
         srchloadbtnserver = ctrl
         ctrl.TemplateControl = Me
@@ -297,13 +254,11 @@ Partial Public Class ip_dischargebilling_aspx
         ctrl.Text = "Button"
         ctrl.UseSubmitBehavior = False
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("Style", "display: none")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControladvbt() As Button
-        Dim result As Button
         Dim ctrl As Button = New Button()
         advbt = ctrl
         ctrl.TemplateControl = Me
@@ -312,13 +267,11 @@ Partial Public Class ip_dischargebilling_aspx
         ctrl.Text = "Button"
         ctrl.UseSubmitBehavior = False
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("Style", "display: none")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlBtnew() As Button
-        Dim result As Button
         Dim ctrl As Button = New Button()
         Btnew = ctrl
         ctrl.TemplateControl = Me
@@ -327,13 +280,11 @@ Partial Public Class ip_dischargebilling_aspx
         ctrl.Text = "Button"
         ctrl.UseSubmitBehavior = False
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("Style", "display: none")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlbtnTaxSetting() As Button
-        Dim result As Button
         Dim ctrl As Button = New Button()
         btnTaxSetting = ctrl
         ctrl.TemplateControl = Me
@@ -342,13 +293,11 @@ Partial Public Class ip_dischargebilling_aspx
         ctrl.Text = "Button"
         ctrl.UseSubmitBehavior = False
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("Style", "display: none")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControltxtPatientID() As HtmlInputText
-        Dim result As HtmlInputText
         Dim ctrl As HtmlInputText = New HtmlInputText()
         txtPatientID = ctrl
         ctrl.TemplateControl = Me
@@ -361,37 +310,31 @@ Partial Public Class ip_dischargebilling_aspx
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("class", "Mandatory txtwrite")
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("style", "width: 98%; font-size: 14px; font-weight: bold; margin-top: 4px;")
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("autocomplete", "off")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlhidChanged() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hidChanged = ctrl
         ctrl.TemplateControl = Me
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hidChanged"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlhidCancel() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
         hidCancel = ctrl
         ctrl.TemplateControl = Me
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl.ID = "hidCancel"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlpattype() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("label")
         pattype = ctrl
         ctrl.TemplateControl = Me
@@ -400,13 +343,11 @@ Partial Public Class ip_dischargebilling_aspx
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("style", "display: none; padding: 4px; max-width: 60px; text-overflow: ellipsis; overflow: hidden; white-space: nowrap; margin-top: 4px;")
         Dim parser As IParserAccessor = ctrl
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                "))
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControllblbtsts() As Label
-        Dim result As Label
         Dim ctrl As Label = New Label()
         lblbtsts = ctrl
         ctrl.TemplateControl = Me
@@ -414,13 +355,11 @@ Partial Public Class ip_dischargebilling_aspx
         ctrl.ID = "lblbtsts"
         ctrl.Text = "D"
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("Style", "display: none")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControldivvip() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("div")
         divvip = ctrl
         ctrl.TemplateControl = Me
@@ -429,13 +368,11 @@ Partial Public Class ip_dischargebilling_aspx
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("style", "display: none; margin-left: 2px; margin-top: 4px; padding: 4px;")
         Dim parser As IParserAccessor = ctrl
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                    VIP" & vbCrLf & "                                                "))
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControldivvvip() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("div")
         divvvip = ctrl
         ctrl.TemplateControl = Me
@@ -444,13 +381,11 @@ Partial Public Class ip_dischargebilling_aspx
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("style", "display: none; margin-left: 2px; margin-top: 4px; padding: 4px;")
         Dim parser As IParserAccessor = ctrl
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                    VVIP" & vbCrLf & "                                                "))
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControllblmlc() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("label")
         lblmlc = ctrl
         ctrl.TemplateControl = Me
@@ -459,13 +394,11 @@ Partial Public Class ip_dischargebilling_aspx
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("style", "display: none; margin-top: 4px; margin-left: 106px; position: absolute; padding: 3px;")
         Dim parser As IParserAccessor = ctrl
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                    MLC" & vbCrLf & "                                                "))
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlcmbtype() As DropDownList
-        Dim result As DropDownList
         Dim ctrl As DropDownList = New DropDownList()
         cmbtype = ctrl
         ctrl.TemplateControl = Me
@@ -474,13 +407,11 @@ Partial Public Class ip_dischargebilling_aspx
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("Style", "width: 80px")
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("class", "Mandatory")
         ctrl.AutoPostBack = True
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControltxtbillno() As HtmlInputText
-        Dim result As HtmlInputText
         Dim ctrl As HtmlInputText = New HtmlInputText()
         txtbillno = ctrl
         ctrl.TemplateControl = Me
@@ -490,13 +421,11 @@ Partial Public Class ip_dischargebilling_aspx
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("class", "txtreadonly")
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("autocomplete", "off")
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("readonly", "readonly")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControltxtsaln() As HtmlInputText
-        Dim result As HtmlInputText
         Dim ctrl As HtmlInputText = New HtmlInputText()
         txtsaln = ctrl
         ctrl.TemplateControl = Me
@@ -506,13 +435,11 @@ Partial Public Class ip_dischargebilling_aspx
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("style", "width: 10%")
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("autocomplete", "off")
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("readonly", "readonly")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControltxtname() As HtmlInputText
-        Dim result As HtmlInputText
         Dim ctrl As HtmlInputText = New HtmlInputText()
         txtname = ctrl
         ctrl.TemplateControl = Me
@@ -522,13 +449,11 @@ Partial Public Class ip_dischargebilling_aspx
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("autocomplete", "off")
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("readonly", "readonly")
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("style", "width: 84%")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControltxtage() As HtmlInputText
-        Dim result As HtmlInputText
         Dim ctrl As HtmlInputText = New HtmlInputText()
         txtage = ctrl
         ctrl.TemplateControl = Me
@@ -538,13 +463,11 @@ Partial Public Class ip_dischargebilling_aspx
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("style", "width: 98%")
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("autocomplete", "off")
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("readonly", "readonly")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControltxtaddress() As HtmlInputText
-        Dim result As HtmlInputText
         Dim ctrl As HtmlInputText = New HtmlInputText()
         txtaddress = ctrl
         ctrl.TemplateControl = Me
@@ -554,13 +477,11 @@ Partial Public Class ip_dischargebilling_aspx
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("style", "width: 99.3%")
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("autocomplete", "off")
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("readonly", "readonly")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControltxtaddress2() As HtmlInputText
-        Dim result As HtmlInputText
         Dim ctrl As HtmlInputText = New HtmlInputText()
         txtaddress2 = ctrl
         ctrl.TemplateControl = Me
@@ -570,13 +491,11 @@ Partial Public Class ip_dischargebilling_aspx
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("style", "width: 98%")
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("autocomplete", "off")
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("readonly", "readonly")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControltxtcategory() As HtmlInputText
-        Dim result As HtmlInputText
         Dim ctrl As HtmlInputText = New HtmlInputText()
         txtcategory = ctrl
         ctrl.TemplateControl = Me
@@ -586,20 +505,17 @@ Partial Public Class ip_dischargebilling_aspx
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("style", "width: 98%")
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("autocomplete", "off")
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("readonly", "readonly")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlcmbclient() As HtmlSelect
-        Dim result As HtmlSelect
         Dim ctrl As HtmlSelect = New HtmlSelect()
         cmbclient = ctrl
         ctrl.TemplateControl = Me
         ctrl.ID = "cmbclient"
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("style", "width: 100%")
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
 End Class

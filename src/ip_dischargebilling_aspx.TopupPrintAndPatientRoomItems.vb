@@ -7,14 +7,12 @@ Partial Public Class ip_dischargebilling_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControltrTopNIDetail() As System.Web.UI.HtmlControls.HtmlTableRow
-        Dim result As System.Web.UI.HtmlControls.HtmlTableRow
         Dim row As System.Web.UI.HtmlControls.HtmlTableRow = New System.Web.UI.HtmlControls.HtmlTableRow()
         trTopNIDetail = row
         row.TemplateControl = Me
         row.ID = "trTopNIDetail"
         __BuildControl__control112(row.Cells)
-        result = row
-        Return result
+        Return row
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()> _
@@ -29,18 +27,15 @@ Partial Public Class ip_dischargebilling_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControlUpdatePanel6() As System.Web.UI.UpdatePanel
-        Dim result As System.Web.UI.UpdatePanel
         Dim panel As System.Web.UI.UpdatePanel = New System.Web.UI.UpdatePanel()
         UpdatePanel6 = panel
         panel.ContentTemplate = New System.Web.UI.CompiledTemplateBuilder(New System.Web.UI.BuildTemplateMethod(AddressOf __BuildControl__control111))
         panel.ID = "UpdatePanel6"
-        result = panel
-        Return result
+        Return panel
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControlDiv1() As System.Web.UI.HtmlControls.HtmlGenericControl
-        Dim result As System.Web.UI.HtmlControls.HtmlGenericControl
         Dim div As System.Web.UI.HtmlControls.HtmlGenericControl = New System.Web.UI.HtmlControls.HtmlGenericControl("div")
         Div1 = div
         div.TemplateControl = Me
@@ -49,26 +44,22 @@ Partial Public Class ip_dischargebilling_aspx
         CType(div, System.Web.UI.IAttributeAccessor).SetAttribute("style", "position: absolute; width: 98%; margin: 3px; top: 0px; color: black;")
         Dim parser As System.Web.UI.IParserAccessor = div
         parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                        Room Rent Details" & vbCrLf & "                    "))
-        result = div
-        Return result
+        Return div
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControlbtnRoomDiscount() As System.Web.UI.HtmlControls.HtmlInputButton
-        Dim result As System.Web.UI.HtmlControls.HtmlInputButton
         Dim button As System.Web.UI.HtmlControls.HtmlInputButton = New System.Web.UI.HtmlControls.HtmlInputButton()
         btnRoomDiscount = button
         button.TemplateControl = Me
         CType(button, System.Web.UI.IAttributeAccessor).SetAttribute("type", "button")
         button.ID = "btnRoomDiscount"
         CType(button, System.Web.UI.IAttributeAccessor).SetAttribute("style", "display: none")
-        result = button
-        Return result
+        Return button
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControl__control117() As System.Web.UI.DataBoundLiteralControl
-        Dim result As System.Web.UI.DataBoundLiteralControl
         Dim literal As System.Web.UI.DataBoundLiteralControl = New System.Web.UI.DataBoundLiteralControl(2, 1)
         literal.TemplateControl = Me
         literal.SetStaticString(0, vbCrLf & "                                <table id=""SearchDetails"" style=""margin-top: 1px; padding: 0px; width: 100% !important;"" border=""0"" class=""CommonTable"" cellspacing=""0"" cellpadding=""0"">" & vbCrLf &
@@ -101,8 +92,7 @@ Partial Public Class ip_dischargebilling_aspx
             "                                    </thead>" & vbCrLf &
             "                            ")
         AddHandler literal.DataBinding, AddressOf __DataBind__control117
-        result = literal
-        Return result
+        Return literal
     End Function
 
     Public Sub __DataBind__control117(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -121,7 +111,6 @@ Partial Public Class ip_dischargebilling_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControl__control119() As System.Web.UI.DataBoundLiteralControl
-        Dim result As System.Web.UI.DataBoundLiteralControl
         Dim literal As System.Web.UI.DataBoundLiteralControl = New System.Web.UI.DataBoundLiteralControl(5, 4)
         literal.TemplateControl = Me
         literal.SetStaticString(0, vbCrLf & "                                <body>" & vbCrLf & "                                     <tr data-slno=""")
@@ -130,8 +119,7 @@ Partial Public Class ip_dischargebilling_aspx
         literal.SetStaticString(3, vbCrLf & "                                        </td>" & vbCrLf & "                                        <td style=""text-align: left; width: 15%;"">" & vbCrLf & "                                            ")
         literal.SetStaticString(4, vbCrLf & "                                            ")
         AddHandler literal.DataBinding, AddressOf __DataBind__control119
-        result = literal
-        Return result
+        Return literal
     End Function
 
     Public Sub __DataBind__control119(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -146,14 +134,12 @@ Partial Public Class ip_dischargebilling_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControl__control120() As System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim result As System.Web.UI.HtmlControls.HtmlInputHidden
         Dim hidden As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
         hidden.TemplateControl = Me
         CType(hidden, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
         hidden.ID = "hidrmslno"
         AddHandler hidden.DataBinding, AddressOf __DataBinding__control120
-        result = hidden
-        Return result
+        Return hidden
     End Function
 
     Public Sub __DataBinding__control120(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -165,14 +151,12 @@ Partial Public Class ip_dischargebilling_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControl__control121() As System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim result As System.Web.UI.HtmlControls.HtmlInputHidden
         Dim hidden As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
         hidden.TemplateControl = Me
         CType(hidden, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
         hidden.ID = "hfRtCode"
         AddHandler hidden.DataBinding, AddressOf __DataBinding__control121
-        result = hidden
-        Return result
+        Return hidden
     End Function
 
     Public Sub __DataBinding__control121(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -184,14 +168,12 @@ Partial Public Class ip_dischargebilling_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControl__control122() As System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim result As System.Web.UI.HtmlControls.HtmlInputHidden
         Dim hidden As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
         hidden.TemplateControl = Me
         CType(hidden, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
         hidden.ID = "hfRmDays"
         AddHandler hidden.DataBinding, AddressOf __DataBinding__control122
-        result = hidden
-        Return result
+        Return hidden
     End Function
 
     Public Sub __DataBinding__control122(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -203,14 +185,12 @@ Partial Public Class ip_dischargebilling_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControl__control123() As System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim result As System.Web.UI.HtmlControls.HtmlInputHidden
         Dim hidden As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
         hidden.TemplateControl = Me
         CType(hidden, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
         hidden.ID = "hFoccupBy"
         AddHandler hidden.DataBinding, AddressOf __DataBinding__control123
-        result = hidden
-        Return result
+        Return hidden
     End Function
 
     Public Sub __DataBinding__control123(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -222,14 +202,12 @@ Partial Public Class ip_dischargebilling_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControl__control124() As System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim result As System.Web.UI.HtmlControls.HtmlInputHidden
         Dim hidden As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
         hidden.TemplateControl = Me
         CType(hidden, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
         hidden.ID = "hidPkCode"
         AddHandler hidden.DataBinding, AddressOf __DataBinding__control124
-        result = hidden
-        Return result
+        Return hidden
     End Function
 
     Public Sub __DataBinding__control124(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -241,14 +219,12 @@ Partial Public Class ip_dischargebilling_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControl__control125() As System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim result As System.Web.UI.HtmlControls.HtmlInputHidden
         Dim hidden As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
         hidden.TemplateControl = Me
         CType(hidden, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
         hidden.ID = "hfOccupDate"
         AddHandler hidden.DataBinding, AddressOf __DataBinding__control125
-        result = hidden
-        Return result
+        Return hidden
     End Function
 
     Public Sub __DataBinding__control125(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -260,14 +236,12 @@ Partial Public Class ip_dischargebilling_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControl__control126() As System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim result As System.Web.UI.HtmlControls.HtmlInputHidden
         Dim hidden As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
         hidden.TemplateControl = Me
         CType(hidden, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
         hidden.ID = "hfReleaseDate"
         AddHandler hidden.DataBinding, AddressOf __DataBinding__control126
-        result = hidden
-        Return result
+        Return hidden
     End Function
 
     Public Sub __DataBinding__control126(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -279,14 +253,12 @@ Partial Public Class ip_dischargebilling_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControl__control127() As System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim result As System.Web.UI.HtmlControls.HtmlInputHidden
         Dim hidden As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
         hidden.TemplateControl = Me
         CType(hidden, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
         hidden.ID = "hidDrnSlno"
         AddHandler hidden.DataBinding, AddressOf __DataBinding__control127
-        result = hidden
-        Return result
+        Return hidden
     End Function
 
     Public Sub __DataBinding__control127(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -298,14 +270,12 @@ Partial Public Class ip_dischargebilling_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControl__control128() As System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim result As System.Web.UI.HtmlControls.HtmlInputHidden
         Dim hidden As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
         hidden.TemplateControl = Me
         CType(hidden, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
         hidden.ID = "hfEditDay"
         AddHandler hidden.DataBinding, AddressOf __DataBinding__control128
-        result = hidden
-        Return result
+        Return hidden
     End Function
 
     Public Sub __DataBinding__control128(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -317,14 +287,12 @@ Partial Public Class ip_dischargebilling_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControl__control129() As System.Web.UI.WebControls.Label
-        Dim result As System.Web.UI.WebControls.Label
         Dim label As System.Web.UI.WebControls.Label = New System.Web.UI.WebControls.Label()
         label.TemplateControl = Me
         label.ApplyStyleSheetSkin(Me)
         label.ID = "lblOccup"
         AddHandler label.DataBinding, AddressOf __DataBinding__control129
-        result = label
-        Return result
+        Return label
     End Function
 
     Public Sub __DataBinding__control129(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -336,14 +304,12 @@ Partial Public Class ip_dischargebilling_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControl__control130() As System.Web.UI.WebControls.Label
-        Dim result As System.Web.UI.WebControls.Label
         Dim label As System.Web.UI.WebControls.Label = New System.Web.UI.WebControls.Label()
         label.TemplateControl = Me
         label.ApplyStyleSheetSkin(Me)
         label.ID = "lblRelease"
         AddHandler label.DataBinding, AddressOf __DataBinding__control130
-        result = label
-        Return result
+        Return label
     End Function
 
     Public Sub __DataBinding__control130(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -355,14 +321,12 @@ Partial Public Class ip_dischargebilling_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControl__control131() As System.Web.UI.DataBoundLiteralControl
-        Dim result As System.Web.UI.DataBoundLiteralControl
         Dim literal As System.Web.UI.DataBoundLiteralControl = New System.Web.UI.DataBoundLiteralControl(2, 1)
         literal.TemplateControl = Me
         literal.SetStaticString(0, vbCrLf & "                                        </td>" & vbCrLf & "                                        <td style=""width: 7%; text-align: left;"">" & vbCrLf & "                                            ")
         literal.SetStaticString(1, vbCrLf & "                                        </td>" & vbCrLf & "                                        <td style=""width: 10%; text-align: right;"">" & vbCrLf & "                                            ")
         AddHandler literal.DataBinding, AddressOf __DataBind__control131
-        result = literal
-        Return result
+        Return literal
     End Function
 
     Public Sub __DataBind__control131(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -374,7 +338,6 @@ Partial Public Class ip_dischargebilling_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControl__control132() As System.Web.UI.WebControls.TextBox
-        Dim result As System.Web.UI.WebControls.TextBox
         Dim textBox As System.Web.UI.WebControls.TextBox = New System.Web.UI.WebControls.TextBox()
         textBox.TemplateControl = Me
         textBox.ApplyStyleSheetSkin(Me)
@@ -382,8 +345,7 @@ Partial Public Class ip_dischargebilling_aspx
         CType(textBox, System.Web.UI.IAttributeAccessor).SetAttribute("Style", "width: 93%; text-align: right;")
         textBox.Enabled = False
         AddHandler textBox.DataBinding, AddressOf __DataBinding__control132
-        result = textBox
-        Return result
+        Return textBox
     End Function
 
     Public Sub __DataBinding__control132(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -395,14 +357,12 @@ Partial Public Class ip_dischargebilling_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControl__control133() As System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim result As System.Web.UI.HtmlControls.HtmlInputHidden
         Dim hidden As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
         hidden.TemplateControl = Me
         CType(hidden, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
         hidden.ID = "hdfrentamt"
         AddHandler hidden.DataBinding, AddressOf __DataBinding__control133
-        result = hidden
-        Return result
+        Return hidden
     End Function
 
     Public Sub __DataBinding__control133(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -414,7 +374,6 @@ Partial Public Class ip_dischargebilling_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControl__control134() As System.Web.UI.WebControls.TextBox
-        Dim result As System.Web.UI.WebControls.TextBox
         Dim textBox As System.Web.UI.WebControls.TextBox = New System.Web.UI.WebControls.TextBox()
         textBox.TemplateControl = Me
         textBox.ApplyStyleSheetSkin(Me)
@@ -422,8 +381,7 @@ Partial Public Class ip_dischargebilling_aspx
         CType(textBox, System.Web.UI.IAttributeAccessor).SetAttribute("Style", "width: 93%; text-align: right;")
         CType(textBox, System.Web.UI.IAttributeAccessor).SetAttribute("onkeypress", "return NumbersOnly(event);")
         AddHandler textBox.DataBinding, AddressOf __DataBinding__control134
-        result = textBox
-        Return result
+        Return textBox
     End Function
 
     Public Sub __DataBinding__control134(ByVal sender As Object, ByVal e As System.EventArgs)

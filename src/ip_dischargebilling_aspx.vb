@@ -8,7 +8,6 @@ Partial Public Class ip_dischargebilling_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlform1() As System.Web.UI.HtmlControls.HtmlForm
-        Dim result As System.Web.UI.HtmlControls.HtmlForm
         Dim formCtrl As System.Web.UI.HtmlControls.HtmlForm = New System.Web.UI.HtmlControls.HtmlForm()
         form1 = formCtrl
         formCtrl.ID = "form1"
@@ -93,8 +92,7 @@ Partial Public Class ip_dischargebilling_aspx
         empDepMainCtrl = __BuildControldivEmpDepMain()
         parser.AddParsedSubObject(empDepMainCtrl)
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(290131, 272, True))
-        result = formCtrl
-        Return result
+        Return formCtrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
