@@ -70,23 +70,23 @@ Partial Public Class ip_dischargebilling_aspx
         tctrl = __BuildControl__control211()
         ParserAccessor.AddParsedSubObject(tctrl)
 
-        ParserAccessor.AddParsedSubObject(New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-                "                                    <td style=""text-align: right; width: 10%;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
+        ParserAccessor.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                    </td>" & vbCrLf &
+                "                                    <td style=""text-align: right; width: 10%;"">" & vbCrLf &
                 "                                        "))
 
         tctrl = __BuildControl__control212()
         ParserAccessor.AddParsedSubObject(tctrl)
 
-        ParserAccessor.AddParsedSubObject(New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-                "                                    <td style=""text-align: right; width: 10%;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
+        ParserAccessor.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                    </td>" & vbCrLf &
+                "                                    <td style=""text-align: right; width: 10%;"">" & vbCrLf &
                 "                                        "))
 
         tctrl = __BuildControl__control213()
         ParserAccessor.AddParsedSubObject(tctrl)
 
-        ParserAccessor.AddParsedSubObject(New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-                "                                    " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-                "                                    <td style=""text-align: right; width: 10%;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
+        ParserAccessor.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                    </td>" & vbCrLf &
+                "                                    " & vbCrLf &
+                "                                    <td style=""text-align: right; width: 10%;"">" & vbCrLf &
                 "                                        "))
 
         tctrl = __BuildControl__control214()
@@ -133,18 +133,18 @@ Partial Public Class ip_dischargebilling_aspx
 
         ParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
 
-        ParserAccessor.AddParsedSubObject(New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                    <div style=""max-height: 200px; overflow-y: auto; margin-top: 4px;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+        ParserAccessor.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                    <div style=""max-height: 200px; overflow-y: auto; margin-top: 4px;"">" & vbCrLf & "                        "))
 
         tctrl = __BuildControlrptAdvance()
         ParserAccessor.AddParsedSubObject(tctrl)
 
-        ParserAccessor.AddParsedSubObject(New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                    </div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                    <div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        Patien" &
-                "t Payable :" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                    "))
+        ParserAccessor.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                    </div>" & vbCrLf & "                    <div>" & vbCrLf & "                        Patien" &
+                "t Payable :" & vbCrLf & "                    "))
 
         tctrl = __BuildControllblPtPayable()
         ParserAccessor.AddParsedSubObject(tctrl)
 
-        ParserAccessor.AddParsedSubObject(New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                    </div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                "))
+        ParserAccessor.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                    </div>" & vbCrLf & "                "))
 
     End Sub
 
@@ -180,26 +180,26 @@ Partial Public Class ip_dischargebilling_aspx
 
         localctrl.TemplateControl = Me
 
-        localctrl.SetStaticString(0, Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-                "                                <table id=""SearchSurgeryDetails"" width=""100%"" border=""0"" class=""CommonTable"" cellspacing=""0"" cellpadding=""5"" style=""padding: 0px; margin-top: 0px;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-                "                                    <thead>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-                "                                        <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-                "                                            <th width=""1%"">Sl#" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-                "                                            </th>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-                "                                             <th width=""10%"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-                "                                                Date" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-                "                                            </th>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-                "                                            <th width=""40%"">Surgery" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-                "                                            </th>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-                "                                            <th style=""width: 20%; text-align: right;"">Amount" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-                "                                            </th>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
+        localctrl.SetStaticString(0, vbCrLf &
+                "                                <table id=""SearchSurgeryDetails"" width=""100%"" border=""0"" class=""CommonTable"" cellspacing=""0"" cellpadding=""5"" style=""padding: 0px; margin-top: 0px;"">" & vbCrLf &
+                "                                    <thead>" & vbCrLf &
+                "                                        <tr>" & vbCrLf &
+                "                                            <th width=""1%"">Sl#" & vbCrLf &
+                "                                            </th>" & vbCrLf &
+                "                                             <th width=""10%"">" & vbCrLf &
+                "                                                Date" & vbCrLf &
+                "                                            </th>" & vbCrLf &
+                "                                            <th width=""40%"">Surgery" & vbCrLf &
+                "                                            </th>" & vbCrLf &
+                "                                            <th style=""width: 20%; text-align: right;"">Amount" & vbCrLf &
+                "                                            </th>" & vbCrLf &
                 "                                            <th style='")
 
-        localctrl.SetStaticString(1, "'>Tax Amount" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-                "                                            </th>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-                "                                            <th width=""3%""></th>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-                "                                        </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-                "                                    </thead>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
+        localctrl.SetStaticString(1, "'>Tax Amount" & vbCrLf &
+                "                                            </th>" & vbCrLf &
+                "                                            <th width=""3%""></th>" & vbCrLf &
+                "                                        </tr>" & vbCrLf &
+                "                                    </thead>" & vbCrLf &
                 "                            ")
 
         AddHandler localctrl.DataBinding, AddressOf Me.__DataBind__control217
@@ -231,20 +231,20 @@ Partial Public Class ip_dischargebilling_aspx
 
         localctrl.TemplateControl = Me
 
-        localctrl.SetStaticString(0, Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                <body>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-                "                                    <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-                "                                        <td style=""width: 1%;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
+        localctrl.SetStaticString(0, vbCrLf & "                                <body>" & vbCrLf &
+                "                                    <tr>" & vbCrLf &
+                "                                        <td style=""width: 1%;"">" & vbCrLf &
                 "                                            ")
 
-        localctrl.SetStaticString(1, Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-                "                                        <td style=""width: 10%;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
+        localctrl.SetStaticString(1, vbCrLf & "                                        </td>" & vbCrLf &
+                "                                        <td style=""width: 10%;"">" & vbCrLf &
                 "                                        ")
 
-        localctrl.SetStaticString(2, Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-                "                                        <td style=""width: 40%;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
+        localctrl.SetStaticString(2, vbCrLf & "                                    </td>" & vbCrLf &
+                "                                        <td style=""width: 40%;"">" & vbCrLf &
                 "                                            ")
 
-        localctrl.SetStaticString(3, Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            ")
+        localctrl.SetStaticString(3, vbCrLf & "                                            ")
 
         AddHandler localctrl.DataBinding, AddressOf Me.__DataBind__control219
 
@@ -291,11 +291,11 @@ Partial Public Class ip_dischargebilling_aspx
 
         localctrl.TemplateControl = Me
 
-        localctrl.SetStaticString(0, Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-                "                                        <td style=""width: 10%; text-align: right;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
+        localctrl.SetStaticString(0, vbCrLf & "                                        </td>" & vbCrLf &
+                "                                        <td style=""width: 10%; text-align: right;"">" & vbCrLf &
                 "                                            ")
 
-        localctrl.SetStaticString(1, Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            ")
+        localctrl.SetStaticString(1, vbCrLf & "                                            ")
 
         AddHandler localctrl.DataBinding, AddressOf Me.__DataBind__control221
 
@@ -417,12 +417,12 @@ Partial Public Class ip_dischargebilling_aspx
 
         localctrl.TemplateControl = Me
 
-        localctrl.SetStaticString(0, Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
+        localctrl.SetStaticString(0, vbCrLf & "                                        </td>" & vbCrLf &
                 "                                        <td style='")
 
-        localctrl.SetStaticString(1, "'>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            ")
+        localctrl.SetStaticString(1, "'>" & vbCrLf & "                                            ")
 
-        localctrl.SetStaticString(2, Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            ")
+        localctrl.SetStaticString(2, vbCrLf & "                                            ")
 
         AddHandler localctrl.DataBinding, AddressOf Me.__DataBind__control227
 
@@ -469,17 +469,17 @@ Partial Public Class ip_dischargebilling_aspx
 
         localctrl.TemplateControl = Me
 
-        localctrl.SetStaticString(0, Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-                "                                        <td style=""width: 3%;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
+        localctrl.SetStaticString(0, vbCrLf & "                                        </td>" & vbCrLf &
+                "                                        <td style=""width: 3%;"">" & vbCrLf &
                 "                                            <img src='../img/TreatmentSum.png' id=""btnTrSummary"" a" &
                 "lt=""Treatment Summary"" class='NewButton PToolClick' title='Surgery Details' data-" &
                 "srslno='")
 
         localctrl.SetStaticString(1, "' style=""margin-top: 2px; margin-left: 5px; padding: 1px; margin-right: 5px;" &
-                " display: inline;"" />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-                "                                        </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-                "                                    </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-                "                                </body>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
+                " display: inline;"" />" & vbCrLf &
+                "                                        </td>" & vbCrLf &
+                "                                    </tr>" & vbCrLf &
+                "                                </body>" & vbCrLf &
                 "                            ")
 
         AddHandler localctrl.DataBinding, AddressOf Me.__DataBind__control229
@@ -517,28 +517,28 @@ Partial Public Class ip_dischargebilling_aspx
         ParserAccessor.AddParsedSubObject(tctrl2)
 
 
-        ParserAccessor.AddParsedSubObject(New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "))
+        ParserAccessor.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                            "))
 
 
         Dim tctrl3 As System.Web.UI.HtmlControls.HtmlInputHidden = __BuildControl__control223()
         ParserAccessor.AddParsedSubObject(tctrl3)
 
 
-        ParserAccessor.AddParsedSubObject(New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "))
+        ParserAccessor.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                            "))
 
 
         Dim tctrl4 As System.Web.UI.HtmlControls.HtmlInputHidden = __BuildControl__control224()
         ParserAccessor.AddParsedSubObject(tctrl4)
 
 
-        ParserAccessor.AddParsedSubObject(New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "))
+        ParserAccessor.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                            "))
 
 
         Dim tctrl5 As System.Web.UI.HtmlControls.HtmlInputHidden = __BuildControl__control225()
         ParserAccessor.AddParsedSubObject(tctrl5)
 
 
-        ParserAccessor.AddParsedSubObject(New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "))
+        ParserAccessor.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                            "))
 
 
         Dim tctrl6 As System.Web.UI.HtmlControls.HtmlInputHidden = __BuildControl__control226()

@@ -37,7 +37,7 @@ Partial Public Class ip_dischargebilling_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Sub __BuildControl__control379(ByVal __ctrl As System.Web.UI.Control)
         Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            </table>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                            </table>" & vbCrLf & "                        "))
     End Sub
 
     '''<summary>
@@ -73,11 +73,11 @@ Partial Public Class ip_dischargebilling_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Sub __BuildControl__control375(ByVal __ctrl As System.Web.UI.Control)
         Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                    "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                    "))
         Dim ctrl As Global.System.Web.UI.WebControls.Repeater
         ctrl = Me.__BuildControlrptAllocation
         __parser.AddParsedSubObject(ctrl)
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                "))
     End Sub
 
     '''<summary>
@@ -282,15 +282,15 @@ Partial Public Class ip_dischargebilling_aspx
         Dim ctrl As Global.System.Web.UI.WebControls.TextBox
         ctrl = Me.__BuildControltxtEmpcode
         __parser.AddParsedSubObject(ctrl)
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <label style=""margin-left: 2%;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                Employee Name</label>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                            <label style=""margin-left: 2%;"">" & vbCrLf & "                                Employee Name</label>" & vbCrLf & "                            "))
         Dim ctrl1 As Global.System.Web.UI.WebControls.TextBox
         ctrl1 = Me.__BuildControltxtEmpname
         __parser.AddParsedSubObject(ctrl1)
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <label style=""margin-left: 2%; text-align: right"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                Search With</label>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                            <label style=""margin-left: 2%; text-align: right"">" & vbCrLf & "                                Search With</label>" & vbCrLf & "                            "))
         Dim ctrl2 As Global.System.Web.UI.WebControls.DropDownList
         ctrl2 = Me.__BuildControlddlSearchType
         __parser.AddParsedSubObject(ctrl2)
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                            "))
         Dim ctrl3 As Global.System.Web.UI.HtmlControls.HtmlInputButton
         ctrl3 = Me.__BuildControlbtnShowEmployee
         __parser.AddParsedSubObject(ctrl3)
@@ -353,11 +353,11 @@ Partial Public Class ip_dischargebilling_aspx
         ctrl.Attributes("title") = "Room Rent Details"
 
         Dim __parser As System.Web.UI.IParserAccessor = CType(ctrl, System.Web.UI.IParserAccessor)
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & "                                "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & vbTab & vbTab & "                                "))
         Dim ctrl1 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
         ctrl1 = Me.__BuildControllblEDTitle
         __parser.AddParsedSubObject(ctrl1)
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(9) & "                                "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & vbTab & "                                "))
 
         Return ctrl
     End Function
@@ -374,7 +374,7 @@ Partial Public Class ip_dischargebilling_aspx
         ctrl.Attributes("style") = "width:20%;text-align:left"
 
         Dim __parser As System.Web.UI.IParserAccessor = CType(ctrl, System.Web.UI.IParserAccessor)
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("Relation" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & "                                "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("Relation" & vbCrLf & vbTab & vbTab & vbTab & "                                "))
 
         Return ctrl
     End Function
@@ -410,11 +410,11 @@ Partial Public Class ip_dischargebilling_aspx
         ctrl.Attributes("style") = "width:50%;text-align:left"
 
         Dim __parser As System.Web.UI.IParserAccessor = CType(ctrl, System.Web.UI.IParserAccessor)
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & "                                "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & vbTab & vbTab & vbTab & vbTab & "                                "))
         Dim ctrl1 As Global.System.Web.UI.WebControls.TextBox
         ctrl1 = Me.__BuildControltxtEDRelation
         __parser.AddParsedSubObject(ctrl1)
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & "                                "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & vbTab & vbTab & vbTab & "                                "))
 
         Return ctrl
     End Function
@@ -429,7 +429,7 @@ Partial Public Class ip_dischargebilling_aspx
         ctrl = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
 
         Dim __parser As System.Web.UI.IParserAccessor = CType(ctrl, System.Web.UI.IParserAccessor)
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & "                                "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & vbTab & vbTab & vbTab & "                                "))
 
         Return ctrl
     End Function
@@ -446,7 +446,7 @@ Partial Public Class ip_dischargebilling_aspx
         ctrl.Attributes("style") = "text-align:left"
 
         Dim __parser As System.Web.UI.IParserAccessor = CType(ctrl, System.Web.UI.IParserAccessor)
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & "                               " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & "                                "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbTab & vbTab & vbTab & vbTab & "                               " & vbCrLf & vbTab & vbTab & vbTab & "                                "))
 
         Return ctrl
     End Function
@@ -648,7 +648,7 @@ Partial Public Class ip_dischargebilling_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Sub __BuildControl__control386(ByVal __ctrl As System.Web.UI.Control)
         Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("  " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(9) & "                                <table width=""100%"" style=""height: 100%;padding:10px"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & "                                "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("  " & vbCrLf & vbTab & "                                <table width=""100%"" style=""height: 100%;padding:10px"">" & vbCrLf & vbTab & vbTab & "                                "))
         Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlTableRow
         ctrl = Me.__BuildControltrEDRelation
         __parser.AddParsedSubObject(ctrl)
@@ -656,7 +656,7 @@ Partial Public Class ip_dischargebilling_aspx
         Dim ctrl1 As Global.System.Web.UI.WebControls.TextBox
         ctrl1 = Me.__BuildControltxtEDStaff
         __parser.AddParsedSubObject(ctrl1)
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & "                                </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & "                                <td>Age" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & "                                </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & "                                <td style=""text-align:left"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & "                                "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & vbTab & vbTab & vbTab & "                                </td>" & vbCrLf & vbTab & vbTab & vbTab & "                                <td>Age" & vbCrLf & vbTab & vbTab & vbTab & "                                </td>" & vbCrLf & vbTab & vbTab & vbTab & "                                <td style=""text-align:left"">" & vbCrLf & vbTab & vbTab & vbTab & vbTab & "                                "))
         Dim ctrl2 As Global.System.Web.UI.WebControls.TextBox
         ctrl2 = Me.__BuildControltxtEDAge
         __parser.AddParsedSubObject(ctrl2)
@@ -664,7 +664,7 @@ Partial Public Class ip_dischargebilling_aspx
         Dim ctrl3 As Global.System.Web.UI.WebControls.TextBox
         ctrl3 = Me.__BuildControltxtEDName
         __parser.AddParsedSubObject(ctrl3)
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & "                                </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & "                                <td>DOJ" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & "                                </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & "                                <td style=""text-align:left"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & "                                "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & vbTab & vbTab & vbTab & "                                </td>" & vbCrLf & vbTab & vbTab & vbTab & "                                <td>DOJ" & vbCrLf & vbTab & vbTab & vbTab & "                                </td>" & vbCrLf & vbTab & vbTab & vbTab & "                                <td style=""text-align:left"">" & vbCrLf & vbTab & vbTab & vbTab & vbTab & "                                "))
         Dim ctrl4 As Global.System.Web.UI.WebControls.TextBox
         ctrl4 = Me.__BuildControltxtEDDoj
         __parser.AddParsedSubObject(ctrl4)
@@ -680,7 +680,7 @@ Partial Public Class ip_dischargebilling_aspx
         Dim ctrl7 As Global.System.Web.UI.WebControls.TextBox
         ctrl7 = Me.__BuildControltxtEDDepartment
         __parser.AddParsedSubObject(ctrl7)
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & "                                </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(9) & Global.Microsoft.VisualBasic.ChrW(9) & "                                </tr>                                        " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(9) & "                                </table>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & vbTab & vbTab & vbTab & "                                </td>" & vbCrLf & vbTab & vbTab & "                                </tr>                                        " & vbCrLf & vbTab & "                                </table>" & vbCrLf & "                                    "))
     End Sub
 
     '''<summary>
@@ -718,7 +718,7 @@ Partial Public Class ip_dischargebilling_aspx
         ctrl.Attributes("style") = "position: absolute;box-shadow: 4px 4px 7px 2px grey;top:120px; width: 40%;height:165px; right:21px; background-color: white; padding-top: 42px; border: solid 2px; border-color: #d5d3d3;display :none; "
 
         Dim __parser As System.Web.UI.IParserAccessor = CType(ctrl, System.Web.UI.IParserAccessor)
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                                    "))
         Dim ctrl1 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
         ctrl1 = Me.__BuildControldivEDTitle
         __parser.AddParsedSubObject(ctrl1)
@@ -726,7 +726,7 @@ Partial Public Class ip_dischargebilling_aspx
         Dim ctrl2 As Global.System.Web.UI.UpdatePanel
         ctrl2 = Me.__BuildControlUpdatepanel11
         __parser.AddParsedSubObject(ctrl2)
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                                "))
 
         Return ctrl
     End Function

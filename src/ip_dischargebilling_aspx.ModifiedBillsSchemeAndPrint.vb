@@ -15,14 +15,14 @@ Partial Class ip_dischargebilling_aspx
         ' These labels are plain markup, so ids such as Label2 and srchptname repeat once per
         ' rendered row. Client code has to find a row's values relative to that row, or by class
         ' as with spnPatientName.
-        __ctrl.SetStaticString(0, Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <td style=""width: 7%;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <label id=""Label2"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                ")
-        __ctrl.SetStaticString(1, "</label>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <td style=""width: 15%;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <label class=""spnPatientName"" id=""srchptname"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                ")
-        __ctrl.SetStaticString(2, "</label>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <td style=""width: 10%; text-align: right;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <label id=""Label3"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                ")
-        __ctrl.SetStaticString(3, "</label>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <td style=""width: 10%; text-align: right;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <label id=""Label4"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                ")
-        __ctrl.SetStaticString(4, "</label>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <td style=""width: 10%; text-align: right;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <label id=""Label5"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                ")
-        __ctrl.SetStaticString(5, "</label>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <td style=""width: 7%; padding-left: 5px;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <label id=""Label6"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                ")
-        __ctrl.SetStaticString(6, "</label>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <td style=""width: 10%; padding-left: 5px;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <label id=""srchinsr"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                ")
-        __ctrl.SetStaticString(7, "</label>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            ")
+        __ctrl.SetStaticString(0, vbCrLf & "                                        </td>" & vbCrLf & "                                        <td style=""width: 7%;"">" & vbCrLf & "                                            <label id=""Label2"">" & vbCrLf & "                                                ")
+        __ctrl.SetStaticString(1, "</label>" & vbCrLf & "                                        </td>" & vbCrLf & "                                        <td style=""width: 15%;"">" & vbCrLf & "                                            <label class=""spnPatientName"" id=""srchptname"">" & vbCrLf & "                                                ")
+        __ctrl.SetStaticString(2, "</label>" & vbCrLf & "                                        </td>" & vbCrLf & "                                        <td style=""width: 10%; text-align: right;"">" & vbCrLf & "                                            <label id=""Label3"">" & vbCrLf & "                                                ")
+        __ctrl.SetStaticString(3, "</label>" & vbCrLf & "                                        </td>" & vbCrLf & "                                        <td style=""width: 10%; text-align: right;"">" & vbCrLf & "                                            <label id=""Label4"">" & vbCrLf & "                                                ")
+        __ctrl.SetStaticString(4, "</label>" & vbCrLf & "                                        </td>" & vbCrLf & "                                        <td style=""width: 10%; text-align: right;"">" & vbCrLf & "                                            <label id=""Label5"">" & vbCrLf & "                                                ")
+        __ctrl.SetStaticString(5, "</label>" & vbCrLf & "                                        </td>" & vbCrLf & "                                        <td style=""width: 7%; padding-left: 5px;"">" & vbCrLf & "                                            <label id=""Label6"">" & vbCrLf & "                                                ")
+        __ctrl.SetStaticString(6, "</label>" & vbCrLf & "                                        </td>" & vbCrLf & "                                        <td style=""width: 10%; padding-left: 5px;"">" & vbCrLf & "                                            <label id=""srchinsr"">" & vbCrLf & "                                                ")
+        __ctrl.SetStaticString(7, "</label>" & vbCrLf & "                                            ")
         AddHandler __ctrl.DataBinding, AddressOf Me.__DataBind__control90
         Return __ctrl
     End Function
@@ -83,7 +83,7 @@ Partial Class ip_dischargebilling_aspx
         Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
         __parser.AddParsedSubObject(__BuildControl__control83)
         __parser.AddParsedSubObject(__BuildControl__control84)
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                                            "))
         __parser.AddParsedSubObject(__BuildControl__control85)
         __parser.AddParsedSubObject(__BuildControl__control86)
         __parser.AddParsedSubObject(__BuildControl__control87)
@@ -94,12 +94,12 @@ Partial Class ip_dischargebilling_aspx
         __parser.AddParsedSubObject(__BuildControl__control90)
         __parser.AddParsedSubObject(__BuildControl__control91)
         ' Closes the last cell and the row, so each data item renders exactly one table row.
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                </body>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                                        </td>" & vbCrLf & "                                    </tr>" & vbCrLf & "                                </body>" & vbCrLf & "                            "))
     End Sub
 
     Private Sub __BuildControl__control92(ByVal __ctrl As Global.System.Web.UI.Control)
         Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                </table>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                                </table>" & vbCrLf & "                            "))
     End Sub
 
     '''<summary>
@@ -125,13 +125,13 @@ Partial Class ip_dischargebilling_aspx
         Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
         ' The fixed 400px height with auto overflow makes a long bill list scroll inside this box
         ' instead of stretching the page.
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                    <div style=""margin-top: 10px; min-height: 400px; max-height: 400px; overflow: auto;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                    <div style=""margin-top: 10px; min-height: 400px; max-height: 400px; overflow: auto;"">" & vbCrLf & "                        "))
         Dim rptModifiedBills As Global.System.Web.UI.WebControls.Repeater
         ' The repeater is built, with its field set, before it is added to the panel template, so
         ' it renders between the opening and closing div literals.
         rptModifiedBills = Me.__BuildControlrptModifiedBills
         __parser.AddParsedSubObject(rptModifiedBills)
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                    </div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                    </div>" & vbCrLf & "                "))
     End Sub
 
     '''<summary>
@@ -157,7 +157,7 @@ Partial Class ip_dischargebilling_aspx
         __ctrl = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
         __ctrl.Attributes.Add("style", "text-align: center; width: 30%; height: 20%;")
         Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("Scheme" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                    "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("Scheme" & vbCrLf & "                    "))
         Return __ctrl
     End Function
 
@@ -180,11 +180,11 @@ Partial Class ip_dischargebilling_aspx
         Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlTableCell
         __ctrl = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
         Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                        "))
         Dim cmbscheme As Global.System.Web.UI.HtmlControls.HtmlSelect
         cmbscheme = Me.__BuildControlcmbscheme
         __parser.AddParsedSubObject(cmbscheme)
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                    "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                    "))
         Return __ctrl
     End Function
 
@@ -294,7 +294,7 @@ Partial Class ip_dischargebilling_aspx
         __ctrl = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
         __ctrl.Attributes.Add("style", "width: 60%;")
         Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("Summary Print" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("Summary Print" & vbCrLf & "                            "))
         Return __ctrl
     End Function
 
@@ -343,7 +343,7 @@ Partial Class ip_dischargebilling_aspx
         Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlTableCell
         __ctrl = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
         Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("Non Insured Items Detailed Print" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("Non Insured Items Detailed Print" & vbCrLf & "                            "))
         Return __ctrl
     End Function
 
@@ -390,7 +390,7 @@ Partial Class ip_dischargebilling_aspx
         Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlTableCell
         __ctrl = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
         Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("Insured Detailed Print" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("Insured Detailed Print" & vbCrLf & "                            "))
         Return __ctrl
     End Function
 
@@ -439,7 +439,7 @@ Partial Class ip_dischargebilling_aspx
         Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlTableCell
         __ctrl = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
         Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("Digital Bill" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("Digital Bill" & vbCrLf & "                            "))
         Return __ctrl
     End Function
 
@@ -483,7 +483,7 @@ Partial Class ip_dischargebilling_aspx
         Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
         ' The print rows below keep this order: summary, non-insured detail, insured detail,
         ' digital bill.
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                    <table style=""width: 100%; margin-top: 10px; height: 100px"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                    <table style=""width: 100%; margin-top: 10px; height: 100px"">" & vbCrLf & "                        "))
         Dim trSum As Global.System.Web.UI.HtmlControls.HtmlTableRow
         trSum = Me.__BuildControltrSum
         __parser.AddParsedSubObject(trSum)
@@ -491,15 +491,15 @@ Partial Class ip_dischargebilling_aspx
         Dim trNIDetail As Global.System.Web.UI.HtmlControls.HtmlTableRow
         trNIDetail = Me.__BuildControltrNIDetail
         __parser.AddParsedSubObject(trNIDetail)
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                         "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                         "))
         Dim trCreditPatientPayment As Global.System.Web.UI.HtmlControls.HtmlTableRow
         trCreditPatientPayment = Me.__BuildControltrCreditPatientPayment
         __parser.AddParsedSubObject(trCreditPatientPayment)
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                         "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                         "))
         Dim trDigitalBill As Global.System.Web.UI.HtmlControls.HtmlTableRow
         trDigitalBill = Me.__BuildControltrDigitalBill
         __parser.AddParsedSubObject(trDigitalBill)
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                    </table>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                    </table>" & vbCrLf & "                "))
     End Sub
 
     '''<summary>
@@ -523,7 +523,7 @@ Partial Class ip_dischargebilling_aspx
         Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlTableCell
         __ctrl = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
         Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("Non Insured Items Detailed Print" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("Non Insured Items Detailed Print" & vbCrLf & "                            "))
         Return __ctrl
     End Function
 
@@ -539,7 +539,7 @@ Partial Class ip_dischargebilling_aspx
         Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
         ' divToNoninsured is plain markup, so its id renders unchanged and client script can find
         ' it by that exact id.
-        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                <div id=""divToNoninsured"" class=""mouse-visible divprint"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    <img src=""../img/print.png"" class=""ButtonImg"" />Print" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                </div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                                <div id=""divToNoninsured"" class=""mouse-visible divprint"">" & vbCrLf & "                                    <img src=""../img/print.png"" class=""ButtonImg"" />Print" & vbCrLf & "                                </div>" & vbCrLf & "                            "))
         Return __ctrl
     End Function
 

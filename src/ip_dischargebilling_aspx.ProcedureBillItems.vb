@@ -97,36 +97,36 @@ Partial Public Class ip_dischargebilling_aspx
 
         __parser.AddParsedSubObject(__ctrl2)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) _
-                            & "                                            </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) _
-                            & "                                            <td style=""text-align: right;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) _
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf _
+                            & "                                            </td>" & vbCrLf _
+                            & "                                            <td style=""text-align: right;"">" & vbCrLf _
                             & "                                                "))
 
         Dim __ctrl3 As System.Web.UI.WebControls.Label = Me.__BuildControl__control271
 
         __parser.AddParsedSubObject(__ctrl3)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) _
-                            & "                                            </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) _
-                            & "                                            <td style=""text-align: right;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) _
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf _
+                            & "                                            </td>" & vbCrLf _
+                            & "                                            <td style=""text-align: right;"">" & vbCrLf _
                             & "                                                "))
 
         Dim __ctrl4 As System.Web.UI.WebControls.Label = Me.__BuildControl__control272
 
         __parser.AddParsedSubObject(__ctrl4)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) _
-                            & "                                            </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) _
-                            & "                                            <td style=""text-align: right;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) _
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf _
+                            & "                                            </td>" & vbCrLf _
+                            & "                                            <td style=""text-align: right;"">" & vbCrLf _
                             & "                                                "))
 
         __ctrl4 = Me.__BuildControl__control273
 
         __parser.AddParsedSubObject(__ctrl4)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) _
-                            & "                                            </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) _
-                            & "                                            <td style=""text-align: right;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) _
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf _
+                            & "                                            </td>" & vbCrLf _
+                            & "                                            <td style=""text-align: right;"">" & vbCrLf _
                             & "                                                "))
 
         __ctrl4 = Me.__BuildControl__control274
@@ -149,27 +149,27 @@ Partial Public Class ip_dischargebilling_aspx
 
         __parser.AddParsedSubObject(FootrCredittax1)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) _
-                            & "                                            </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) _
-                            & "                                            <td style=""text-align: right;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) _
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf _
+                            & "                                            </td>" & vbCrLf _
+                            & "                                            <td style=""text-align: right;"">" & vbCrLf _
                             & "                                                "))
 
         FootrPatientPay1 = Me.__BuildControl__control279
 
         __parser.AddParsedSubObject(FootrPatientPay1)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) _
-                            & "                                            </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) _
-                            & "                                            <td style=""text-align: right;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) _
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf _
+                            & "                                            </td>" & vbCrLf _
+                            & "                                            <td style=""text-align: right;"">" & vbCrLf _
                             & "                                                "))
 
         FootrCredit1 = Me.__BuildControl__control280
 
         __parser.AddParsedSubObject(FootrCredit1)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) _
-                            & "                                            </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) _
-                            & "                                            <td style=""text-align: right;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) _
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf _
+                            & "                                            </td>" & vbCrLf _
+                            & "                                            <td style=""text-align: right;"">" & vbCrLf _
                             & "                                                "))
 
         FootrRefund1 = Me.__BuildControl__control281
@@ -186,14 +186,14 @@ Partial Public Class ip_dischargebilling_aspx
     Private Function __BuildControl__control283() As System.Web.UI.DataBoundLiteralControl
         Dim __ctrl As New System.Web.UI.DataBoundLiteralControl(3, 2)
         __ctrl.TemplateControl = Me
-        __ctrl.SetStaticString(0, Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) _
-                        & "                                <tr class='ClsLabPageRow'>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) _
-                        & "                                    <td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) _
+        __ctrl.SetStaticString(0, vbCrLf _
+                        & "                                <tr class='ClsLabPageRow'>" & vbCrLf _
+                        & "                                    <td>" & vbCrLf _
                         & "                                    <input type=""text"" class=""OrangeviewLab"" style=""cursor: pointer; width: 1px; border: 0px none; text-indent: -9999em;"" id='txtForFocusLab_")
-        __ctrl.SetStaticString(1, "' />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        ")
-        __ctrl.SetStaticString(2, Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) _
-                        & "                                    </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) _
-                        & "                                    <td style=""text-align: left;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) _
+        __ctrl.SetStaticString(1, "' />" & vbCrLf & "                                        ")
+        __ctrl.SetStaticString(2, vbCrLf _
+                        & "                                    </td>" & vbCrLf _
+                        & "                                    <td style=""text-align: left;"">" & vbCrLf _
                         & "                                        ")
         AddHandler __ctrl.DataBinding, AddressOf Me.__DataBind__control283
         Return __ctrl
@@ -405,10 +405,10 @@ Partial Public Class ip_dischargebilling_aspx
     Private Function __BuildControl__control292() As System.Web.UI.DataBoundLiteralControl
         Dim __ctrl As New System.Web.UI.DataBoundLiteralControl(2, 1)
         __ctrl.TemplateControl = Me
-        __ctrl.SetStaticString(0, Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) _
-                        & "                                    </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) _
+        __ctrl.SetStaticString(0, vbCrLf _
+                        & "                                    </td>" & vbCrLf _
                         & "                                    <td style='")
-        __ctrl.SetStaticString(1, "'>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        ")
+        __ctrl.SetStaticString(1, "'>" & vbCrLf & "                                        ")
         AddHandler __ctrl.DataBinding, AddressOf Me.__DataBind__control292
         Return __ctrl
     End Function
@@ -454,10 +454,10 @@ Partial Public Class ip_dischargebilling_aspx
     Private Function __BuildControl__control294() As System.Web.UI.DataBoundLiteralControl
         Dim __ctrl As New System.Web.UI.DataBoundLiteralControl(2, 1)
         __ctrl.TemplateControl = Me
-        __ctrl.SetStaticString(0, Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) _
-                        & "                                    </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) _
+        __ctrl.SetStaticString(0, vbCrLf _
+                        & "                                    </td>" & vbCrLf _
                         & "                                    <td style='")
-        __ctrl.SetStaticString(1, "'>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        ")
+        __ctrl.SetStaticString(1, "'>" & vbCrLf & "                                        ")
         AddHandler __ctrl.DataBinding, AddressOf Me.__DataBind__control294
         Return __ctrl
     End Function
@@ -575,10 +575,10 @@ Partial Public Class ip_dischargebilling_aspx
     Private Function __BuildControl__control299() As System.Web.UI.DataBoundLiteralControl
         Dim __ctrl As New System.Web.UI.DataBoundLiteralControl(2, 1)
         __ctrl.TemplateControl = Me
-        __ctrl.SetStaticString(0, Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) _
-                        & "                                    </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) _
+        __ctrl.SetStaticString(0, vbCrLf _
+                        & "                                    </td>" & vbCrLf _
                         & "                                    <td style=""text-align: left; padding-left: 5px;"" title=""")
-        __ctrl.SetStaticString(1, """>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        ")
+        __ctrl.SetStaticString(1, """>" & vbCrLf & "                                        ")
         AddHandler __ctrl.DataBinding, AddressOf Me.__DataBind__control299
         Return __ctrl
     End Function

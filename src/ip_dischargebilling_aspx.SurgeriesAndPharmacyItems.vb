@@ -20,14 +20,14 @@ Partial Public Class ip_dischargebilling_aspx
         CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 7%;")
         __ctrl.Align = "center"
         __parser = CType(__ctrl, System.Web.UI.IParserAccessor)
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                                        "))
 
         Dim __ctrl1 As System.Web.UI.WebControls.Label
         __ctrl1 = Me.__BuildControl__control232
 
         __parser.AddParsedSubObject(__ctrl1)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                                    "))
 
         Return __ctrl
     End Function
@@ -71,14 +71,14 @@ Partial Public Class ip_dischargebilling_aspx
         CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 8%;")
         __ctrl.Align = "right"
         __parser = CType(__ctrl, System.Web.UI.IParserAccessor)
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                                        "))
 
         Dim __ctrl1 As System.Web.UI.WebControls.Label
         __ctrl1 = Me.__BuildControl__control234
 
         __parser.AddParsedSubObject(__ctrl1)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                                    "))
 
         Return __ctrl
     End Function
@@ -98,8 +98,8 @@ Partial Public Class ip_dischargebilling_aspx
 
         __ctrl = __ctrl1
         __ctrl1.TemplateControl = Me
-        __ctrl1.SetStaticString(0, "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    <td align=""right"" style='")
-        __ctrl1.SetStaticString(1, "'>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        ")
+        __ctrl1.SetStaticString(0, "" & vbCrLf & "                                    <td align=""right"" style='")
+        __ctrl1.SetStaticString(1, "'>" & vbCrLf & "                                        ")
         AddHandler __ctrl1.DataBinding, AddressOf Me.__DataBind__control235
         Return __ctrl
     End Function
@@ -146,14 +146,14 @@ Partial Public Class ip_dischargebilling_aspx
         Dim __parser As System.Web.UI.IParserAccessor
 
         __parser = CType(__ctrl, System.Web.UI.IParserAccessor)
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                <tr bgcolor=""#f0efef"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    <td style=""width: 1%;""></td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    <td style=""width: 10%;""></td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                                <tr bgcolor=""#f0efef"">" & vbCrLf & "                                    <td style=""width: 1%;""></td>" & vbCrLf & "                                    <td style=""width: 10%;""></td>" & vbCrLf & "                                    "))
 
         Dim __ctrl1 As System.Web.UI.HtmlControls.HtmlTableCell
         __ctrl1 = Me.__BuildControl__control231
 
         __parser.AddParsedSubObject(__ctrl1)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                                    "))
 
         Dim __ctrl2 As System.Web.UI.HtmlControls.HtmlTableCell
         __ctrl2 = Me.__BuildControl__control233
@@ -170,7 +170,7 @@ Partial Public Class ip_dischargebilling_aspx
 
         __parser.AddParsedSubObject(__ctrl4)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    <td style=""width: 1%;""></td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                </table>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                                    </td>" & vbCrLf & "                                    <td style=""width: 1%;""></td>" & vbCrLf & "                                </tr>" & vbCrLf & "                                </table>" & vbCrLf & "                            "))
     End Sub
 
     '''<summary>
@@ -450,91 +450,91 @@ Partial Public Class ip_dischargebilling_aspx
 
         __parser.AddParsedSubObject(__ctrl1)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                     <div class=""Clear"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                </div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                    <div style=""max-height: 125px; min-height: 125px; overflow-y: auto; margin-top: 4px;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                     <div class=""Clear"">" & vbCrLf & "                </div>" & vbCrLf & "                    <div style=""max-height: 125px; min-height: 125px; overflow-y: auto; margin-top: 4px;"">" & vbCrLf & "                        "))
 
         Dim __ctrl2 As System.Web.UI.WebControls.Repeater
         __ctrl2 = Me.__BuildControlrptSurgery()
 
         __parser.AddParsedSubObject(__ctrl2)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                    </div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                    "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                    </div>" & vbCrLf & "                    "))
 
         Dim __ctrl3 As System.Web.UI.HtmlControls.HtmlInputHidden
         __ctrl3 = Me.__BuildControlhfsurgerybill()
 
         __parser.AddParsedSubObject(__ctrl3)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                    "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                    "))
 
         Dim __ctrl4 As System.Web.UI.HtmlControls.HtmlInputHidden
         __ctrl4 = Me.__BuildControlhfGrossSurgeryamt()
 
         __parser.AddParsedSubObject(__ctrl4)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                    "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                    "))
 
         Dim __ctrl5 As System.Web.UI.HtmlControls.HtmlInputHidden
         __ctrl5 = Me.__BuildControlhideditrights()
 
         __parser.AddParsedSubObject(__ctrl5)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                    "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                    "))
 
         Dim __ctrl6 As System.Web.UI.HtmlControls.HtmlInputHidden
         __ctrl6 = Me.__BuildControlhiddelright()
 
         __parser.AddParsedSubObject(__ctrl6)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                    "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                    "))
 
         Dim __ctrl7 As System.Web.UI.HtmlControls.HtmlInputHidden
         __ctrl7 = Me.__BuildControlhidrateeditrights()
 
         __parser.AddParsedSubObject(__ctrl7)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                    "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                    "))
 
         Dim __ctrl8 As System.Web.UI.HtmlControls.HtmlInputHidden
         __ctrl8 = Me.__BuildControlhfeditapprovalcode()
 
         __parser.AddParsedSubObject(__ctrl8)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                    "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                    "))
 
         Dim __ctrl9 As System.Web.UI.HtmlControls.HtmlInputHidden
         __ctrl9 = Me.__BuildControlhidChangeIns()
 
         __parser.AddParsedSubObject(__ctrl9)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                    "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                    "))
 
         Dim __ctrl10 As System.Web.UI.HtmlControls.HtmlInputHidden
         __ctrl10 = Me.__BuildControlhidChangeSch()
 
         __parser.AddParsedSubObject(__ctrl10)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                    "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                    "))
 
         Dim __ctrl11 As System.Web.UI.HtmlControls.HtmlInputHidden
         __ctrl11 = Me.__BuildControlhidChangeRmcat()
 
         __parser.AddParsedSubObject(__ctrl11)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                    "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                    "))
 
         Dim __ctrl12 As System.Web.UI.HtmlControls.HtmlInputHidden
         __ctrl12 = Me.__BuildControlhidCoveredAll()
 
         __parser.AddParsedSubObject(__ctrl12)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                    "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                    "))
 
         Dim __ctrl13 As System.Web.UI.HtmlControls.HtmlInputHidden
         __ctrl13 = Me.__BuildControlhidFullDiscount()
 
         __parser.AddParsedSubObject(__ctrl13)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                "))
     End Sub
 
     '''<summary>
@@ -579,13 +579,13 @@ Partial Public Class ip_dischargebilling_aspx
 
         Dim __parser As System.Web.UI.IParserAccessor
         __parser = CType(__ctrl1, System.Web.UI.IParserAccessor)
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "            "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "            "))
 
         Dim __ctrl2 As System.Web.UI.UpdatePanel
         __ctrl2 = Me.__BuildControlupSurgery()
 
         __parser.AddParsedSubObject(__ctrl2)
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "        "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "        "))
         Return __ctrl
     End Function
 
@@ -626,9 +626,9 @@ Partial Public Class ip_dischargebilling_aspx
 
         __ctrl = __ctrl1
         __ctrl1.TemplateControl = Me
-        __ctrl1.SetStaticString(0, "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                <table id=""tblpharm"" style=""width: 100%;"" class=""CommonTable"" cellpadding=""0"" cellspacing=""0"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    <thead>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <th>Sl#" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </th>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <th style=""width: "">Date" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </th>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <th>Bill#" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </th>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <th>Doctor" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </th>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <th style=""text-align: right;"">Gross" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </th>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <th style=""text-align: right;"">Discount" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </th>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <th style=""text-align: right;"">Net Amount" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </th>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <th style=""text-align: right;"">Co-Payment" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </th>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <th style='")
-        __ctrl1.SetStaticString(1, "'>Tax-Cash" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </th>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <th style='")
-        __ctrl1.SetStaticString(2, "'>Tax-Credit" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </th>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <th style=""text-align: right;"">Patient Payable" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </th>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <th style=""text-align: right;"">Credit" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </th>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <th style=""text-align: right; width: 5%;"">Refund" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </th>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <th style=""text-align: left; padding-left: 20px;"">Pharmacy" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </th>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <th style=""text-align: left;"">User" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </th>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <th></th>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    </thead>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    <tfoot>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <tr style=""font-weight: 500; color: black; font-size: medium;"" class=""foot"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <td></td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <td></td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <td></td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                ")
+        __ctrl1.SetStaticString(0, "" & vbCrLf & "                                <table id=""tblpharm"" style=""width: 100%;"" class=""CommonTable"" cellpadding=""0"" cellspacing=""0"">" & vbCrLf & "                                    <thead>" & vbCrLf & "                                        <tr>" & vbCrLf & "                                            <th>Sl#" & vbCrLf & "                                            </th>" & vbCrLf & "                                            <th style=""width: "">Date" & vbCrLf & "                                            </th>" & vbCrLf & "                                            <th>Bill#" & vbCrLf & "                                            </th>" & vbCrLf & "                                            <th>Doctor" & vbCrLf & "                                            </th>" & vbCrLf & "                                            <th style=""text-align: right;"">Gross" & vbCrLf & "                                            </th>" & vbCrLf & "                                            <th style=""text-align: right;"">Discount" & vbCrLf & "                                            </th>" & vbCrLf & "                                            <th style=""text-align: right;"">Net Amount" & vbCrLf & "                                            </th>" & vbCrLf & "                                            <th style=""text-align: right;"">Co-Payment" & vbCrLf & "                                            </th>" & vbCrLf & "                                            " & vbCrLf & "                                            <th style='")
+        __ctrl1.SetStaticString(1, "'>Tax-Cash" & vbCrLf & "                                            </th>" & vbCrLf & "                                            <th style='")
+        __ctrl1.SetStaticString(2, "'>Tax-Credit" & vbCrLf & "                                            </th>" & vbCrLf & "                                            <th style=""text-align: right;"">Patient Payable" & vbCrLf & "                                            </th>" & vbCrLf & "                                            <th style=""text-align: right;"">Credit" & vbCrLf & "                                            </th>" & vbCrLf & "                                            <th style=""text-align: right; width: 5%;"">Refund" & vbCrLf & "                                            </th>" & vbCrLf & "                                            <th style=""text-align: left; padding-left: 20px;"">Pharmacy" & vbCrLf & "                                            </th>" & vbCrLf & "                                            <th style=""text-align: left;"">User" & vbCrLf & "                                            </th>" & vbCrLf & "                                            <th></th>" & vbCrLf & "                                        </tr>" & vbCrLf & "                                    </thead>" & vbCrLf & "                                    <tfoot>" & vbCrLf & "                                        <tr style=""font-weight: 500; color: black; font-size: medium;"" class=""foot"">" & vbCrLf & "                                            <td></td>" & vbCrLf & "                                            <td></td>" & vbCrLf & "                                            <td></td>" & vbCrLf & "                                            <td>" & vbCrLf & "                                                ")
         AddHandler __ctrl1.DataBinding, AddressOf Me.__DataBind__control239
         Return __ctrl
     End Function
@@ -763,8 +763,8 @@ Partial Public Class ip_dischargebilling_aspx
 
         __ctrl = __ctrl1
         __ctrl1.TemplateControl = Me
-        __ctrl1.SetStaticString(0, "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <td style='")
-        __ctrl1.SetStaticString(1, "'>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                ")
+        __ctrl1.SetStaticString(0, "" & vbCrLf & "                                            </td>" & vbCrLf & "                                            " & vbCrLf & "                                            <td style='")
+        __ctrl1.SetStaticString(1, "'>" & vbCrLf & "                                                ")
         AddHandler __ctrl1.DataBinding, AddressOf Me.__DataBind__control245
         Return __ctrl
     End Function
@@ -813,8 +813,8 @@ Partial Public Class ip_dischargebilling_aspx
 
         __ctrl = __ctrl1
         __ctrl1.TemplateControl = Me
-        __ctrl1.SetStaticString(0, "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <td style='")
-        __ctrl1.SetStaticString(1, "'>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                ")
+        __ctrl1.SetStaticString(0, "" & vbCrLf & "                                            </td>" & vbCrLf & "                                            <td style='")
+        __ctrl1.SetStaticString(1, "'>" & vbCrLf & "                                                ")
         AddHandler __ctrl1.DataBinding, AddressOf Me.__DataBind__control247
         Return __ctrl
     End Function
