@@ -63,7 +63,7 @@ Partial Public Class ip_dischargebilling_aspx
         Dim tctrl As System.Web.UI.Control
         Dim ParserAccessor As System.Web.UI.IParserAccessor
 
-        ParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        ParserAccessor = __ctrl
 
         ParserAccessor.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(277639, 459, True))
 
@@ -131,7 +131,7 @@ Partial Public Class ip_dischargebilling_aspx
         Dim tctrl As System.Web.UI.Control
         Dim ParserAccessor As System.Web.UI.IParserAccessor
 
-        ParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        ParserAccessor = __ctrl
 
         ParserAccessor.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                    <div style=""max-height: 200px; overflow-y: auto; margin-top: 4px;"">" & vbCrLf & "                        "))
 
@@ -219,7 +219,7 @@ Partial Public Class ip_dischargebilling_aspx
     Private Sub __BuildControl__control216(ByVal __ctrl As System.Web.UI.Control)
 
         Dim tctrl As System.Web.UI.DataBoundLiteralControl = __BuildControl__control217()
-        Dim ParserAccessor As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim ParserAccessor As System.Web.UI.IParserAccessor = __ctrl
         ParserAccessor.AddParsedSubObject(tctrl)
 
 
@@ -501,7 +501,7 @@ Partial Public Class ip_dischargebilling_aspx
 
 
         Dim tctrl As System.Web.UI.DataBoundLiteralControl = __BuildControl__control219()
-        Dim ParserAccessor As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim ParserAccessor As System.Web.UI.IParserAccessor = __ctrl
         ParserAccessor.AddParsedSubObject(tctrl)
 
 

@@ -27,7 +27,7 @@ Partial Public Class ip_dischargebilling_aspx
     '''</summary>
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Sub __BuildControl__control377(ByVal __ctrl As System.Web.UI.Control)
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(Me.__BuildControl__control378)
     End Sub
 
@@ -36,7 +36,7 @@ Partial Public Class ip_dischargebilling_aspx
     '''</summary>
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Sub __BuildControl__control379(ByVal __ctrl As System.Web.UI.Control)
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                            </table>" & vbCrLf & "                        "))
     End Sub
 
@@ -72,7 +72,7 @@ Partial Public Class ip_dischargebilling_aspx
     '''</summary>
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Sub __BuildControl__control375(ByVal __ctrl As System.Web.UI.Control)
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                    "))
         Dim ctrl As Global.System.Web.UI.WebControls.Repeater
         ctrl = Me.__BuildControlrptAllocation
@@ -277,7 +277,7 @@ Partial Public Class ip_dischargebilling_aspx
     '''</summary>
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Sub __BuildControl__control380(ByVal __ctrl As System.Web.UI.Control)
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(284389, 336, True))
         Dim ctrl As Global.System.Web.UI.WebControls.TextBox
         ctrl = Me.__BuildControltxtEmpcode
@@ -330,7 +330,7 @@ Partial Public Class ip_dischargebilling_aspx
         ctrl.ID = "lblEDTitle"
         ctrl.Attributes("title") = "Employee Dependant Details"
 
-        Dim __parser As System.Web.UI.IParserAccessor = CType(ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = ctrl
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("Employee Dependant Details"))
 
         Return ctrl
@@ -352,7 +352,7 @@ Partial Public Class ip_dischargebilling_aspx
         ctrl.Attributes("style") = "position: absolute; width: 96%; top: 0px;"
         ctrl.Attributes("title") = "Room Rent Details"
 
-        Dim __parser As System.Web.UI.IParserAccessor = CType(ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = ctrl
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & vbTab & vbTab & "                                "))
         Dim ctrl1 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
         ctrl1 = Me.__BuildControllblEDTitle
@@ -373,7 +373,7 @@ Partial Public Class ip_dischargebilling_aspx
 
         ctrl.Attributes("style") = "width:20%;text-align:left"
 
-        Dim __parser As System.Web.UI.IParserAccessor = CType(ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = ctrl
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("Relation" & vbCrLf & vbTab & vbTab & vbTab & "                                "))
 
         Return ctrl
@@ -409,7 +409,7 @@ Partial Public Class ip_dischargebilling_aspx
 
         ctrl.Attributes("style") = "width:50%;text-align:left"
 
-        Dim __parser As System.Web.UI.IParserAccessor = CType(ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = ctrl
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & vbTab & vbTab & vbTab & vbTab & "                                "))
         Dim ctrl1 As Global.System.Web.UI.WebControls.TextBox
         ctrl1 = Me.__BuildControltxtEDRelation
@@ -428,7 +428,7 @@ Partial Public Class ip_dischargebilling_aspx
 
         ctrl = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
 
-        Dim __parser As System.Web.UI.IParserAccessor = CType(ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = ctrl
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & vbTab & vbTab & vbTab & "                                "))
 
         Return ctrl
@@ -445,7 +445,7 @@ Partial Public Class ip_dischargebilling_aspx
 
         ctrl.Attributes("style") = "text-align:left"
 
-        Dim __parser As System.Web.UI.IParserAccessor = CType(ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = ctrl
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbTab & vbTab & vbTab & vbTab & "                               " & vbCrLf & vbTab & vbTab & vbTab & "                                "))
 
         Return ctrl
@@ -647,7 +647,7 @@ Partial Public Class ip_dischargebilling_aspx
     '''</summary>
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Sub __BuildControl__control386(ByVal __ctrl As System.Web.UI.Control)
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("  " & vbCrLf & vbTab & "                                <table width=""100%"" style=""height: 100%;padding:10px"">" & vbCrLf & vbTab & vbTab & "                                "))
         Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlTableRow
         ctrl = Me.__BuildControltrEDRelation
@@ -717,7 +717,7 @@ Partial Public Class ip_dischargebilling_aspx
         ctrl.Attributes("title") = "Employee Dependant Details"
         ctrl.Attributes("style") = "position: absolute;box-shadow: 4px 4px 7px 2px grey;top:120px; width: 40%;height:165px; right:21px; background-color: white; padding-top: 42px; border: solid 2px; border-color: #d5d3d3;display :none; "
 
-        Dim __parser As System.Web.UI.IParserAccessor = CType(ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = ctrl
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                                    "))
         Dim ctrl1 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
         ctrl1 = Me.__BuildControldivEDTitle

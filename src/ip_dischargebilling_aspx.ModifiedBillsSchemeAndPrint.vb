@@ -80,7 +80,7 @@ Partial Class ip_dischargebilling_aspx
     End Sub
 
     Private Sub __BuildControl__control82(ByVal __ctrl As Global.System.Web.UI.Control)
-        Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
+        Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(__BuildControl__control83)
         __parser.AddParsedSubObject(__BuildControl__control84)
         __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                                            "))
@@ -98,7 +98,7 @@ Partial Class ip_dischargebilling_aspx
     End Sub
 
     Private Sub __BuildControl__control92(ByVal __ctrl As Global.System.Web.UI.Control)
-        Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
+        Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                                </table>" & vbCrLf & "                            "))
     End Sub
 
@@ -122,7 +122,7 @@ Partial Class ip_dischargebilling_aspx
     End Function
 
     Private Sub __BuildControl__control80(ByVal __ctrl As Global.System.Web.UI.Control)
-        Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
+        Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
         ' The fixed 400px height with auto overflow makes a long bill list scroll inside this box
         ' instead of stretching the page.
         __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                    <div style=""margin-top: 10px; min-height: 400px; max-height: 400px; overflow: auto;"">" & vbCrLf & "                        "))
@@ -156,7 +156,7 @@ Partial Class ip_dischargebilling_aspx
         Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlTableCell
         __ctrl = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
         __ctrl.Attributes.Add("style", "text-align: center; width: 30%; height: 20%;")
-        Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
+        Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("Scheme" & vbCrLf & "                    "))
         Return __ctrl
     End Function
@@ -179,7 +179,7 @@ Partial Class ip_dischargebilling_aspx
     Private Function __BuildControl__control95() As Global.System.Web.UI.HtmlControls.HtmlTableCell
         Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlTableCell
         __ctrl = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
-        Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
+        Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                        "))
         Dim cmbscheme As Global.System.Web.UI.HtmlControls.HtmlSelect
         cmbscheme = Me.__BuildControlcmbscheme
@@ -293,7 +293,7 @@ Partial Class ip_dischargebilling_aspx
         Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlTableCell
         __ctrl = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
         __ctrl.Attributes.Add("style", "width: 60%;")
-        Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
+        Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("Summary Print" & vbCrLf & "                            "))
         Return __ctrl
     End Function
@@ -307,7 +307,7 @@ Partial Class ip_dischargebilling_aspx
         __ctrl.Align = "center"
         __ctrl.VAlign = "middle"
         __ctrl.Attributes.Add("style", "cursor: pointer")
-        Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
+        Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(272158, 543, True))
         Return __ctrl
     End Function
@@ -342,7 +342,7 @@ Partial Class ip_dischargebilling_aspx
     Private Function __BuildControl__control103() As Global.System.Web.UI.HtmlControls.HtmlTableCell
         Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlTableCell
         __ctrl = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
-        Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
+        Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("Non Insured Items Detailed Print" & vbCrLf & "                            "))
         Return __ctrl
     End Function
@@ -356,7 +356,7 @@ Partial Class ip_dischargebilling_aspx
         __ctrl.Align = "center"
         __ctrl.VAlign = "middle"
         __ctrl.Attributes.Add("style", "cursor: pointer")
-        Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
+        Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(272701, 268, True))
         Return __ctrl
     End Function
@@ -389,7 +389,7 @@ Partial Class ip_dischargebilling_aspx
     Private Function __BuildControl__control106() As Global.System.Web.UI.HtmlControls.HtmlTableCell
         Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlTableCell
         __ctrl = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
-        Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
+        Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("Insured Detailed Print" & vbCrLf & "                            "))
         Return __ctrl
     End Function
@@ -403,7 +403,7 @@ Partial Class ip_dischargebilling_aspx
         __ctrl.Align = "center"
         __ctrl.VAlign = "middle"
         __ctrl.Attributes.Add("style", "cursor: pointer")
-        Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
+        Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(272969, 280, True))
         Return __ctrl
     End Function
@@ -438,7 +438,7 @@ Partial Class ip_dischargebilling_aspx
     Private Function __BuildControl__control109() As Global.System.Web.UI.HtmlControls.HtmlTableCell
         Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlTableCell
         __ctrl = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
-        Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
+        Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("Digital Bill" & vbCrLf & "                            "))
         Return __ctrl
     End Function
@@ -452,7 +452,7 @@ Partial Class ip_dischargebilling_aspx
         __ctrl.Align = "center"
         __ctrl.VAlign = "middle"
         __ctrl.Attributes.Add("style", "cursor: pointer")
-        Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
+        Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(273249, 272, True))
         Return __ctrl
     End Function
@@ -480,7 +480,7 @@ Partial Class ip_dischargebilling_aspx
     End Function
 
     Private Sub __BuildControl__control98(ByVal __ctrl As Global.System.Web.UI.Control)
-        Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
+        Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
         ' The print rows below keep this order: summary, non-insured detail, insured detail,
         ' digital bill.
         __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                    <table style=""width: 100%; margin-top: 10px; height: 100px"">" & vbCrLf & "                        "))
@@ -522,7 +522,7 @@ Partial Class ip_dischargebilling_aspx
     Private Function __BuildControl__control113() As Global.System.Web.UI.HtmlControls.HtmlTableCell
         Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlTableCell
         __ctrl = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
-        Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
+        Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("Non Insured Items Detailed Print" & vbCrLf & "                            "))
         Return __ctrl
     End Function
@@ -536,7 +536,7 @@ Partial Class ip_dischargebilling_aspx
         __ctrl.Align = "center"
         __ctrl.VAlign = "middle"
         __ctrl.Attributes.Add("style", "cursor: pointer")
-        Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
+        Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
         ' divToNoninsured is plain markup, so its id renders unchanged and client script can find
         ' it by that exact id.
         __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                                <div id=""divToNoninsured"" class=""mouse-visible divprint"">" & vbCrLf & "                                    <img src=""../img/print.png"" class=""ButtonImg"" />Print" & vbCrLf & "                                </div>" & vbCrLf & "                            "))

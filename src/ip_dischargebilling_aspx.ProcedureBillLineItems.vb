@@ -260,7 +260,7 @@ Partial Public Class ip_dischargebilling_aspx
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Sub __BuildControl__control307(ByVal parent As Control)
         Dim literal As DataBoundLiteralControl = __BuildControl__control308()
-        Dim parser As IParserAccessor = CType(parent, IParserAccessor)
+        Dim parser As IParserAccessor = parent
         parser.AddParsedSubObject(literal)
         Dim hidden1 As HtmlInputHidden = __BuildControl__control309()
         parser.AddParsedSubObject(hidden1)

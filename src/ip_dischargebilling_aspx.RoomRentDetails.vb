@@ -57,7 +57,7 @@ Partial Public Class ip_dischargebilling_aspx
         Dim ctrl153, ctrl154, ctrl155, ctrl156, ctrl157 As HtmlInputHidden
         Dim ctrl158 As HtmlInputText
         Dim ctrl159 As HtmlInputHidden
-        Dim __parser As IParserAccessor = CType(__ctrl, IParserAccessor)
+        Dim __parser As IParserAccessor = __ctrl
         __parser.AddParsedSubObject(ctrl151)
         ctrl152 = Me.__BuildControl__control152()
         __parser.AddParsedSubObject(ctrl152)
@@ -150,7 +150,7 @@ Partial Public Class ip_dischargebilling_aspx
         CType(__ctrl, IAttributeAccessor).SetAttribute("style", "")
         __ctrl.Align = "left"
         Dim ctrl179 As Label
-        Dim __parser As IParserAccessor = CType(__ctrl, IParserAccessor)
+        Dim __parser As IParserAccessor = __ctrl
         __parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                        "))
         ctrl179 = Me.__BuildControl__control179()
         __parser.AddParsedSubObject(ctrl179)
@@ -176,7 +176,7 @@ Partial Public Class ip_dischargebilling_aspx
         CType(__ctrl, IAttributeAccessor).SetAttribute("style", "")
         __ctrl.Align = "right"
         Dim ctrl181 As TextBox
-        Dim __parser As IParserAccessor = CType(__ctrl, IParserAccessor)
+        Dim __parser As IParserAccessor = __ctrl
         __parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                        "))
         ctrl181 = Me.__BuildControl__control181()
         __parser.AddParsedSubObject(ctrl181)
@@ -202,7 +202,7 @@ Partial Public Class ip_dischargebilling_aspx
         CType(__ctrl, IAttributeAccessor).SetAttribute("style", "")
         __ctrl.Align = "right"
         Dim ctrl183 As TextBox
-        Dim __parser As IParserAccessor = CType(__ctrl, IParserAccessor)
+        Dim __parser As IParserAccessor = __ctrl
         __parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                        "))
         ctrl183 = Me.__BuildControl__control183()
         __parser.AddParsedSubObject(ctrl183)
@@ -228,7 +228,7 @@ Partial Public Class ip_dischargebilling_aspx
         CType(__ctrl, IAttributeAccessor).SetAttribute("style", "")
         __ctrl.Align = "right"
         Dim ctrl185 As TextBox
-        Dim __parser As IParserAccessor = CType(__ctrl, IParserAccessor)
+        Dim __parser As IParserAccessor = __ctrl
         __parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                        "))
         ctrl185 = Me.__BuildControl__control185()
         __parser.AddParsedSubObject(ctrl185)
@@ -254,7 +254,7 @@ Partial Public Class ip_dischargebilling_aspx
         CType(__ctrl, IAttributeAccessor).SetAttribute("style", "")
         __ctrl.Align = "right"
         Dim ctrl187 As TextBox
-        Dim __parser As IParserAccessor = CType(__ctrl, IParserAccessor)
+        Dim __parser As IParserAccessor = __ctrl
         __parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                        "))
         ctrl187 = Me.__BuildControl__control187()
         __parser.AddParsedSubObject(ctrl187)
@@ -296,7 +296,7 @@ Partial Public Class ip_dischargebilling_aspx
         __ctrl.ID = "td4"
         __ctrl.Align = "right"
         Dim ctrl190 As TextBox
-        Dim __parser As IParserAccessor = CType(__ctrl, IParserAccessor)
+        Dim __parser As IParserAccessor = __ctrl
         __parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                        "))
         ctrl190 = Me.__BuildControl__control190()
         __parser.AddParsedSubObject(ctrl190)
@@ -317,7 +317,7 @@ Partial Public Class ip_dischargebilling_aspx
         Dim ctrl178, ctrl180, ctrl182, ctrl184, ctrl186 As HtmlTableCell
         Dim ctrl188 As DataBoundLiteralControl
         Dim ctrl189 As HtmlTableCell
-        Dim __parser As IParserAccessor = CType(__ctrl, IParserAccessor)
+        Dim __parser As IParserAccessor = __ctrl
         __parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                <tr>" & vbCrLf & "                                    <td style=""""></td>" & vbCrLf & "                                    <td style=""""></td>" & vbCrLf & "                                    <td style=""""></td>" & vbCrLf & "                                    "))
         ctrl178 = Me.__BuildControl__control178()
         __parser.AddParsedSubObject(ctrl178)
@@ -393,7 +393,7 @@ Partial Public Class ip_dischargebilling_aspx
         CType(__ctrl, IAttributeAccessor).SetAttribute("class", "RoomRentDetailHide")
         Dim repeaterCtrl As Repeater
         Dim rmDetlButton, rentCorrButton, roomRentButton As HtmlInputButton
-        Dim __parser As IParserAccessor = CType(__ctrl, IParserAccessor)
+        Dim __parser As IParserAccessor = __ctrl
         __parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                        "))
         repeaterCtrl = Me.__BuildControlrptRoomRentDetl()
         __parser.AddParsedSubObject(repeaterCtrl)

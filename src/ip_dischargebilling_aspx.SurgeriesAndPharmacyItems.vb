@@ -19,7 +19,7 @@ Partial Public Class ip_dischargebilling_aspx
         __ctrl.ID = "tdAmount"
         CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 7%;")
         __ctrl.Align = "center"
-        __parser = CType(__ctrl, System.Web.UI.IParserAccessor)
+        __parser = __ctrl
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                                        "))
 
         Dim __ctrl1 As System.Web.UI.WebControls.Label
@@ -70,7 +70,7 @@ Partial Public Class ip_dischargebilling_aspx
         __ctrl.ID = "tdBalance"
         CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 8%;")
         __ctrl.Align = "right"
-        __parser = CType(__ctrl, System.Web.UI.IParserAccessor)
+        __parser = __ctrl
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                                        "))
 
         Dim __ctrl1 As System.Web.UI.WebControls.Label
@@ -145,7 +145,7 @@ Partial Public Class ip_dischargebilling_aspx
 
         Dim __parser As System.Web.UI.IParserAccessor
 
-        __parser = CType(__ctrl, System.Web.UI.IParserAccessor)
+        __parser = __ctrl
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                                <tr bgcolor=""#f0efef"">" & vbCrLf & "                                    <td style=""width: 1%;""></td>" & vbCrLf & "                                    <td style=""width: 10%;""></td>" & vbCrLf & "                                    "))
 
         Dim __ctrl1 As System.Web.UI.HtmlControls.HtmlTableCell
@@ -442,7 +442,7 @@ Partial Public Class ip_dischargebilling_aspx
 
         Dim __parser As System.Web.UI.IParserAccessor
 
-        __parser = CType(__ctrl, System.Web.UI.IParserAccessor)
+        __parser = __ctrl
         __parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(278442, 435, True))
 
         Dim __ctrl1 As System.Web.UI.HtmlControls.HtmlInputButton
