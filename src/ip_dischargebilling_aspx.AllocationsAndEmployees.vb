@@ -53,14 +53,11 @@ Partial Public Class ip_dischargebilling_aspx
 
         ctrl.TemplateControl = Me
 
-        Dim t1 As Global.System.Web.UI.ITemplate = New Global.System.Web.UI.CompiledTemplateBuilder(AddressOf Me.__BuildControl__control376)
-        ctrl.HeaderTemplate = t1
+        ctrl.HeaderTemplate = New Global.System.Web.UI.CompiledTemplateBuilder(AddressOf Me.__BuildControl__control376)
 
-        Dim t2 As Global.System.Web.UI.ITemplate = New Global.System.Web.UI.CompiledTemplateBuilder(AddressOf Me.__BuildControl__control377)
-        ctrl.ItemTemplate = t2
+        ctrl.ItemTemplate = New Global.System.Web.UI.CompiledTemplateBuilder(AddressOf Me.__BuildControl__control377)
 
-        Dim t3 As Global.System.Web.UI.ITemplate = New Global.System.Web.UI.CompiledTemplateBuilder(AddressOf Me.__BuildControl__control379)
-        ctrl.FooterTemplate = t3
+        ctrl.FooterTemplate = New Global.System.Web.UI.CompiledTemplateBuilder(AddressOf Me.__BuildControl__control379)
 
         ctrl.ID = "rptAllocation"
 
@@ -91,8 +88,7 @@ Partial Public Class ip_dischargebilling_aspx
 
         Me.UpdatePanel9 = ctrl
 
-        Dim t As Global.System.Web.UI.ITemplate = New Global.System.Web.UI.CompiledTemplateBuilder(AddressOf Me.__BuildControl__control375)
-        ctrl.ContentTemplate = t
+        ctrl.ContentTemplate = New Global.System.Web.UI.CompiledTemplateBuilder(AddressOf Me.__BuildControl__control375)
 
         ctrl.ID = "UpdatePanel9"
 
@@ -308,8 +304,7 @@ Partial Public Class ip_dischargebilling_aspx
 
         Me.UpdatepanelMaster1 = ctrl
 
-        Dim t As Global.System.Web.UI.ITemplate = New Global.System.Web.UI.CompiledTemplateBuilder(AddressOf Me.__BuildControl__control380)
-        ctrl.ContentTemplate = t
+        ctrl.ContentTemplate = New Global.System.Web.UI.CompiledTemplateBuilder(AddressOf Me.__BuildControl__control380)
 
         ctrl.ID = "UpdatepanelMaster1"
 
@@ -694,8 +689,7 @@ Partial Public Class ip_dischargebilling_aspx
 
         Me.Updatepanel11 = ctrl
 
-        Dim t As Global.System.Web.UI.ITemplate = New Global.System.Web.UI.CompiledTemplateBuilder(AddressOf Me.__BuildControl__control386)
-        ctrl.ContentTemplate = t
+        ctrl.ContentTemplate = New Global.System.Web.UI.CompiledTemplateBuilder(AddressOf Me.__BuildControl__control386)
 
         ctrl.ID = "Updatepanel11"
 

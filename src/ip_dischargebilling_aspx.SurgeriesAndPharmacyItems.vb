@@ -189,12 +189,9 @@ Partial Public Class ip_dischargebilling_aspx
         Me.rptSurgery = __ctrl1
         __ctrl = __ctrl1
         __ctrl1.TemplateControl = Me
-        Dim __tmpl As New System.Web.UI.CompiledTemplateBuilder(AddressOf Me.__BuildControl__control216)
-        __ctrl1.HeaderTemplate = __tmpl
-        Dim __tmpl1 As New System.Web.UI.CompiledTemplateBuilder(AddressOf Me.__BuildControl__control218)
-        __ctrl1.ItemTemplate = __tmpl1
-        Dim __tmpl2 As New System.Web.UI.CompiledTemplateBuilder(AddressOf Me.__BuildControl__control230)
-        __ctrl1.FooterTemplate = __tmpl2
+        __ctrl1.HeaderTemplate = New System.Web.UI.CompiledTemplateBuilder(AddressOf Me.__BuildControl__control216)
+        __ctrl1.ItemTemplate = New System.Web.UI.CompiledTemplateBuilder(AddressOf Me.__BuildControl__control218)
+        __ctrl1.FooterTemplate = New System.Web.UI.CompiledTemplateBuilder(AddressOf Me.__BuildControl__control230)
         __ctrl1.ID = "rptSurgery"
         __ctrl1.Visible = False
         Return __ctrl
@@ -552,8 +549,7 @@ Partial Public Class ip_dischargebilling_aspx
 
         Me.upSurgery = __ctrl1
         __ctrl = __ctrl1
-        Dim __tmpl As New System.Web.UI.CompiledTemplateBuilder(AddressOf Me.__BuildControl__control215)
-        __ctrl1.ContentTemplate = __tmpl
+        __ctrl1.ContentTemplate = New System.Web.UI.CompiledTemplateBuilder(AddressOf Me.__BuildControl__control215)
         __ctrl1.ID = "upSurgery"
         Return __ctrl
     End Function
